@@ -1,0 +1,4 @@
+Partial Class Main_Compras
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

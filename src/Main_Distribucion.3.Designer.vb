@@ -1,0 +1,4 @@
+Partial Class Main_Distribucion
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class Main_Inventarios
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents ApplicationMenu1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents XtraTabbedMdiManager1 As DevExpress.XtraTabbedMdi.XtraTabbedMdiManager
+    Friend WithEvents BarAndDockingController2 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents comboEmpresa As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents gNombreUsuario As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnAnalisisMovimientos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnRecalcularStocks As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAnalisisSaldosAlmacen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnOP As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnRecepcionDocumentos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnProgPagos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDocRechazados As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnEntradaOC As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup11 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnRecepcionDocumentosObra As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnParteEntrada As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup14 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnRequerimiento As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnRecepcionarRequerimiento As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup15 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnSalidaReq As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnParteSalida As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage6 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup16 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage7 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents btnRecepcionParteSalida As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnGuiaRemision As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnOrdenCompra As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage5 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPage4 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup6 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnMarca As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnProductos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMarcas As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnFamilia As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUnidadMedida As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAlmacenes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMovimientoAlmacenes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup7 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnProveedor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+End Class

@@ -1,0 +1,51 @@
+Partial Class Main_Inventarios
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonGroup1 As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents BarButtonGroup2 As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents BarButtonGroup3 As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents BarButtonGroup4 As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents BarButtonGroup5 As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents BarButtonGroup6 As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents BarButtonGroup7 As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents RibbonPage8 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPage9 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup10 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup22 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnAnalisisMovimiento As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAnalisisStock As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnStockFecha As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnStock As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnBindCard As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnConsultasAlmacen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnIngresoMErcaderia As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSalidaMercaderia As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnRecalcularStock As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnTomaInventario As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAperturaInventarioInicial As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnInventarioInicial As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKardexProducto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup18 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnConsumoMaquinaria As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSolicitud As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage10 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup23 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnAprobacionSolicitudes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnBandejaAprobacion As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnParametros As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup50 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup24 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnGuiaIngreso As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnGuiasAutomaticas As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnImpresionMasiva As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnImpresionEtiquetas As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnTopes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnTransportista As DevExpress.XtraBars.BarButtonItem
+End Class
