@@ -1,0 +1,54 @@
+#!/usr/bin/env bash
+# ./run.sh test   installs what is missing, starts PostgreSQL and RabbitMQ, makes a fresh test
+#                 database from src/Sql/, builds and runs the tests under Xvfb.
+# ./run.sh start  the same setup on the database talneria, then the program under Mono.
+set -euo pipefail
+cd "$(dirname "$0")"
+modo="${1:-}"
+[ "$modo" = test ] || [ "$modo" = start ] || { echo "usage: ./run.sh test|start" >&2; exit 2; }
+
+need=()
+command -v mono >/dev/null || need+=(mono-devel)
+command -v xvfb-run >/dev/null || need+=(xvfb xauth)
+[ -e /usr/lib/libgdiplus.so ] || [ -e /usr/lib/libgdiplus.so.0 ] || ls /usr/lib/*/libgdiplus.so* >/dev/null 2>&1 || need+=(libgdiplus)
+command -v pg_ctlcluster >/dev/null || need+=(postgresql)
+command -v rabbitmq-server >/dev/null || need+=(rabbitmq-server)
+if [ ${#need[@]} -gt 0 ]; then
+  apt-get update -qq
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+fi
+
+# PostgreSQL
+version=$(ls /etc/postgresql | sort -n | tail -1)
+pg_ctlcluster "$version" main start 2>/dev/null || true
+until su postgres -c "pg_isready -q"; do sleep 1; done
+db=talneria; [ "$modo" = test ] && db=talneria_test
+su postgres -c "psql -q -v ON_ERROR_STOP=1" <<SQL
+DO \$\$ BEGIN
+  IF NOT EXISTS (SELECT 1 FROM pg_roles WHERE rolname = 'talneria') THEN
+    CREATE ROLE talneria LOGIN SUPERUSER PASSWORD 'talneria';
+  END IF;
+END \$\$;
+SQL
+if [ "$modo" = test ]; then su postgres -c "dropdb --if-exists $db"; fi
+if ! su postgres -c "psql -lqt" | cut -d'|' -f1 | grep -qw "$db"; then
+  su postgres -c "createdb -O talneria $db"
+  for f in src/Sql/*.sql; do
+    PGPASSWORD=talneria psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -U talneria -d "$db" -f "$f" >/dev/null
+  done
+fi
+
+# RabbitMQ (the message server that General.ConexionMQ names)
+if ! rabbitmqctl status >/dev/null 2>&1; then
+  rabbitmq-server -detached >/dev/null 2>&1 || true
+fi
+timeout 120 rabbitmqctl await_startup >/dev/null 2>&1 || echo "warning: rabbitmq-server did not start" >&2
+
+export MONO_IOMAP=all
+if [ "$modo" = test ]; then
+  dotnet build tests/TalneRia.Win.Tests -v q -nologo
+  xvfb-run -a dotnet test tests/TalneRia.Win.Tests --no-build -v q -nologo
+else
+  dotnet build src/TalneRiaWin.vbproj -v q -nologo
+  exec mono src/bin/Debug/net48/TalneRia.Win.exe
+fi
