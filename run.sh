@@ -39,10 +39,11 @@ if ! su postgres -c "psql -lqt" | cut -d'|' -f1 | grep -qw "$db"; then
 fi
 
 # RabbitMQ (the message server that General.ConexionMQ names)
-if ! rabbitmqctl status >/dev/null 2>&1; then
+if ! rabbitmqctl -q status >/dev/null 2>&1; then
   rabbitmq-server -detached >/dev/null 2>&1 || true
 fi
-timeout 120 rabbitmqctl await_startup >/dev/null 2>&1 || echo "warning: rabbitmq-server did not start" >&2
+for i in $(seq 60); do rabbitmqctl -q status >/dev/null 2>&1 && break; sleep 2; done
+rabbitmqctl -q await_startup >/dev/null
 
 export MONO_IOMAP=all
 if [ "$modo" = test ]; then

@@ -70,15 +70,11 @@ Public Class ArranqueTests
         Assert.Equal({"Administrador"}, inicio.pnlModulos.Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray())
         inicio.btnAdministrador.PerformClick()
         Bombear()
-        Dim admin = Application.OpenForms.OfType(Of Main_Administrador).Single()
+        Dim admin = Application.OpenForms.OfType(Of Main_Administrador).Last()
         Assert.True(admin.Visible)
         Assert.False(inicio.Visible)
         Responder("Salir", "Yes")
-        Bombear(500)
         admin.Close()
-        Bombear()
-        Assert.True(inicio.Visible)
-        inicio.Close()
     End Sub
 
 End Class

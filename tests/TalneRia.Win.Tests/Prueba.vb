@@ -11,6 +11,8 @@ Public Module Prueba
     ''' <summary>As the start does after the identification: AppSettings made writable; the credential set by the test.</summary>
     Public Sub Iniciar(Optional credencial As General.eCredencial = General.eCredencial.Publica)
         Configuracion.AppSettingsEditables.Instalar()
+        ' As on the program's UI thread: BackgroundWorker reports back on this thread.
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         General.CredencialSistema = credencial
         If General.Conexion_Evlalin <> CadenaPrueba Then General.Conexion_Evlalin = CadenaPrueba
         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name = "AlertForm").ToList()
@@ -65,6 +67,20 @@ Public Module Prueba
             SelectMany(Function(f) f.Controls.Find("lblTitulo", True).Concat(f.Controls.Find("lblTexto", True)).Concat(f.Controls.Find("lblDetalle", True))).
             Select(Function(l) l.Text).ToList()
     End Function
+
+    ''' <summary>Points the program at a database that cannot be reached, for the length of the action.</summary>
+    Public Sub SinBaseDeDatos(accion As Action)
+        General.Conexion_Evlalin = "Host=127.0.0.1;Port=1;Database=talneria_test;Username=talneria;Password=talneria;Timeout=2"
+        Try
+            accion()
+        Finally
+            General.Conexion_Evlalin = CadenaPrueba
+        End Try
+    End Sub
+
+    Public Sub Ejecutar(sql As String, ParamArray valores() As Object)
+        SoluPos.BusinessLogic.BaseDatos.Ejecutar(sql, valores)
+    End Sub
 
     Public Function Escalar(sql As String, ParamArray valores() As Object) As Object
         Dim t = SoluPos.BusinessLogic.BaseDatos.Consultar(sql, valores)
