@@ -78,6 +78,37 @@ Public Module Prueba
         End Try
     End Sub
 
+    Public Function Ajuste(clave As String) As String
+        Return ConfigurationManager.AppSettings(clave)
+    End Function
+
+    ''' <summary>Opens a module window with its button in Main_Inicio, as the program does.</summary>
+    Public Function AbrirDesdeInicio(Of T As Form)(boton As Button) As T
+        Iniciar()
+        Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio.Show()
+        boton.PerformClick()
+        Bombear()
+        Return Application.OpenForms.OfType(Of T).Last()
+    End Function
+
+    ''' <summary>Closes a module window, answering Yes to its question.</summary>
+    Public Sub Cerrar(f As Form, Optional titulo As String = "Salir")
+        Responder(titulo, "Yes")
+        f.Close()
+        Bombear()
+    End Sub
+
+    ''' <summary>Visible tabs of the window whose type is so named.</summary>
+    Public Function Abiertas(f As Form, tipo As String) As Integer
+        Return f.MdiChildren.Count(Function(c) c.Visible AndAlso c.GetType().Name = tipo)
+    End Function
+
+    ''' <summary>A second company for the user 1, for the change-company tests.</summary>
+    Public Sub Segunda_Empresa()
+        Ejecutar("INSERT INTO empresas (idempresa, empresa, ruc, direccion, telefono, cabecera_reporte, idcolor, flag_default) VALUES (2, 'EMPRESA DOS', '20200000002', 'Jr. Dos 200', '01-2000000', 'EMPRESA DOS S.A.C.', -65536, 'N') ON CONFLICT DO NOTHING")
+        Ejecutar("INSERT INTO empresa_usuarios (idempresa, idusuario) VALUES (2, 1) ON CONFLICT DO NOTHING")
+    End Sub
+
     Public Sub Ejecutar(sql As String, ParamArray valores() As Object)
         SoluPos.BusinessLogic.BaseDatos.Ejecutar(sql, valores)
     End Sub
