@@ -92,7 +92,7 @@ Partial Public Class Main_Comercial
     ''' <summary>
     ''' CargarSucursal runs last because it reads idempresa from the settings.
     ''' </summary>
-    Private Sub comboEmpresa_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub comboEmpresa_EditValueChanged(sender As Object, e As EventArgs) Handles comboEmpresa.EditValueChanged
         Cambiar_Empresa(0)
         Empresa()
         CargarSucursal()
@@ -162,8 +162,6 @@ Partial Public Class Main_Comercial
     Friend WithEvents btnDetalleProductosComercial As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents btnAnalisisCompras_Comercial As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents btnRPL_Comercial As DevExpress.XtraBars.BarButtonItem
-    Public Property ventana_no_cierra As String
-    Public Property TB_Configuracion As DataTable
 
 #End Region
 

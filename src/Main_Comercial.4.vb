@@ -324,19 +324,19 @@ Partial Public Class Main_Comercial
             System.IO.File.WriteAllBytes(Path_Master, CertificadoPFX)
         End If
     End Sub
-    Private Sub btnVentasEfectivo_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnVentasEfectivo_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVentasEfectivo.ItemClick
         Dim frm As New VentasEfectivo
         frm.ShowDialog()
     End Sub
 
-    Private Sub btnRegistroVentas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRegistroVentas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRegistroVentas.ItemClick
         Dim frm As New Tran_Documento_Venta
         frm.flag_registroVentas = True
         frm.Codigo_documento = ""
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnClienes_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnClienes_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClienes.ItemClick
         Dim frm As New Clientes
         Util.launchRibbon(Me, frm)
     End Sub
@@ -348,7 +348,7 @@ Partial Public Class Main_Comercial
 
     End Sub
 
-    Private Sub btnLiquidacionVentas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnLiquidacionVentas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLiquidacionVentas.ItemClick
         Dim frm As New LiquidacionesTalratro
         frm.Codigo_documento = "001"
         frm.Titulo = "LIQUIDACIÓN DE VENTAS"
@@ -356,7 +356,7 @@ Partial Public Class Main_Comercial
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnliquidacionComodato_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnliquidacionComodato_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnliquidacionComodato.ItemClick
         Dim frm As New LiquidacionesTalratro
         frm.Codigo_documento = "comodato"
         frm.Titulo = "LIQUIDACIÓN DE COMODATO"
@@ -369,32 +369,32 @@ Partial Public Class Main_Comercial
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnFormaPago_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnFormaPago_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFormaPago.ItemClick
         Dim frm As New FormaPagoComercial
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnVendedores_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnVendedores_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVendedores.ItemClick
         Dim frm As New Vendedores
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnSerieDocumentos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnSerieDocumentos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSerieDocumento.ItemClick
         Dim frm As New SerieDocumento
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnTipoCambio_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnTipoCambio_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTipoCambio.ItemClick
         Dim frm As New TipoCambio
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnGuiasRemision_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnGuiasRemision_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGuiasRemision.ItemClick
         Dim frm As New GuiaRemision
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnFactura_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnFactura_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFactura.ItemClick
 
         Dim frm As New Tran_Documento_Venta
         ' Two codes joined by ',' so that, placed between single quotes, the value reads
@@ -405,7 +405,7 @@ Partial Public Class Main_Comercial
 
     End Sub
 
-    Private Sub btnBoleta_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnBoleta_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnBoleta.ItemClick
 
         Dim frm As New Tran_Documento_Venta
         frm.Codigo_documento = "002','068"
@@ -413,27 +413,27 @@ Partial Public Class Main_Comercial
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnNotaCredito_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnNotaCredito_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNotaCredito.ItemClick
         Dim frm As New Tran_Documento_Venta
         frm.Codigo_documento = "003','069"
         frm.Tag = "Tran_Documento_Venta003"
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnNotaDebito_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnNotaDebito_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNotaDebito.ItemClick
         Dim frm As New Tran_Documento_Venta
         frm.Codigo_documento = "004','070"
         frm.Tag = "Tran_Documento_Venta004"
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnListaPrecios_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnListaPrecios_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListaPrecios.ItemClick
         Dim frm As New ListaPrecio
         frm.idmodulo = 26
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnTipoPrecio_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnTipoPrecio_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTipoPrecio.ItemClick
         Dim frm As New TipoPrecio
         Util.launchRibbon(Me, frm)
     End Sub
@@ -443,12 +443,12 @@ Partial Public Class Main_Comercial
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnLiquidarConsignaciones_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnLiquidarConsignaciones_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLiquidarConsignaciones.ItemClick
         Dim frm As New LiquidiacionConsignaciones
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnParametros_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnParametros_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametros.ItemClick
         Dim frm As New ParametrosComercialVentaEdit
         frm.ShowDialog()
     End Sub

@@ -8,38 +8,38 @@ Partial Public Class Main_Comercial
     ''' <summary>
     ''' Every handler follows one pattern: build a new form instance on each click and pass it, with
     ''' this ribbon form, to launchRibbon. A second click on the same button therefore passes a
-    ''' second, separate instance. The handlers above btnAnalisisDist have no Handles clause, so
-    ''' clicks reach them only through handlers attached outside this file.
+    ''' second, separate instance. Each handler is joined to its ribbon item by its Handles
+    ''' clause.
     ''' </summary>
-    Private Sub btnPedidosComerciales_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnPedidosComerciales_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPedidosComerciales.ItemClick
         Dim frmmain As New Mantenimientos.Win.PedidosComercial
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnBA_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnBA_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnBA.ItemClick
         Dim frmmain As New Mantenimientos.Win.PlanLista
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub RptTarjetas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RptTarjetas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RptTarjetas.ItemClick
         Dim frmmain As New Mantenimientos.Win.TarjetaAPReporte
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnDashboard_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnDashboard_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDashboard.ItemClick
         Dim frmmain As New Mantenimientos.Win.DashboardBA
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnFormasPago_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnFormasPago_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFormasPago.ItemClick
         Dim frmmain As New Mantenimientos.Win.VentasFormasPago
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnPedidosOnline_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnPedidosOnline_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPedidosOnline.ItemClick
         Dim frmmain As New Mantenimientos.Win.PedidosOnline
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnFacturarPedidosLinio_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnFacturarPedidosLinio_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFacturarPedidosLinio.ItemClick
         Dim frmmain As New Mantenimientos.Win.FacturarPedidosLinio
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnVisorNC_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnVisorNC_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVisorNC.ItemClick
         Dim frmmain As New Mantenimientos.Win.HD_Visor_NC
         ' Tag and Text are set before launchRibbon receives the form, so both values are already
         ' on the instance it gets. This is the only screen here given them from the menu side.
@@ -47,11 +47,11 @@ Partial Public Class Main_Comercial
         frmmain.Text = "Visor NC"
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnTransferencias_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnTransferencias_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTransferencias.ItemClick
         Dim frmmain As New Mantenimientos.Win.ReposicionesTransferencias
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnAnalisisTRF_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAnalisisTRF_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisTRF.ItemClick
         Dim frmmain As New Mantenimientos.Win.analisisTRF
         launchRibbon(Me, frmmain)
     End Sub
@@ -59,11 +59,11 @@ Partial Public Class Main_Comercial
     ''' Opened modally with ShowDialog instead of through launchRibbon. The ribbon window stays
     ''' blocked until this dialog closes, and the click handler does not return until then.
     ''' </summary>
-    Private Sub btnMaestroRutas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnMaestroRutas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMaestroRutas.ItemClick
         Dim frmmain As New Mantenimientos.Win.Man_MaestroRutas
         frmmain.ShowDialog()
     End Sub
-    Private Sub btnParametrosSurtido_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnParametrosSurtido_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametrosSurtido.ItemClick
         Dim frmmain As New Mantenimientos.Win.MaestroRepo
         launchRibbon(Me, frmmain)
     End Sub
@@ -71,35 +71,35 @@ Partial Public Class Main_Comercial
     ''' Modal like the routes master. Switching to launchRibbon would change when this handler
     ''' returns and let other menu items open while the parameters are being edited.
     ''' </summary>
-    Private Sub btnParametrosReposicion_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnParametrosReposicion_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametrosReposicion.ItemClick
         Dim frmmain As New Mantenimientos.Win.Transferencias_Parametro
         frmmain.ShowDialog()
     End Sub
-    Private Sub btnParametrosMaximos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnParametrosMaximos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametrosMaximos.ItemClick
         Dim frmmain As New Mantenimientos.Win.Man_ParametroMax
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnAnalisisSurtido_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAnalisisSurtido_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisSurtido.ItemClick
         Dim frmmain As New Mantenimientos.Win.AnalisisSurtido
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnAnalisisVentasRA_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAnalisisVentasRA_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVentasRA.ItemClick
         Dim frmmain As New Mantenimientos.Win.ReposicionesAnalisisVentas
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnAnalisisTiendaLinea_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAnalisisTiendaLinea_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisTiendaLinea.ItemClick
         Dim frmmain As New Mantenimientos.Win.Man_ParametroTiendaLinea
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnCalculoSOQ_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnCalculoSOQ_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCalculoSOQ.ItemClick
         Dim frmmain As New Mantenimientos.Win.Man_Reposiciones_SOQ
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnDevolucionCD_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnDevolucionCD_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDevolucionCD.ItemClick
         Dim frmmain As New Mantenimientos.Win.DevolucionCD
         launchRibbon(Me, frmmain)
     End Sub
-    Private Sub btnPedidosECEnviadosDinet_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnPedidosECEnviadosDinet_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPedidosECEnviadosDinet.ItemClick
         Dim frmmain As New Mantenimientos.Win.PedidosECEnviadosDinet
         launchRibbon(Me, frmmain)
     End Sub
