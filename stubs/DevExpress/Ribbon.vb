@@ -1,6 +1,7 @@
 ' Stand-in for the DevExpress Ribbon controls (RibbonForm, RibbonControl, RibbonPage, RibbonPageGroup,
-' RibbonStatusBar, ApplicationMenu), built on WinForms: the ribbon is a TabControl with one tab per page,
-' a GroupBox per visible group and a button per visible item; the status bar shows its items in a strip.
+' RibbonStatusBar, ApplicationMenu, RibbonMiniToolbar), built on WinForms: the ribbon is a TabControl with one
+' tab per visible page, a GroupBox per visible group and a button per visible item; the status bar shows its
+' items in a strip; colour scheme and style are held.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -14,6 +15,21 @@ Namespace DevExpress.XtraBars.Ribbon
         Above
         Below
         Hidden
+    End Enum
+
+    Public Enum RibbonControlColorScheme
+        [Default] = 0
+        Yellow = 1
+        Blue = 2
+        Orange = 3
+        Green = 4
+        Magenta = 5
+    End Enum
+
+    Public Enum RibbonControlStyle
+        [Default]
+        Office2007
+        Office2010
     End Enum
 
     ''' <summary>An XtraForm with a ribbon; IsInitializing is True from construction until Load has run.</summary>
@@ -50,6 +66,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Friend vista As Control
         Public Property Name As String = ""
         Public Property ShowCaptionButton As Boolean = True
+        Public Property AllowTextClipping As Boolean = True
         Public ReadOnly Property ItemLinks As New Coleccion(Of BarItem)
 
         Public Sub New()
@@ -80,6 +97,7 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonPage
         Inherits Component
         Private _text As String = ""
+        Private _visible As Boolean = True
         Friend ribbon As RibbonControl
         Public Property Name As String = ""
         Public ReadOnly Property Groups As New Coleccion(Of RibbonPageGroup)
@@ -98,6 +116,18 @@ Namespace DevExpress.XtraBars.Ribbon
             End Set
         End Property
 
+        ''' <summary>A hidden page gets no tab.</summary>
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                If _visible = value Then Return
+                _visible = value
+                Cambio()
+            End Set
+        End Property
+
         Friend Sub Cambio()
             For Each g In Groups
                 g.pagina = Me
@@ -108,7 +138,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
     ''' <summary>
     ''' Docked at the top: a strip with the quick-access toolbar items (left) and the page-header items
-    ''' (right), then a TabControl, one tab per page, each tab a GroupBox per group (hidden while the group's
+    ''' (right), then a TabControl, one tab per visible page, each tab a GroupBox per group (hidden while the group's
     ''' Visible is False) holding one button per item; item changes show at once.
     ''' </summary>
     Public Class RibbonControl
@@ -130,6 +160,9 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Controller As BarAndDockingController
         Public Property StatusBar As RibbonStatusBar
         Public Property MaxItemId As Integer
+        Public Property ColorScheme As RibbonControlColorScheme
+        Public Property RibbonStyle As RibbonControlStyle
+        Public Property AutoSizeItems As Boolean
 
         Public Sub New()
             Dock = DockStyle.Top
@@ -175,7 +208,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 tp.Dispose()
             Next
             pestanas.TabPages.Clear()
-            For Each pagina In Pages
+            For Each pagina In Pages.Where(Function(p) p.Visible)
                 Dim tp As New TabPage(pagina.Text) With {.Name = pagina.Name}
                 Dim fila As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
                 For Each grupo In pagina.Groups
@@ -217,12 +250,23 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
     End Class
 
+    ''' <summary>Holds the items added to it; the stand-in ribbon does not open it.</summary>
     Public Class ApplicationMenu
         Inherits PopupMenu
+        Public ReadOnly Property ItemLinks As New Coleccion(Of BarItem)
         Public Sub New()
         End Sub
         Public Sub New(container As IContainer)
             MyBase.New(container)
+        End Sub
+    End Class
+
+    Public Class RibbonMiniToolbar
+        Inherits Component
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container.Add(Me)
         End Sub
     End Class
 End Namespace

@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress utility types (Utils appearance and enums, LookAndFeel, Skins, UserSkins,
+' Stand-in for the DevExpress utility types (Utils appearance and enums, LookAndFeel, Skins, UserSkins (Office, Bonus),
 ' XtraGauges digital background, XtraTab enum), built on WinForms/System.Drawing: they hold their values.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
@@ -79,6 +79,7 @@ Namespace DevExpress.Utils
         Public Property UseForeColor As Boolean
         Public Property UseFont As Boolean
         Public Property UseTextOptions As Boolean
+        Public Property UseImage As Boolean
     End Class
 
     Public Class TextOptions
@@ -111,15 +112,23 @@ Namespace DevExpress.Utils.Drawing
         [Default]
         Cycle
         PingPong
+        Infinite
     End Enum
 End Namespace
 
 Namespace DevExpress.LookAndFeel
     Public Class UserLookAndFeel
+        ''' <summary>The application's look and feel.</summary>
+        Public Shared ReadOnly Property [Default] As New UserLookAndFeel
         Public Property SkinName As String = "DevExpress Style"
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property UseDefaultLookAndFeel As Boolean = True
         Public Property UseWindowsXPTheme As Boolean
+
+        Public Sub SetSkinStyle(skinName As String)
+            Me.SkinName = skinName
+            Style = LookAndFeelStyle.Skin
+        End Sub
     End Class
 
     Public Enum LookAndFeelStyle
@@ -149,6 +158,10 @@ End Namespace
 Namespace DevExpress.UserSkins
     ''' <summary>The Office skins assembly marker: callers only take GetType(OfficeSkins).Assembly.</summary>
     Public Class OfficeSkins
+    End Class
+
+    ''' <summary>The Bonus skins assembly marker: callers only take GetType(BonusSkins).Assembly.</summary>
+    Public Class BonusSkins
     End Class
 End Namespace
 
