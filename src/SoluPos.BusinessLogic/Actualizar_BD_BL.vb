@@ -115,7 +115,7 @@ Public Class Actualizar_BD_BL
         Tabla("matricula_curso")
     End Sub
     Public Shared Sub Tabla_Add_M_CUENTA_BANCO()
-        Tabla("m_cuenta_banco")
+        Tabla("m_cuenta_banco", "idm_cuenta_banco serial PRIMARY KEY, codigo_banco varchar(20), cuenta_banco varchar(250), idsucursal integer, flag_pos char(1), serie_documento varchar(250), serie_impresora varchar(250), observacion_documentos varchar(250), puerto_impresion varchar(250), flag_touch_panel char(1)")
     End Sub
     Public Shared Sub Tabla_Add_M_Disenos()
         Tabla("m_disenos")
@@ -127,7 +127,7 @@ Public Class Actualizar_BD_BL
         Tabla("m_personas")
     End Sub
     Public Shared Sub Tabla_Add_Empresas()
-        Tabla("empresas", "idempresa serial PRIMARY KEY, empresa varchar(250), ruc varchar(20), direccion varchar(250), telefono varchar(250), cabecera_reporte varchar(250), idcolor integer DEFAULT 0, flag_default char(1) DEFAULT 'N'")
+        Tabla("empresas", "idempresa serial PRIMARY KEY, empresa varchar(250), ruc varchar(20), direccion varchar(250), telefono varchar(250), cabecera_reporte varchar(250), idcolor integer DEFAULT 0, flag_default char(1) DEFAULT 'N', flag_agente_retencion char(1), flag_agente_percepcion char(1), risunat varchar(250), certificado_nombre varchar(250), certificado_clave varchar(250), certificado_pfx bytea, direccion_fiscal1 varchar(250), direccion_fiscal2 varchar(250), idsucursal_fiscal integer, idsucursal_cd integer")
     End Sub
     Public Shared Sub Tabla_Add_Almacenes()
         Tabla("almacenes")
@@ -178,13 +178,13 @@ Public Class Actualizar_BD_BL
         Tabla("detalle_cierre_caja_cambio_moneda")
     End Sub
     Public Shared Sub Tabla_Add_COMERCIAL_PARAMETROS()
-        Tabla("comercial_parametros")
+        Tabla("comercial_parametros", "idcomercial_parametros serial PRIMARY KEY, idsucursal integer, motivo_anulacion varchar(250), flag_gift_card char(1), flag_venta_credito char(1), flag_fast_food char(1), flag_restaurant char(1), codigo_auxiliar integer DEFAULT 0, flag_pago_puntos char(1)")
     End Sub
     Public Shared Sub Tabla_Add_M_PRECIOS()
         Tabla("m_precios")
     End Sub
     Public Shared Sub Tabla_Add_LISTA_PRECIOS_CABECERA()
-        Tabla("lista_precios_cabecera")
+        Tabla("lista_precios_cabecera", "idlista serial PRIMARY KEY, lista varchar(250), codigo_moneda varchar(20), flag_precio_editable char(1), flag_descuento_editable char(1)")
     End Sub
     Public Shared Sub Tabla_Add_LISTA_PRECIOS_DETALLE()
         Tabla("lista_precios_detalle")
@@ -217,7 +217,7 @@ Public Class Actualizar_BD_BL
         Tabla("aprobacion_detalle")
     End Sub
     Public Shared Sub Tabla_Add_INVENTARIOS_PARAMETROS()
-        Tabla("inventarios_parametros")
+        Tabla("inventarios_parametros", "idinventarios_parametros serial PRIMARY KEY, idempresa integer, flag_salidasinstock char(1), flag_bloquear_periodo char(1), fecha_bloqueo_periodo timestamp, flag_bloquear_periodo_mescurso char(1), dia_bloqueo_periodo_mescurso integer")
     End Sub
     Public Shared Sub Tabla_Add_BANDEJA_APROBACION_CABECERA()
         Tabla("bandeja_aprobacion_cabecera")
@@ -229,7 +229,7 @@ Public Class Actualizar_BD_BL
         Tabla("compras_orden_detalle_centrocosto")
     End Sub
     Public Shared Sub Tabla_Add_SYS_PARAMETROS_COMERCIAL()
-        Tabla("sys_parametros_comercial")
+        Tabla("sys_parametros_comercial", "idsys_parametros_comercial serial PRIMARY KEY, idempresa integer, flag_tiene_pos char(1), flag_tiene_ticket char(1), flag_numerador_caja char(1)")
     End Sub
     Public Shared Sub Tabla_Add_ALMACENES_TOPES()
         Tabla("almacenes_topes")
@@ -451,7 +451,7 @@ Public Class Actualizar_BD_BL
         Tabla("letras_situacion_detalle")
     End Sub
     Public Shared Sub Tabla_Add_SYS_INCIDENCIAS()
-        Tabla("sys_incidencias")
+        Tabla("sys_incidencias", "idsys_incidencias serial PRIMARY KEY, fecha timestamp DEFAULT now(), idmodulo integer, codigo_usuario varchar(20), ip varchar(250), maquina varchar(250), message text, inner_exception text, target_site varchar(250), stack_trace text, telefono_usuario varchar(250), data text, email varchar(250), imagen bytea")
     End Sub
     Public Shared Sub Tabla_Add_DETALLE_KARDEX_MOVIMIENTO()
         Tabla("detalle_kardex_movimiento")
@@ -472,7 +472,7 @@ Public Class Actualizar_BD_BL
         Tabla("tarjeta_tipo")
     End Sub
     Public Shared Sub Tabla_Add_PUNTOS_PARAMETROS()
-        Tabla("puntos_parametros")
+        Tabla("puntos_parametros", "idpuntos_parametros serial PRIMARY KEY, idempresa integer, nombre_tarjeta varchar(250)")
     End Sub
     Public Shared Sub Tabla_Add_ALMACENES_FRENTES()
         Tabla("almacenes_frentes")
@@ -496,28 +496,28 @@ Public Class Actualizar_BD_BL
         Tabla("puntos_saldo_inicial")
     End Sub
     Public Shared Sub Tabla_Add_PUNTOS_SUCURSALES()
-        Tabla("puntos_sucursales")
+        Tabla("puntos_sucursales", "idpuntos_sucursales serial PRIMARY KEY, idempresa integer, idsucursal integer")
     End Sub
     Public Shared Sub Tabla_Add_CABECERA_DOCUMENTO_DETALLE_DESCUENTO()
         Tabla("cabecera_documento_detalle_descuento")
     End Sub
     Public Shared Sub Tabla_Add_PROMOCION_CAMPANIA()
-        Tabla("promocion_campania")
+        Tabla("promocion_campania", "idpromocion_campania serial PRIMARY KEY, campania varchar(250), fecha_inicio timestamp, fecha_fin timestamp")
     End Sub
     Public Shared Sub Tabla_Add_PROMOCION_LIQUIDACIONES()
-        Tabla("promocion_liquidaciones")
+        Tabla("promocion_liquidaciones", "idpromocion_liquidaciones serial PRIMARY KEY, liquidacion varchar(250), fecha_inicio timestamp, fecha_fin timestamp")
     End Sub
     Public Shared Sub Tabla_Add_PROMOCION_PROMOCION_LIQUIDACIONES_DETALLE()
         Tabla("promocion_promocion_liquidaciones_detalle")
     End Sub
     Public Shared Sub Tabla_Add_PROMOCION_LIQUIDACIONES_MARCA()
-        Tabla("promocion_liquidaciones_marca")
+        Tabla("promocion_liquidaciones_marca", "idpromocion_liquidaciones_marca serial PRIMARY KEY, idpromocion_liquidaciones integer, codigo_marca varchar(20)")
     End Sub
     Public Shared Sub Tabla_Add_PROMOCION_VALE_AUTOMATICO()
-        Tabla("promocion_vale_automatico")
+        Tabla("promocion_vale_automatico", "idpromocion_vale_automatico serial PRIMARY KEY, idsucursal integer, idmotivo integer, restricciones varchar(250), importe numeric(18,4), fecha_inicio timestamp, fecha_fin timestamp")
     End Sub
     Public Shared Sub Tabla_Add_PROMOCION_VALE_AUTOMATICO_MARCA()
-        Tabla("promocion_vale_automatico_marca")
+        Tabla("promocion_vale_automatico_marca", "idpromocion_vale_automatico_marca serial PRIMARY KEY, idpromocion_vale_automatico integer, codigo_marca varchar(20), codigo_categoria varchar(20), codigo_temporada varchar(20)")
     End Sub
     Public Shared Sub Tabla_Add_REPOSICIONES_LOCAL_MARCA()
         Tabla("reposiciones_local_marca")

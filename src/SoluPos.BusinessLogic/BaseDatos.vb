@@ -33,4 +33,21 @@ Public Module BaseDatos
         End Using
     End Function
 
+    ''' <summary>
+    ''' The first row of the query as a new T: each writable property takes the value of the column
+    ''' of its name (in any case), a null leaves it as it is. Nothing when there is no row.
+    ''' </summary>
+    Public Function Registro(Of T As New)(sql As String, ParamArray valores() As Object) As T
+        Dim tabla = Consultar(sql, valores)
+        If tabla.Rows.Count = 0 Then Return Nothing
+        Dim objeto As New T
+        For Each propiedad In GetType(T).GetProperties()
+            If Not propiedad.CanWrite OrElse Not tabla.Columns.Contains(propiedad.Name) Then Continue For
+            Dim valor = tabla.Rows(0)(propiedad.Name)
+            Dim tipo = If(Nullable.GetUnderlyingType(propiedad.PropertyType), propiedad.PropertyType)
+            If Not IsDBNull(valor) Then propiedad.SetValue(objeto, If(tipo.IsInstanceOfType(valor), valor, Convert.ChangeType(valor, tipo)))
+        Next
+        Return objeto
+    End Function
+
 End Module

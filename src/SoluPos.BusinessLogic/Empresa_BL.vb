@@ -7,17 +7,12 @@ Public Class Empresa_BL
         Return Consultar("SELECT idempresa, empresa, flag_default FROM empresas WHERE empresa ILIKE '%' || @p0 || '%' ORDER BY idempresa", filtro)
     End Function
 
-    ''' <summary>The company with this id, or an empty one when there is none.</summary>
-    Public Shared Function Obtener(idempresa As String, completo As Boolean) As Empresa_BE
-        Dim empresa As New Empresa_BE
-        For Each fila As DataRow In Consultar("SELECT direccion, telefono, cabecera_reporte, ruc, idcolor FROM empresas WHERE idempresa = @p0", CInt(idempresa)).Rows
-            empresa.Direccion = fila("direccion").ToString()
-            empresa.Telefono = fila("telefono").ToString()
-            empresa.Cabecera_Reporte = fila("cabecera_reporte").ToString()
-            empresa.RUC = fila("ruc").ToString()
-            empresa.Idcolor = If(IsDBNull(fila("idcolor")), 0, CInt(fila("idcolor")))
-        Next
-        Return empresa
+    ''' <summary>
+    ''' The company with this id with every field (e-invoice identity and certificate included), or
+    ''' an empty one when there is none. The two flags are not read.
+    ''' </summary>
+    Public Shared Function Obtener(idempresa As String, completo As Boolean, Optional certificado As Boolean = False) As Empresa_BE
+        Return If(Registro(Of Empresa_BE)("SELECT * FROM empresas WHERE idempresa = @p0", CInt(idempresa)), New Empresa_BE)
     End Function
 
 End Class

@@ -14,4 +14,9 @@ Public Class UsuarioBL
                          CInt(ConfigurationManager.AppSettings("usuario_id")), CInt(programa), CInt(acceso)).Rows.Count > 0
     End Function
 
+    ''' <summary>The modules that the session's user (usuario_id) may open: idmodulo.</summary>
+    Public Shared Function ModulosAccesibles() As DataTable
+        Return Consultar("SELECT idmodulo FROM sys_usuarios_modulos WHERE idusuario = @p0 ORDER BY idmodulo", CInt(ConfigurationManager.AppSettings("usuario_id")))
+    End Function
+
 End Class

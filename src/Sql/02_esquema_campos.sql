@@ -1,7 +1,8 @@
 -- Tables that the upgrade's CAMPOS pass alters (Campo_Add, Campo_Update, Funcion_Add, Registro_*)
 -- and that neither 01_esquema.sql nor the TABLAS pass creates, as a first install has them: a key
 -- only; the CAMPOS pass adds the rest. documentos and m_ubicacion_geografica also hold the columns
--- that Registro_Insert_guia_ingreso_documentos and Registro_Update_M_Ubicacion_Geografica_* write.
+-- that Registro_Insert_guia_ingreso_documentos and Registro_Update_M_Ubicacion_Geografica_* write;
+-- documentos, libro_contable and m_forma_pagoventa those that the business layer reads.
 CREATE TABLE IF NOT EXISTS cabecera_chequera (idcabecera_chequera serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS cabecera_compensaciones (idcabecera_compensaciones serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS cabecera_despacho (idcabecera_despacho serial PRIMARY KEY);
@@ -29,7 +30,7 @@ CREATE TABLE IF NOT EXISTS detallle_chequera_item (iddetallle_chequera_item seri
 CREATE TABLE IF NOT EXISTS detallle_compensaciones (iddetallle_compensaciones serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS detallle_kardex (iddetallle_kardex serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS detallle_provision (iddetallle_provision serial PRIMARY KEY);
-CREATE TABLE IF NOT EXISTS documentos (iddocumentos serial PRIMARY KEY, codigo_documento varchar(20), documento varchar(250));
+CREATE TABLE IF NOT EXISTS documentos (iddocumentos serial PRIMARY KEY, codigo_documento varchar(20), documento varchar(250), flag_notaventa char(1));
 CREATE TABLE IF NOT EXISTS documentos_motivos (iddocumentos_motivos serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS documentos_series (iddocumentos_series serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS familia_categorias (idfamilia_categorias serial PRIMARY KEY);
@@ -39,14 +40,14 @@ CREATE TABLE IF NOT EXISTS familia_sublineas_plan_contable (idfamilia_sublineas_
 CREATE TABLE IF NOT EXISTS inventarios_orden_distribucion_cabecera (idinventarios_orden_distribucion_cabecera serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS inventarios_paremetros (idinventarios_paremetros serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS kardex_valorizado (idkardex_valorizado serial PRIMARY KEY);
-CREATE TABLE IF NOT EXISTS libro_contable (idlibro_contable serial PRIMARY KEY);
+CREATE TABLE IF NOT EXISTS libro_contable (idlibro_contable serial PRIMARY KEY, codigo_libro varchar(20), libro varchar(250));
 CREATE TABLE IF NOT EXISTS m_auxiliares (idm_auxiliares serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS m_diseno_proveedor (idm_diseno_proveedor serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS m_empresas (idm_empresas serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS m_familia_categorias (idm_familia_categorias serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS m_familia_lineas (idm_familia_lineas serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS m_familia_sublineas (idm_familia_sublineas serial PRIMARY KEY);
-CREATE TABLE IF NOT EXISTS m_forma_pagoventa (idm_forma_pagoventa serial PRIMARY KEY);
+CREATE TABLE IF NOT EXISTS m_forma_pagoventa (idm_forma_pagoventa serial PRIMARY KEY, codigo_forma_pagoventa varchar(20), forma_pagoventa varchar(250), flag_gift_card char(1), flag_tarjeta_credito char(1), imagen bytea);
 CREATE TABLE IF NOT EXISTS m_formapago (idm_formapago serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS m_insumos_linea_proveedor (idm_insumos_linea_proveedor serial PRIMARY KEY);
 CREATE TABLE IF NOT EXISTS m_marcas (idm_marcas serial PRIMARY KEY);
