@@ -1,0 +1,3 @@
+''' <summary>A person (customer or supplier).</summary>
+Public Class Persona_BE
+End Class
