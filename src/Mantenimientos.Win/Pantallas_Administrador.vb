@@ -8,11 +8,15 @@ Public Class Man_Empresa : Inherits Pantalla : End Class
 Public Class Documentos : Inherits Pantalla : End Class
 Public Class Man_SRI_Autorizacion : Inherits Pantalla : End Class
 Public Class Man_Plantilla : Inherits Pantalla : End Class
-Public Class SerieDocumento : Inherits Pantalla : End Class
+Public Class SerieDocumento : Inherits Pantalla
+    Public Property Idmodulo As Integer
+End Class
 Public Class RankingTablas : Inherits Pantalla : End Class
 Public Class Incidencias : Inherits Pantalla : End Class
 Public Class EditorFormularios : Inherits Pantalla : End Class
-Public Class Sucursales : Inherits Pantalla : End Class
+Public Class Sucursales : Inherits Pantalla
+    Public Property Idmodulo As Integer
+End Class
 Public Class BloqueosMacAddress : Inherits Pantalla : End Class
 Public Class SysParametros : Inherits Pantalla : End Class
 Public Class Man_Operadores : Inherits Pantalla : End Class
