@@ -4,11 +4,12 @@ Imports System.Data.Common
 ''' The transfers of the replenishment that the POS sent to the message server: the local store
 ''' keeps each message (queue, IDORDER, group, txt, validado) until the central database
 ''' (colas_confirmadas) shows it arrived. The local store is an SQLite file (Mono.Data.Sqlite) at
-''' the path the POS window names, where SQL Server Compact is not to be had.
+''' the path the POS window names, where SQL Server Compact is not to be had; its backslashes are
+''' separators, as the program's file calls read them under MONO_IOMAP.
 ''' </summary>
 Public Class Reposiciones_BL
 
-    Private Const AlmacenLocal As String = "C:\Torberio-Data\SQLCompact_Torberio.sdf"
+    Private Shared ReadOnly AlmacenLocal As String = "C:\Torberio-Data\SQLCompact_Torberio.sdf".Replace("\"c, IO.Path.DirectorySeparatorChar)
 
     ''' <summary>The messages of the local store whose validado is the one given (validado writable).</summary>
     Public Shared Function TraerDataSqlCompact(validado As String) As DataTable
@@ -25,8 +26,9 @@ Public Class Reposiciones_BL
         Local("UPDATE colas SET validado = 'OK' WHERE queue = @p0 AND IDORDER = @p1 AND ""group"" = @p2", queue, idorder, grupo)
     End Sub
 
-    ''' <summary>Runs one statement on the local store (made with its table when missing) with @p0.. values.</summary>
+    ''' <summary>Runs one statement on the local store (made with its folder and table when missing) with @p0.. values.</summary>
     Private Shared Function Local(sql As String, ParamArray valores() As Object) As DataTable
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(AlmacenLocal))
         Using cn = DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
             cn.ConnectionString = "Data Source=" & AlmacenLocal
             cn.Open()
