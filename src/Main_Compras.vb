@@ -10,10 +10,6 @@ Imports DevExpress.XtraBars
 Partial Public Class Main_Compras
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    ''' <summary>
-    ''' Not in components, so the Dispose override below does not release this table.
-    ''' </summary>
-    Private TB_Empresa As DataTable
 #Region " Windows Form Designer generated code "
 
     ''' <summary>

@@ -58,7 +58,7 @@ Partial Public Class Main_Distribucion
         obj.Email = ""
         obj.Idmodulo = 29
         ' This is the same usuario_id key that Inicio uses to load the user's companies.
-        obj.codigo_usuario = Configuration.ConfigurationManager.AppSettings("usuario_id")
+        obj.codigo_usuario = ConfigurationManager.AppSettings("usuario_id")
 
         Incidencia_BL.nuevo(obj)
 

@@ -130,7 +130,7 @@ Public Class Main_Help_Desk
             gNombreUsuario.Caption = My.Settings.usuario_nombre
             My.Application.ChangeCulture("es-PE")
             ' A user with no assigned companies gets the full list from Lista_CB("").
-            TB_Empresa = UsuarioBL.empresaPorUsuarios(Configuration.ConfigurationManager.AppSettings("usuario_id"))
+            TB_Empresa = UsuarioBL.empresaPorUsuarios(ConfigurationManager.AppSettings("usuario_id"))
             If TB_Empresa.Rows.Count = 0 Then
                 TB_Empresa = Empresa_BL.Lista_CB("")
             End If

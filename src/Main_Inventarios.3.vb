@@ -121,7 +121,7 @@ Partial Public Class Main_Inventarios
         ' holds. Or evaluates both comparisons, which has no side effect for plain equality tests.
         ' The single-line If...Else continues onto the next line after Or.
         If CredencialSistema = eCredencial.SYLELIX Or
-        CredencialSistema = eCredencial.ADMIN Then btnImportacionSylelix.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else btnImportacionSylelix.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        CredencialSistema = eCredencial.ADMIN Then btnImportacionNathan.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else btnImportacionNathan.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
 
         ' The key is GUIA_TIENDAS, whose name does not match the button name.
         btnGuiaCorporativas.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.GUIA_TIENDAS, eTipoAcceso.CONSULTAR), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)

@@ -7,11 +7,11 @@ Partial Public Class Main_Inventarios
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
 #Region "Eventos"
-    Private Sub Main_Acceso_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Main_Acceso_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Main_Inicio.Show()
     End Sub
 
-    Private Sub Main_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Main_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If MessageBox.Show("¿Esta seguro de Salir del sistema?", "Salir", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
             e.Cancel = True
         End If
@@ -21,7 +21,7 @@ Partial Public Class Main_Inventarios
     ''' Startup order matters. The culture is set, the company is chosen and its keys are written
     ''' before Inicio runs, because Inicio reads codigo_empresa.
     ''' </summary>
-    Private Sub Main_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Main_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Try
             gNombreUsuario.Caption = My.Settings.usuario_nombre
             My.Application.ChangeCulture("es-PE")
@@ -74,7 +74,7 @@ Partial Public Class Main_Inventarios
     ''' Changing company closes every open MDI child first, so no open screen keeps working with the
     ''' previous company's settings.
     ''' </summary>
-    Private Sub comboEmpresa_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub comboEmpresa_EditValueChanged(sender As Object, e As EventArgs) Handles comboEmpresa.EditValueChanged
         Try
             Dim i As Int16 = 0
             For Each f As Form In Me.MdiChildren
@@ -110,18 +110,18 @@ Partial Public Class Main_Inventarios
         End Try
     End Sub
 
-    Private Sub btnRecalcularStcoks_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRecalcularStcoks_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecalcularStocks.ItemClick
         Dim form As New Mantenimientos.Win.Recalcularkardex
         form.Show()
     End Sub
 
-    Private Sub btnEntradaOC_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnEntradaOC_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEntradaOC.ItemClick
 
         Dim form As New Mantenimientos.Win.ProductosOC
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnParteEntrada_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnParteEntrada_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParteEntrada.ItemClick
         Dim form As New Mantenimientos.Win.ParteEntrada
         ' The same module value 28 is passed to every screen opened here that takes Idmodulo.
         form.Idmodulo = 28
@@ -129,33 +129,33 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnRequerimiento_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRequerimiento_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRequerimiento.ItemClick
         Dim form As New Mantenimientos.Win.Tran_Requerimiento_Kardex
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnRecepcionarRequerimiento_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRecepcionarRequerimiento_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionarRequerimiento.ItemClick
         Dim form As New Mantenimientos.Win.Tran_Requerimiento_Kardex_Recepcion
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnSalidaReq_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnSalidaReq_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalidaReq.ItemClick
         Dim form As New Mantenimientos.Win.ParteSalidaDirecta
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnParteSalida_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnParteSalida_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParteSalida.ItemClick
         Dim form As New Mantenimientos.Win.ParteSalida
         form.Idmodulo = 28
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnRcepcionParteSalida_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRcepcionParteSalida_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionParteSalida.ItemClick
         Dim form As New Mantenimientos.Win.ParteSalidaRecepcion
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnGuiaRemision_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnGuiaRemision_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGuiaRemision.ItemClick
         Dim form As New Mantenimientos.Win.GuiaRemision
         form.Idmodulo = 28
         Mantenimientos.Win.Util.launchRibbon(Me, form)
@@ -250,27 +250,27 @@ Partial Public Class Main_Inventarios
         End Try
     End Sub
 
-    Private Sub btnRecepcionDocumentos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRecepcionDocumentos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionDocumentos.ItemClick
         Dim form As New Mantenimientos.Win.Tran_Documento_Recepcion
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnProgPagos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnProgPagos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProgPagos.ItemClick
         Dim form As New Mantenimientos.Win.Tran_Documento_Recepcion_Programacion
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnDocRechazados_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnDocRechazados_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDocRechazados.ItemClick
         Dim form As New Mantenimientos.Win.Tran_Documento_Recepcion_Rechazado
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnRecepcionDocumentosObra_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRecepcionDocumentosObra_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionDocumentosObra.ItemClick
         Dim form As New Mantenimientos.Win.Tran_Documento_Recepcion_Programacion_Recepcion
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnOrdenCompra_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnOrdenCompra_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnOrdenCompra.ItemClick
         ' Unlike the other screens, this form comes from Instance() and is not created with New.
         Dim form As Mantenimientos.Win.Tran_Orden_Compra
         form = Mantenimientos.Win.Tran_Orden_Compra.Instance()
@@ -278,47 +278,47 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnProveedor_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnProveedor_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProveedor.ItemClick
         Dim form As New Mantenimientos.Win.Man_Proveedor
         form.Idmodulo = 28
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub BarButtonItem1_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAlmacenes.ItemClick
         Dim form As New Mantenimientos.Win.Man_Almacen
         form.Idmodulo = 28
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMovimientoAlmacenes.ItemClick
         Dim form As New Mantenimientos.Win.Man_Almacen_Movimiento
         form.Idmodulo = 28
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnProductos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnProductos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProductos.ItemClick
         Dim form As New Mantenimientos.Win.Man_Producto
         form.Idmodulo = 28
         form.ManProductos = True
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnMarcas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnMarcas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMarcas.ItemClick
         Dim form As New Mantenimientos.Win.Man_Marca
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnFamilia_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnFamilia_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFamilia.ItemClick
         Dim form As New Mantenimientos.Win.Man_Familia
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnUnidadMedida_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnUnidadMedida_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUnidadMedida.ItemClick
         Dim form As New Mantenimientos.Win.Man_Unidad_Medida
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnStock_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnStock_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStock.ItemClick
         Dim form As New Mantenimientos.Win.Stock
         ' Tag and Text separate this plain stock view from the valued variant opened by
         ' btnStockCostos, which uses the same form class.
@@ -327,37 +327,37 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub BarButtonItem10_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub BarButtonItem10_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisMovimiento.ItemClick
         Dim form As New Mantenimientos.Win.AnalisisMovimientos
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnStockFecha_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnStockFecha_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStockFecha.ItemClick
         Dim form As New Mantenimientos.Win.StockFecha
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnConsultasAlmacen_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnConsultasAlmacen_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnConsultasAlmacen.ItemClick
         Dim form As New Mantenimientos.Win.PartesAlmacen
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnIngresoMErcaderia_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnIngresoMErcaderia_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnIngresoMErcaderia.ItemClick
         Dim form As New Mantenimientos.Win.IngresoProductos
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnSalidaMercaderia_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnSalidaMercaderia_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalidaMercaderia.ItemClick
         Dim form As New Mantenimientos.Win.SalidaProductos
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnTomaInventario_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnTomaInventario_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTomaInventario.ItemClick
         Dim form As New Mantenimientos.Win.Inventario
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnKardexProducto_ItemClick_1(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnKardexProducto_ItemClick_1(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKardexProducto.ItemClick
         Dim form As New Mantenimientos.Win.KardexProducto
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
@@ -366,17 +366,17 @@ Partial Public Class Main_Inventarios
     ''' Opened modally with ShowDialog instead of launchRibbon, so the main window is blocked until
     ''' it closes.
     ''' </summary>
-    Private Sub btnAperturaInventarioInicial_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAperturaInventarioInicial_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAperturaInventarioInicial.ItemClick
         Dim form As New Mantenimientos.Win.AperturarSaldosIniciales
         form.ShowDialog()
     End Sub
 
-    Private Sub btnInventarioInicial_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnInventarioInicial_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnInventarioInicial.ItemClick
         Dim form As New Mantenimientos.Win.SaldosIniciales
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnConsumoMaquinaria_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnConsumoMaquinaria_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnConsumoMaquinaria.ItemClick
         Dim form As New Mantenimientos.Win.ConsumoMaquinaria
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
@@ -394,14 +394,14 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnSolicitud_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnSolicitud_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSolicitud.ItemClick
         Dim form As New Mantenimientos.Win.Solicitudes
         form.Idmodulo = 28
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
 
-    Private Sub btnAnalisisStock_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAnalisisStock_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisStock.ItemClick
         Dim form As New Mantenimientos.Win.AnalisisStock
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
@@ -411,22 +411,22 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnAprobacionSolicitudes_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAprobacionSolicitudes_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAprobacionSolicitudes.ItemClick
         Dim form As New Mantenimientos.Win.bandejaAprobacionSC
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnBandejaAprobacion_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnBandejaAprobacion_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnBandejaAprobacion.ItemClick
         Dim form As New Mantenimientos.Win.bandejaAprobacionOC
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnParametros_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnParametros_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametros.ItemClick
         Dim form As New Mantenimientos.Win.ParametrosInventariosEdit
         form.ShowDialog()
     End Sub
 
-    Private Sub btnGuiaIngreso_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnGuiaIngreso_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGuiaIngreso.ItemClick
         Dim form As New Mantenimientos.Win.GuiaRemision
         form.Idmodulo = 28
         form.Tag = "GuiaRemisionIngreso"
@@ -434,44 +434,44 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnTopes_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnTopes_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTopes.ItemClick
         Dim form As New Mantenimientos.Win.Topes
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnTransportista_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnTransportista_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTransportista.ItemClick
         Dim form As New Mantenimientos.Win.Transportistas
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnSeparaciones_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnSeparaciones_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSeparaciones.ItemClick
         Dim form As New Mantenimientos.Win.Separaciones
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnAnalisisSeparaciones_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAnalisisSeparaciones_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisSeparaciones.ItemClick
         Dim form As New Mantenimientos.Win.AnalisisSeparaciones
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnCuentas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnCuentas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCuentas.ItemClick
         Dim form As New Mantenimientos.Win.FamiliaCuentas
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnLiquidacionSeparaciones_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnLiquidacionSeparaciones_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLiquidacionSeparaciones.ItemClick
         Dim form As New Mantenimientos.Win.LiquidiacionSeparaciones
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnGuiasAutomaticas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnGuiasAutomaticas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGuiasAutomaticas.ItemClick
         Dim form As New Mantenimientos.Win.GuiasAutomaticas
         ' Gives the modal dialog a reference to this main window.
         form.padre = Me
         form.ShowDialog()
     End Sub
 
-    Private Sub btnStockFechaCostos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnStockFechaCostos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStockFechaCostos.ItemClick
         Dim form As New Mantenimientos.Win.StockFecha
         ' Costos, Tag and Text together mark the valued variant of StockFecha. The plain variant
         ' from btnStockFecha sets none of them.
@@ -481,7 +481,7 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnStockCostos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnStockCostos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStockCostos.ItemClick
         Dim form As New Mantenimientos.Win.Stock
         form.Costos = True
         form.Tag = "ExistenciasCriteriosCosto"
@@ -489,7 +489,7 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnKardexProductoCostos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnKardexProductoCostos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKardexProductoCostos.ItemClick
         Dim form As New Mantenimientos.Win.KardexProducto
         ' This is the valued variant of KardexProducto. The plain variant from
         ' btnKardexProducto_ItemClick_1 leaves Costos, Tag and Text unset.
@@ -499,18 +499,18 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnCaracteristicas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnCaracteristicas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCaracteristicas.ItemClick
         Dim form As New Mantenimientos.Win.Caracteristicas
         form.ShowDialog()
     End Sub
 
-    Private Sub btnImpresionMasiva_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnImpresionMasiva_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImpresionMasiva.ItemClick
         Dim form As New Mantenimientos.Win.ImpresionMasivaDocumentos
         form.Codigo_documento = "005"
         form.ShowDialog()
     End Sub
 
-    Private Sub btnPrepararDespacho_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnPrepararDespacho_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrepararDespacho.ItemClick
         Dim frm As New Mantenimientos.Win.PrepararDespacho
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub

@@ -61,7 +61,7 @@ Partial Public Class Main_Operaciones
 #End Region
 
 #Region "BOTONES RIBBON PARAMETROS"
-    Private Sub btnListaPrecios_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnListaPrecios_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListaPrecios.ItemClick
         Dim frm As New Mantenimientos.Win.ListaPrecio
         frm.idmodulo = 30
 
@@ -72,7 +72,7 @@ Partial Public Class Main_Operaciones
             frm.Show()
         End If
     End Sub
-    Private Sub btnTipoPrecio_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnTipoPrecio_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTipoPrecio.ItemClick
         Dim frm As New Mantenimientos.Win.TipoPrecio
         frm.MdiParent = Me
         If frm.Visible Then
@@ -86,7 +86,7 @@ Partial Public Class Main_Operaciones
     ''' parameters are passed by reference, so the sale screen sees the same objects this form
     ''' holds.
     ''' </summary>
-    Private Sub btnVentaRapida_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnVentaRapida_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVentaRapida.ItemClick
         Dim frm As New Mantenimientos.Win.VentaRapidaRetail
         frm.BEParametrosPuntos = BEParametrosPuntos
 
@@ -115,7 +115,7 @@ Partial Public Class Main_Operaciones
     ''' <summary>
     ''' Opens modally; this window is blocked until the parameters dialog closes.
     ''' </summary>
-    Private Sub btnParametros_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnParametros_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametros.ItemClick
         Dim frm As New Mantenimientos.Win.Man_ParametrosEdit
         frm.ShowDialog()
     End Sub
@@ -137,20 +137,20 @@ Partial Public Class Main_Operaciones
         ' Every payment form flagged as gift card overwrites the same key, so with several the
         ' last row returned wins. With none, the key keeps its previous value.
         For Each dr In TBFormaPagoVenta.Select("flag_gift_card='S'")
-            Configuration.ConfigurationManager.AppSettings.Set("codigo_gift_card_pos", dr.Item("codigo_forma_pagoventa"))
+            ConfigurationManager.AppSettings.Set("codigo_gift_card_pos", dr.Item("codigo_forma_pagoventa"))
         Next
         Dim be_empresa As New Empresa_BE
-        be_empresa = Empresa_BL.Obtener(CInt(Configuration.ConfigurationManager.AppSettings("idempresa")), False)
-        Configuration.ConfigurationManager.AppSettings.Set("ruc_pos", be_empresa.RUC)
-        Configuration.ConfigurationManager.AppSettings.Set("razon_social_pos", be_empresa.Empresa)
+        be_empresa = Empresa_BL.Obtener(CInt(ConfigurationManager.AppSettings("idempresa")), False)
+        ConfigurationManager.AppSettings.Set("ruc_pos", be_empresa.RUC)
+        ConfigurationManager.AppSettings.Set("razon_social_pos", be_empresa.Empresa)
         Dim be_sucursal As New Sucursal_BE
-        be_sucursal = Sucursal_BL.traerSucursalPorID(CInt(Configuration.ConfigurationManager.AppSettings("idsucursal")))
+        be_sucursal = Sucursal_BL.traerSucursalPorID(CInt(ConfigurationManager.AppSettings("idsucursal")))
         ' A branch without a brand filter is stored as an empty string so readers of the key get a
         ' string either way.
         If be_sucursal.flag_filtro_marca = Nothing Then
-            Configuration.ConfigurationManager.AppSettings.Set("flag_filtro_marca", String.Empty)
+            ConfigurationManager.AppSettings.Set("flag_filtro_marca", String.Empty)
         Else
-            Configuration.ConfigurationManager.AppSettings.Set("flag_filtro_marca", be_sucursal.flag_filtro_marca)
+            ConfigurationManager.AppSettings.Set("flag_filtro_marca", be_sucursal.flag_filtro_marca)
         End If
 
         Dim dtdocnotaventa As New DataTable
@@ -159,16 +159,16 @@ Partial Public Class Main_Operaciones
         ' The same filter is reapplied to the returned table; with several note-of-sale documents
         ' the last one wins, and with none the key is left unchanged.
         For Each dr_consulta In dtdocnotaventa.Select("flag_notaventa='S'")
-            Configuration.ConfigurationManager.AppSettings.Set("codigo_notaventa", dr_consulta.Item("codigo_documento"))
+            ConfigurationManager.AppSettings.Set("codigo_notaventa", dr_consulta.Item("codigo_documento"))
         Next
     End Sub
     Sub Lista_Precios()
         ' Requires "idlista" to hold a numeric id. The header is also kept in BE_Lta_Prec besides
         ' the three flags copied to the settings.
-        BE_Lta_Prec = ListaPrecio_BL.Obtener_Cabecera(CInt(Configuration.ConfigurationManager.AppSettings("idlista")))
-        Configuration.ConfigurationManager.AppSettings.Set("flag_precio_editable", BE_Lta_Prec.Flag_Precio_Editable)
-        Configuration.ConfigurationManager.AppSettings.Set("flag_descuento_editable", BE_Lta_Prec.Flag_Descuento_Editable)
-        Configuration.ConfigurationManager.AppSettings.Set("codigo_moneda", BE_Lta_Prec.Codigo_Moneda)
+        BE_Lta_Prec = ListaPrecio_BL.Obtener_Cabecera(CInt(ConfigurationManager.AppSettings("idlista")))
+        ConfigurationManager.AppSettings.Set("flag_precio_editable", BE_Lta_Prec.Flag_Precio_Editable)
+        ConfigurationManager.AppSettings.Set("flag_descuento_editable", BE_Lta_Prec.Flag_Descuento_Editable)
+        ConfigurationManager.AppSettings.Set("codigo_moneda", BE_Lta_Prec.Codigo_Moneda)
     End Sub
 
     Sub Caja_Reg()
@@ -176,7 +176,7 @@ Partial Public Class Main_Operaciones
         ' doubled so the value stays inside the quotes. The row count decides the path: one row is
         ' copied into the settings, none stops with an alert, and several defer to a chooser
         ' dialog.
-        Dim dt As DataTable = CuentaBanco_BL.Lista_CB(False, "a.flag_pos='S' and idsucursal='" & Replace(Configuration.ConfigurationManager.AppSettings("idsucursal"), "'", "''") & "'")
+        Dim dt As DataTable = CuentaBanco_BL.Lista_CB(False, "a.flag_pos='S' and idsucursal='" & Replace(ConfigurationManager.AppSettings("idsucursal"), "'", "''") & "'")
         ' With more than one POS account for the branch, nothing is written here; the chooser
         ' dialog is left to set the register values.
         If dt.Rows.Count > 1 Then
@@ -194,13 +194,13 @@ Partial Public Class Main_Operaciones
         Else
             ' This branch is reached only with exactly one row, so the loop body runs once.
             For Each dr As DataRow In dt.Rows
-                Configuration.ConfigurationManager.AppSettings.Set("codigo_banco", dr.Item("codigo_banco"))
-                Configuration.ConfigurationManager.AppSettings.Set("cuenta_banco", dr.Item("cuenta_banco"))
-                Configuration.ConfigurationManager.AppSettings.Set("serie_documento", dr.Item("serie_documento"))
+                ConfigurationManager.AppSettings.Set("codigo_banco", dr.Item("codigo_banco"))
+                ConfigurationManager.AppSettings.Set("cuenta_banco", dr.Item("cuenta_banco"))
+                ConfigurationManager.AppSettings.Set("serie_documento", dr.Item("serie_documento"))
 
                 ' A null printer series is stored as an empty string rather than left as DBNull.
-                Configuration.ConfigurationManager.AppSettings.Set("serie_impresora_pos", IIf(IsDBNull(dr.Item("serie_impresora")) = True, "", dr.Item("serie_impresora")))
-                Configuration.ConfigurationManager.AppSettings.Set("observacion_documentos", dr.Item("observacion_documentos"))
+                ConfigurationManager.AppSettings.Set("serie_impresora_pos", IIf(IsDBNull(dr.Item("serie_impresora")) = True, "", dr.Item("serie_impresora")))
+                ConfigurationManager.AppSettings.Set("observacion_documentos", dr.Item("observacion_documentos"))
                 ' The print port is only replaced when the row holds a non-empty port that differs
                 ' from the current one. A null or empty column keeps the port already configured.
                 If IIf(IsDBNull(dr.Item("puerto_impresion")) = True, "", dr.Item("puerto_impresion")) <> "" Then
@@ -212,9 +212,9 @@ Partial Public Class Main_Operaciones
                 ' Only the exact value "S" turns the touch panel on; null, empty or any other
                 ' value stores False.
                 If IIf(IsDBNull(dr.Item("flag_touch_panel")) = True, "", dr.Item("flag_touch_panel")) = "S" Then
-                    Configuration.ConfigurationManager.AppSettings.Set("flag_touch_panel", True)
+                    ConfigurationManager.AppSettings.Set("flag_touch_panel", True)
                 Else
-                    Configuration.ConfigurationManager.AppSettings.Set("flag_touch_panel", False)
+                    ConfigurationManager.AppSettings.Set("flag_touch_panel", False)
                 End If
 
             Next
@@ -224,7 +224,7 @@ Partial Public Class Main_Operaciones
 
 #Region "BOTONES RIBBON OPERACIONES"
 
-    Private Sub btnbtnLocalizacion_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnbtnLocalizacion_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLocalizacion.ItemClick
         Dim frm As New Mantenimientos.Win.Man_Localizacion
         frm.MdiParent = Me
         If frm.Visible Then
@@ -233,24 +233,24 @@ Partial Public Class Main_Operaciones
             frm.Show()
         End If
     End Sub
-    Private Sub btnListaVentas_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnListaVentas_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListaVentas.ItemClick
     End Sub
 
 
 #End Region
 
 #Region "BOTONES RIBBON POS"
-    Private Sub btnCierreCaja_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnCierreCaja_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCierreCaja.ItemClick
         Dim frm As New Mantenimientos.Win.CierreCaja
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnStock_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnStock_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStockDocumentos.ItemClick
         Dim frm As New Mantenimientos.Win.Stock
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnMovimientoCaja_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnMovimientoCaja_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMovimientoCaja.ItemClick
         Dim frm As New Mantenimientos.Win.Con_Movimiento_Cuenta_Banco
         frm.Flag_pos = True
         frm.idmodulo = 30
@@ -263,7 +263,7 @@ Partial Public Class Main_Operaciones
     ''' first dialog that does not. FlagOrigen "S" sends the reference lookup to the local screen,
     ''' any other value to the remote one.
     ''' </summary>
-    Private Sub btnNotaCredito_ItemClick_1(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnNotaCredito_ItemClick_1(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNotaCredito.ItemClick
         Dim Frm_FacturaBoleta As New Mantenimientos.Win.FacturaBoleta
         Frm_FacturaBoleta.ShowDialog()
         If Frm_FacturaBoleta.Tag = "1" Then
@@ -307,78 +307,78 @@ Partial Public Class Main_Operaciones
             End If
         End If
     End Sub
-    Private Sub btnAnalisisVenta_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAnalisisVenta_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta.ItemClick
         Dim frm As New Mantenimientos.Win.AnalisisVentas
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnVentaVenderes_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnVentaVenderes_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVentaVenderes.ItemClick
         Dim frm As New Mantenimientos.Win.VentasVendedor
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnRankingProducto_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRankingProducto_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingProducto.ItemClick
         Dim frm As New Mantenimientos.Win.RankingProductosComercial
         frm.Idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnRankingCliente_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRankingCliente_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingCliente.ItemClick
         Dim frm As New Mantenimientos.Win.RankingClientes
         frm.Idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnParteEntrada_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnParteEntrada_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParteEntrada.ItemClick
         Dim frm As New Mantenimientos.Win.ParteEntrada
         frm.Idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnParteSalida_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnParteSalida_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParteSalida.ItemClick
         Dim frm As New Mantenimientos.Win.ParteSalida
         frm.Idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnProveedores_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnProveedores_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProveedores.ItemClick
         Dim frm As New Mantenimientos.Win.Man_Proveedor
         frm.Idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnStockFecha_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnStockFecha_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStockFecha.ItemClick
         Dim frm As New Mantenimientos.Win.StockFecha
         frm.Idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnStock2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnStock2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStock2.ItemClick
         Dim frm As New Mantenimientos.Win.Stock
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnAnalisisMovimiento_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAnalisisMovimiento_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisMovimiento.ItemClick
         Dim frm As New Mantenimientos.Win.AnalisisMovimientos
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnAnalisisStock_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAnalisisStock_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisStock.ItemClick
         Dim frm As New Mantenimientos.Win.AnalisisStock
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnTomaInventario_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnTomaInventario_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTomaInventario.ItemClick
         Dim frm As New Mantenimientos.Win.Inventario
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnRecalcularStock_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRecalcularStock_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecalcularStock.ItemClick
         Dim frm As New Mantenimientos.Win.Recalcularkardex
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
@@ -386,27 +386,27 @@ Partial Public Class Main_Operaciones
     ''' Modal, so opening balances must be finished or cancelled before returning to the main
     ''' window.
     ''' </summary>
-    Private Sub btnAperturaInventario_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAperturaInventario_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAperturaInventario.ItemClick
         Dim frm As New Mantenimientos.Win.AperturarSaldosIniciales
         frm.ShowDialog()
     End Sub
-    Private Sub btnInventarioInicial_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnInventarioInicial_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnInventarioInicial.ItemClick
         Dim frm As New Mantenimientos.Win.SaldosIniciales
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnListaConsignaciones_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnListaConsignaciones_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListaConsignaciones.ItemClick
         Dim frm As New Mantenimientos.Win.consignaciones
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnLiquidarConsignaciones_ItemClick_1(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnLiquidarConsignaciones_ItemClick_1(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLiquidarConsignaciones.ItemClick
         Dim frm As New Mantenimientos.Win.LiquidiacionConsignaciones
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnStockConListaPrecios_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnStockConListaPrecios_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStockConListaPrecios.ItemClick
         Dim frm As New Mantenimientos.Win.StockConListaPrecios
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
@@ -419,37 +419,37 @@ Partial Public Class Main_Operaciones
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub vrnAnalisisVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub vrnAnalisisVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta2.ItemClick
         Dim frm As New Mantenimientos.Win.AnalisisVentas
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnVentaVendedor2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnVentaVendedor2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVentaVendedor2.ItemClick
         Dim frm As New Mantenimientos.Win.VentasVendedor
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnRankingVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRankingVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingproductos2.ItemClick
         Dim frm As New Mantenimientos.Win.RankingProductosComercial
         frm.Idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnRankingCliente2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRankingCliente2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingCliente2.ItemClick
         Dim frm As New Mantenimientos.Win.RankingClientes
         frm.Idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnImpresionEtiquetas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnImpresionEtiquetas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImpresionEtiquetas.ItemClick
         Dim frm As New Mantenimientos.Win.ImpresionEtiquetas
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnCambioClave_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnCambioClave_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCambioClave.ItemClick
         Dim Frm_CambioClave As New Mantenimientos.Win.CambioClave
         Frm_CambioClave.ShowDialog()
     End Sub
@@ -457,24 +457,24 @@ Partial Public Class Main_Operaciones
     ''' <summary>
     ''' The administrator form is created only to run its update routine; it is never shown.
     ''' </summary>
-    Private Sub btnActualización_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnActualización_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualización.ItemClick
         Dim frm As New Main_Administrador
         frm.InstallUpdateSyncWithInfo()
     End Sub
 
-    Private Sub btnKardexProducto_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnKardexProducto_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKardexProducto.ItemClick
         Dim frm As New Mantenimientos.Win.KardexProducto
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnProductosVendidos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnProductosVendidos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProductosVendidos.ItemClick
         Dim frm As New Mantenimientos.Win.ProductosVendidos
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub btnDevolucionDinero_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnDevolucionDinero_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDevolucionDinero.ItemClick
         Dim frm As New Mantenimientos.Win.DevolucionDinero
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
@@ -482,12 +482,12 @@ Partial Public Class Main_Operaciones
     ''' <summary>
     ''' Shown directly with Show, unlike the other screens here that go through launchRibbon.
     ''' </summary>
-    Private Sub btnRecalcular_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRecalcular_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecalcular.ItemClick
         Dim frm As New Mantenimientos.Win.Recalcularkardex
         frm.Idmodulo = 30
         frm.Show()
     End Sub
-    Private Sub btnNuevaTarjeta_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnNuevaTarjeta_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNuevaTarjeta.ItemClick
         Dim frm As New Mantenimientos.Win.PuntosSolviLio_edit
         frm.ShowDialog()
     End Sub

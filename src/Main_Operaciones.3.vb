@@ -33,7 +33,7 @@ Partial Public Class Main_Operaciones
         Inicio()
     End Sub
 
-    Private Sub comboEmpresa_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub comboEmpresa_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles comboEmpresa.EditValueChanged
         Cambiar_Empresa()
     End Sub
 
@@ -49,7 +49,7 @@ Partial Public Class Main_Operaciones
         End If
     End Sub
 
-    Private Sub btnAfiliado_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAfiliado_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAfiliado.ItemClick
 
     End Sub
     Public Sub valida_usuario()
@@ -280,7 +280,7 @@ Partial Public Class Main_Operaciones
             ventasFarmaciaForm.Show()
         End If
     End Sub
-    Private Sub btnClienes_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnClienes_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnClienes.ItemClick
         Dim ClientesForm As New Clientes
         ClientesForm.MdiParent = Me
         ' The client screen is opened in the sales module.
@@ -300,7 +300,7 @@ Partial Public Class Main_Operaciones
             comodatoForm.Show()
         End If
     End Sub
-    Private Sub btnLiquidacionVentas_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnLiquidacionVentas_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnLiquidacionVentas.ItemClick
         Dim LiquidacionesForm As New LiquidacionesDialsa
         LiquidacionesForm.MdiParent = Me
         ' The same settlement form serves sales and loan settlements. Codigo_documento and Titulo
@@ -313,7 +313,7 @@ Partial Public Class Main_Operaciones
             LiquidacionesForm.Show()
         End If
     End Sub
-    Private Sub btnliquidacionComodato_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnliquidacionComodato_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnliquidacionComodato.ItemClick
         Dim LiquidacionesForm As New LiquidacionesDialsa
         LiquidacionesForm.MdiParent = Me
         ' "comodato" selects loan settlements in the shared settlement form.
@@ -337,7 +337,7 @@ Partial Public Class Main_Operaciones
     End Sub
 
 
-    Private Sub btnTipoLocalizacion_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnTipoLocalizacion_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTipoLocalizacion.ItemClick
         Dim LiquidacionesForm As New Man_Tipo_Localizacion
         LiquidacionesForm.MdiParent = Me
         If LiquidacionesForm.Visible Then
@@ -347,7 +347,7 @@ Partial Public Class Main_Operaciones
         End If
     End Sub
 
-    Private Sub btnTipoIncidencias_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnTipoIncidencias_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTipoIncidencias.ItemClick
         Dim incidentesForm As New Man_Incidentes
         incidentesForm.MdiParent = Me
         If incidentesForm.Visible Then
@@ -357,7 +357,7 @@ Partial Public Class Main_Operaciones
         End If
     End Sub
 
-    Private Sub btnSerieDocumentos_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnSerieDocumentos_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSerieDocumento.ItemClick
         Dim Form As New SerieDocumento
         ' The module is set before Show, so the screen opens already scoped to sales.
         Form.idmodulo = eModulo.Ventas
@@ -380,7 +380,7 @@ Partial Public Class Main_Operaciones
         End If
     End Sub
 
-    Private Sub btnGuiasRemision_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub btnGuiasRemision_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnGuiasRemision.ItemClick
         Dim Form As New GuiaRemision
         Form.Idmodulo = eModulo.Ventas
         Form.MdiParent = Me

@@ -29,18 +29,7 @@ Partial Public Class Main_Operaciones
     Friend WithEvents RibbonPageGroup6 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents btnReporteGastos As DevExpress.XtraBars.BarButtonItem
 
-    ''' <summary>
-    ''' A class-level Dim is Private. These tables start as Nothing, not empty, until something
-    ''' assigns them, so code that reads them before loading must expect Nothing.
-    ''' </summary>
-    Dim TB_Empresa As DataTable
-    Dim TBFormaPagoVenta As DataTable
-    Dim TBPuntosSucursales As DataTable
-    Dim TBPromociones As DataTable
 
-    Dim TBLiquidaciones As DataTable
-    Dim TBValesAutomaticos As DataTable
-    Dim TBValesXAplicar As DataTable
 
     ''' <summary>
     ''' This array is also Nothing until assigned, which is different from an array with no rows.
@@ -52,19 +41,8 @@ Partial Public Class Main_Operaciones
     ''' These entity fields start as Nothing. Each one holds a single shared instance for the whole
     ''' window, so replacing one changes it for every screen that reads this field.
     ''' </summary>
-    Dim BE_Tipo_Cambio As SoluPos.BusinessEntities.Tipo_Cambio_BE
-    Dim BE_Pto_Vta As SoluPos.BusinessEntities.ParametroComercialVenta_BE
-    Dim BE_Lta_Prec As SoluPos.BusinessEntities.ListaPrecio_BE
     Dim BE_Aux As SoluPos.BusinessEntities.Persona_BE
 
-    ''' <summary>
-    ''' The logic and entity objects for points are not created here. They stay Nothing until
-    ''' assigned.
-    ''' </summary>
-    Dim BLPuntos As SoluPos.BusinessLogic.Puntos_BL
-    Dim BEPuntos As SoluPos.BusinessEntities.Puntos_BE
-    Dim BLParametrosPuntos As SoluPos.BusinessLogic.ParametrosPuntos_BL
-    Dim BEParametrosPuntos As SoluPos.BusinessEntities.ParametrosPuntos_BE
     ''' <summary>
     ''' Until assigned, this is 0 and the flag below is False. A 0 here cannot be told apart from
     ''' "never set".

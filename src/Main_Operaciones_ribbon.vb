@@ -8,7 +8,7 @@ Imports System.Data.SqlClient
 Partial Public Class Main_Operaciones
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
     'Puntos
-    Private Sub btnConsultaSaldosPuntos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnConsultaSaldosPuntos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnConsultaSaldosPuntos.ItemClick
         Dim frm As New PuntosChicGaldabex
         Dim strCredencial As String
         frm.Saldos = True
@@ -35,7 +35,7 @@ Partial Public Class Main_Operaciones
         frm.MdiParent = Me
         frm.Show()
     End Sub
-    Private Sub btnMovimientosPuntos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnMovimientosPuntos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMovimientosPuntos.ItemClick
         Dim frm As New PuntosChicGaldabex
         Dim strCredencial As String
         ' This print setting is all that sets this handler apart, and it is lost if a balances
@@ -59,43 +59,43 @@ Partial Public Class Main_Operaciones
         frm.MdiParent = Me
         frm.Show()
     End Sub
-    Private Sub btnPuntosChic2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnPuntosChic2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPuntosChic2.ItemClick
         Dim frm As New Mantenimientos.Win.PuntosChicGaldabex
         Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnRecepcionDespachos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRecepcionDespachos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionDespachos.ItemClick
         Dim frm As New RecepcionDespachos
         frm.Idmodulo = 30
         Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnGiftCard_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnGiftCard_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGiftCard.ItemClick
         Dim frm As New Tran_GiftCard
         frm.idmodulo = 30
         Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnCuentasXCobrar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnCuentasXCobrar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCuentasXCobrar.ItemClick
         Dim frm As New Tran_Cuentas_x_Cobrar
         frm.idmodulo = 30
         Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnEntreTiendas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnEntreTiendas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEntreTiendas.ItemClick
         Dim frm As New LiquidacionConsignacion
         Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnAvanceMeta_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnAvanceMeta_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAvanceMeta.ItemClick
         Dim frm As New AvanceMeta
         frm.idmodulo = 30
         Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnSeguimientoTRF_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnSeguimientoTRF_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSeguimientoTRF.ItemClick
         Dim frm As New SeguimientoTransferencias
         Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnRegAsistencia_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRegAsistencia_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRegAsistencia.ItemClick
         Dim frm As New RegAsistencia
         Util.launchRibbon(Me, frm)
     End Sub
-    Private Sub btnIncidentes_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnIncidentes_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnIncidentes.ItemClick
         Dim frm As New Man_Incidente_Ticket
         frm.From_Operaciones_Documento = "1"
         frm.Idmodulo = 5004

@@ -86,8 +86,8 @@ Partial Public Class Main_Pos_Oline
                 Me.Text = FE.Item("empresa")
                 ' Empresa and the later loaders read idempresa from AppSettings, so these values
                 ' must be set before the calls below.
-                Configuration.ConfigurationManager.AppSettings.Set("codigo_empresa", FE.Item("idempresa"))
-                Configuration.ConfigurationManager.AppSettings.Set("idempresa", FE.Item("idempresa"))
+                ConfigurationManager.AppSettings.Set("codigo_empresa", FE.Item("idempresa"))
+                ConfigurationManager.AppSettings.Set("idempresa", FE.Item("idempresa"))
             Next
 
 
@@ -142,9 +142,9 @@ Partial Public Class Main_Pos_Oline
 
         Dim BL As New PromocionesCruzadas_BL
         flag_promocion_cruzada = BL.FlagPromocionesCruzadasVigentes(ConfigurationManager.AppSettings("idsucursal"))
-        Configuration.ConfigurationManager.AppSettings.Set("flag_promocion_cruzada", flag_promocion_cruzada)
+        ConfigurationManager.AppSettings.Set("flag_promocion_cruzada", flag_promocion_cruzada)
         ' The cross-company flag is reset to False every time promotions are loaded.
-        Configuration.ConfigurationManager.AppSettings.Set("pc_flag_entre_empresas", False)
+        ConfigurationManager.AppSettings.Set("pc_flag_entre_empresas", False)
 
     End Sub
     Public Sub valesAutomaticos()
@@ -196,7 +196,7 @@ Partial Public Class Main_Pos_Oline
         ' The tax rate for the current year and month is used. With no row, "igv" keeps its
         ' previous value; with several rows, the last one wins.
         For Each dr As DataRow In TBParamIgv.Select("anio=" & Now.Year & " and mes=" & Now.Month)
-            Configuration.ConfigurationManager.AppSettings.Set("igv", dr.Item("tasa_igv"))
+            ConfigurationManager.AppSettings.Set("igv", dr.Item("tasa_igv"))
 
         Next
 
@@ -205,15 +205,15 @@ Partial Public Class Main_Pos_Oline
         Dim htparamempresa As New Hashtable
         htparamempresa = Parametro_BL.parametrosPorEmpresa()
         ' A key missing from the Hashtable yields Nothing for that setting.
-        Configuration.ConfigurationManager.AppSettings.Set("flag_tiene_pos", htparamempresa.Item("flag_tiene_pos"))
-        Configuration.ConfigurationManager.AppSettings.Set("flag_tiene_ticket", htparamempresa.Item("flag_tiene_ticket"))
-        Configuration.ConfigurationManager.AppSettings.Set("flag_numerador_caja", htparamempresa.Item("flag_numerador_caja"))
+        ConfigurationManager.AppSettings.Set("flag_tiene_pos", htparamempresa.Item("flag_tiene_pos"))
+        ConfigurationManager.AppSettings.Set("flag_tiene_ticket", htparamempresa.Item("flag_tiene_ticket"))
+        ConfigurationManager.AppSettings.Set("flag_numerador_caja", htparamempresa.Item("flag_numerador_caja"))
     End Sub
 
     Public Sub paramEmpresa()
         Dim BEParamVenta As New ParametroComercialVenta_BE
         BEParamVenta = ParametroComercialVenta_BL.Obtener(False)
-        Configuration.ConfigurationManager.AppSettings.Set("motivo_anulacion_pos", BEParamVenta.Motivo_Anulacion)
+        ConfigurationManager.AppSettings.Set("motivo_anulacion_pos", BEParamVenta.Motivo_Anulacion)
     End Sub
 
     Public Sub Tipo_Cambio()
@@ -226,12 +226,12 @@ Partial Public Class Main_Pos_Oline
             ' rate of the year into BE_Tipo_Cambio, so the IIf picks it up. For example, with 0
             ' today and a last row of 3.75, tipo_cambio_pos becomes 3.75. If the year has no rows,
             ' the value stays 0 or keeps whatever an earlier call stored in the fields.
-            Configuration.ConfigurationManager.AppSettings.Set("tipo_cambio_pos", IIf(BE_Tipo_Cambio.Tipo_Cambio_Comercial = 0, Tipo_Cambio_Comercial, BE_Tipo_Cambio.Tipo_Cambio_Comercial))
-            Configuration.ConfigurationManager.AppSettings.Set("tipo_cambio_venta", IIf(BE_Tipo_Cambio.TC_Venta = 0, TC_Venta, BE_Tipo_Cambio.TC_Venta))
+            ConfigurationManager.AppSettings.Set("tipo_cambio_pos", IIf(BE_Tipo_Cambio.Tipo_Cambio_Comercial = 0, Tipo_Cambio_Comercial, BE_Tipo_Cambio.Tipo_Cambio_Comercial))
+            ConfigurationManager.AppSettings.Set("tipo_cambio_venta", IIf(BE_Tipo_Cambio.TC_Venta = 0, TC_Venta, BE_Tipo_Cambio.TC_Venta))
             My.Settings.tipo_cambio = IIf(BE_Tipo_Cambio.Tipo_Cambio_Comercial = 0, Tipo_Cambio_Comercial, BE_Tipo_Cambio.Tipo_Cambio_Comercial)
         Else
-            Configuration.ConfigurationManager.AppSettings.Set("tipo_cambio_pos", IIf(BE_Tipo_Cambio.Tipo_Cambio_Comercial = 0, Tipo_Cambio_Comercial, BE_Tipo_Cambio.Tipo_Cambio_Comercial))
-            Configuration.ConfigurationManager.AppSettings.Set("tipo_cambio_venta", IIf(BE_Tipo_Cambio.TC_Venta = 0, TC_Venta, BE_Tipo_Cambio.TC_Venta))
+            ConfigurationManager.AppSettings.Set("tipo_cambio_pos", IIf(BE_Tipo_Cambio.Tipo_Cambio_Comercial = 0, Tipo_Cambio_Comercial, BE_Tipo_Cambio.Tipo_Cambio_Comercial))
+            ConfigurationManager.AppSettings.Set("tipo_cambio_venta", IIf(BE_Tipo_Cambio.TC_Venta = 0, TC_Venta, BE_Tipo_Cambio.TC_Venta))
             My.Settings.tipo_cambio = IIf(BE_Tipo_Cambio.Tipo_Cambio_Comercial = 0, Tipo_Cambio_Comercial, BE_Tipo_Cambio.Tipo_Cambio_Comercial)
         End If
 
@@ -251,7 +251,7 @@ Partial Public Class Main_Pos_Oline
             TC_Venta = FilasTC(FilasTC.Length - 1).Item("tc_venta")
             BE_Tipo_Cambio.Tipo_Cambio_Comercial = Tipo_Cambio_Comercial
             BE_Tipo_Cambio.TC_Venta = TC_Venta
-            Configuration.ConfigurationManager.AppSettings.Set("tipo_cambio", Tipo_Cambio_Comercial)
+            ConfigurationManager.AppSettings.Set("tipo_cambio", Tipo_Cambio_Comercial)
         End If
 
     End Sub
@@ -274,8 +274,8 @@ Partial Public Class Main_Pos_Oline
                 Filas_Empresa = TB_Empresa.Select("idempresa='" & comboEmpresa.EditValue & "'")
                 For Each FE As DataRow In Filas_Empresa
                     Me.Text = FE.Item("empresa")
-                    Configuration.ConfigurationManager.AppSettings.Set("codigo_empresa", FE.Item("idempresa"))
-                    Configuration.ConfigurationManager.AppSettings.Set("idempresa", FE.Item("idempresa"))
+                    ConfigurationManager.AppSettings.Set("codigo_empresa", FE.Item("idempresa"))
+                    ConfigurationManager.AppSettings.Set("idempresa", FE.Item("idempresa"))
                 Next
             End If
 
@@ -304,31 +304,31 @@ Partial Public Class Main_Pos_Oline
         ' Books are looked up by their exact name, so renaming a book in the data breaks this
         ' lookup.
         BELibro = Libro_Contable_BL.Obtener_Detalles("COMPENSACIONES")
-        Configuration.ConfigurationManager.AppSettings.Set("codigo_libro_compensacion", BELibro.Codigo_Libro)
+        ConfigurationManager.AppSettings.Set("codigo_libro_compensacion", BELibro.Codigo_Libro)
 
         BELibro = Libro_Contable_BL.Obtener_Detalles("REGISTRO DE COMPRAS")
-        Configuration.ConfigurationManager.AppSettings.Set("codigo_libro_compra", BELibro.Codigo_Libro)
+        ConfigurationManager.AppSettings.Set("codigo_libro_compra", BELibro.Codigo_Libro)
 
         BELibro = Libro_Contable_BL.Obtener_Detalles("REGISTRO DE HONORARIOS")
-        Configuration.ConfigurationManager.AppSettings.Set("codigo_libro_honorario", BELibro.Codigo_Libro)
+        ConfigurationManager.AppSettings.Set("codigo_libro_honorario", BELibro.Codigo_Libro)
 
         BELibro = Libro_Contable_BL.Obtener_Detalles("CAJA Y BANCOS - EGRESOS")
-        Configuration.ConfigurationManager.AppSettings.Set("codigo_libro_egreso", BELibro.Codigo_Libro)
+        ConfigurationManager.AppSettings.Set("codigo_libro_egreso", BELibro.Codigo_Libro)
 
         BELibro = Libro_Contable_BL.Obtener_Detalles("REGISTRO DE VENTAS")
-        Configuration.ConfigurationManager.AppSettings.Set("codigo_libro_venta", BELibro.Codigo_Libro)
+        ConfigurationManager.AppSettings.Set("codigo_libro_venta", BELibro.Codigo_Libro)
 
         BELibro = Libro_Contable_BL.Obtener_Detalles("CAJA Y BANCOS - INGRESOS")
-        Configuration.ConfigurationManager.AppSettings.Set("codigo_libro_ingreso", BELibro.Codigo_Libro)
+        ConfigurationManager.AppSettings.Set("codigo_libro_ingreso", BELibro.Codigo_Libro)
 
         BELibro = Libro_Contable_BL.Obtener_Detalles("CAJA Y BANCOS - TRANSFERENCIAS")
-        Configuration.ConfigurationManager.AppSettings.Set("codigo_libro_transferencia", BELibro.Codigo_Libro)
+        ConfigurationManager.AppSettings.Set("codigo_libro_transferencia", BELibro.Codigo_Libro)
 
         BELibro = Libro_Contable_BL.Obtener_Detalles("LETRAS POR PAGAR")
-        Configuration.ConfigurationManager.AppSettings.Set("codigo_libro_letra_x_pagar", BELibro.Codigo_Libro)
+        ConfigurationManager.AppSettings.Set("codigo_libro_letra_x_pagar", BELibro.Codigo_Libro)
 
         BELibro = Libro_Contable_BL.Obtener_Detalles("DOCUMENTOS ANULADOS")
-        Configuration.ConfigurationManager.AppSettings.Set("codigo_libro_anulado", BELibro.Codigo_Libro)
+        ConfigurationManager.AppSettings.Set("codigo_libro_anulado", BELibro.Codigo_Libro)
 
         ' Automatic voiding entries are enabled only for the accountant credential.
         If CredencialSistema = eCredencial.Contador Then
@@ -362,30 +362,30 @@ Partial Public Class Main_Pos_Oline
         BEEmpresa = New Empresa_BE
         BEEmpresa = Empresa_BL.Obtener(ConfigurationManager.AppSettings("idempresa"), False, True)
 
-        Configuration.ConfigurationManager.AppSettings.Set("direccion_empresa", BEEmpresa.Direccion)
-        Configuration.ConfigurationManager.AppSettings.Set("telefono_empresa", BEEmpresa.Telefono)
-        Configuration.ConfigurationManager.AppSettings.Set("cabecera_reporte_empresa", BEEmpresa.Cabecera_Reporte)
-        Configuration.ConfigurationManager.AppSettings.Set("ruc_empresa", BEEmpresa.RUC)
-        Configuration.ConfigurationManager.AppSettings.Set("idsucursal_fiscal", BEEmpresa.idsucursal_fiscal)
-        Configuration.ConfigurationManager.AppSettings.Set("idsucursal_cd", BEEmpresa.idsucursal_cd)
-        Configuration.ConfigurationManager.AppSettings.Set("RazonSocialEmisor", BEEmpresa.Empresa)
-        Configuration.ConfigurationManager.AppSettings.Set("NombreComercialEmisor", BEEmpresa.Empresa)
-        Configuration.ConfigurationManager.AppSettings.Set("RucEmisor", BEEmpresa.RUC)
-        Configuration.ConfigurationManager.AppSettings.Set("RISunat", BEEmpresa.RiSunat)
+        ConfigurationManager.AppSettings.Set("direccion_empresa", BEEmpresa.Direccion)
+        ConfigurationManager.AppSettings.Set("telefono_empresa", BEEmpresa.Telefono)
+        ConfigurationManager.AppSettings.Set("cabecera_reporte_empresa", BEEmpresa.Cabecera_Reporte)
+        ConfigurationManager.AppSettings.Set("ruc_empresa", BEEmpresa.RUC)
+        ConfigurationManager.AppSettings.Set("idsucursal_fiscal", BEEmpresa.idsucursal_fiscal)
+        ConfigurationManager.AppSettings.Set("idsucursal_cd", BEEmpresa.idsucursal_cd)
+        ConfigurationManager.AppSettings.Set("RazonSocialEmisor", BEEmpresa.Empresa)
+        ConfigurationManager.AppSettings.Set("NombreComercialEmisor", BEEmpresa.Empresa)
+        ConfigurationManager.AppSettings.Set("RucEmisor", BEEmpresa.RUC)
+        ConfigurationManager.AppSettings.Set("RISunat", BEEmpresa.RiSunat)
         ' The certificate path is the local certificates folder plus the file name stored for the
         ' company. SaveCertificadoPFX later writes the certificate bytes to this path.
-        Configuration.ConfigurationManager.AppSettings.Set("CERTIFICADO", "C:\\Torberio-Data\\CPE\\" + BEEmpresa.Certificado_Nombre)
-        Configuration.ConfigurationManager.AppSettings.Set("CERTIFICADOCLAVE", BEEmpresa.Certificado_Clave)
-        Configuration.ConfigurationManager.AppSettings.Set("DIRECCION_FISCAL1", BEEmpresa.DIRECCION_FISCAL1)
-        Configuration.ConfigurationManager.AppSettings.Set("DIRECCION_FISCAL2", BEEmpresa.DIRECCION_FISCAL2)
+        ConfigurationManager.AppSettings.Set("CERTIFICADO", "C:\\Torberio-Data\\CPE\\" + BEEmpresa.Certificado_Nombre)
+        ConfigurationManager.AppSettings.Set("CERTIFICADOCLAVE", BEEmpresa.Certificado_Clave)
+        ConfigurationManager.AppSettings.Set("DIRECCION_FISCAL1", BEEmpresa.DIRECCION_FISCAL1)
+        ConfigurationManager.AppSettings.Set("DIRECCION_FISCAL2", BEEmpresa.DIRECCION_FISCAL2)
         ' This is set to 1 just above, so the check below always passes. For company 4, both
         ' issuer names are then replaced with a fixed name.
-        Configuration.ConfigurationManager.AppSettings.Set("IsFacElectronica", 1)
+        ConfigurationManager.AppSettings.Set("IsFacElectronica", 1)
 
         If ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") Then
             If ConfigurationManager.AppSettings("idempresa") = 4 Then
-                Configuration.ConfigurationManager.AppSettings.Set("RazonSocialEmisor", "COMERCIAL MODELO")
-                Configuration.ConfigurationManager.AppSettings.Set("NombreComercialEmisor", "COMERCIAL MODELO")
+                ConfigurationManager.AppSettings.Set("RazonSocialEmisor", "COMERCIAL MODELO")
+                ConfigurationManager.AppSettings.Set("NombreComercialEmisor", "COMERCIAL MODELO")
             End If
         End If
 

@@ -24,6 +24,7 @@ Partial Public Class Main_Pos_Oline
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.valida_usuario()
         Me.Inicio()
+        h1 = New Threading.Thread(AddressOf Hilo1) With {.IsBackground = True}
         h1.Start()
     End Sub
 

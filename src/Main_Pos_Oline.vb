@@ -151,7 +151,6 @@ Partial Public Class Main_Pos_Oline
     Friend WithEvents btnProductosVendidos1 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents btnVentasVendedorRDCDetalle As DevExpress.XtraBars.BarButtonItem
 
-    Private mINI As cIniArray
     ''' <summary>
     ''' Each table field starts as Nothing and stays so until code assigns it; reading its Rows
     ''' before that throws NullReferenceException.
@@ -180,7 +179,6 @@ Partial Public Class Main_Pos_Oline
     Dim BEPuntos As Puntos_BE
     Dim BLParametrosPuntos As ParametrosPuntos_BL
     Dim BEParametrosPuntos As ParametrosPuntos_BE
-    Dim BLFormaPagoComercial As FormaPagoComercial_BL
     ''' <summary>
     ''' Starts at 0 until assigned, so any lookup made with it before then uses 0 as the key.
     ''' </summary>
@@ -198,8 +196,6 @@ Partial Public Class Main_Pos_Oline
     Dim flag_promocion_cruzada As Boolean
     Dim Flag_Origen_NC As String
     Dim Origen_NC As String
-    Dim TbArchivos As DataTable
-    Dim TbImages As DataTable
     ''' <summary>
     ''' This field only holds a reference; no thread exists until one is created and assigned here.
     ''' </summary>
