@@ -46,7 +46,7 @@ Partial Public Class Main_Comercial
                 Configuration.ConfigurationManager.AppSettings.Set("codigo_empresa", fila("idempresa"))
 
             Next
-            Dim myFileVersionInfo As FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
+            Dim myFileVersionInfo As FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Windows.Forms.Application.ExecutablePath)
             ' Only network deployments add the deployed version to the status caption.
             If My.Application.IsNetworkDeployed Then
                 BarStaticItem1.Caption += " - " + My.Application.Deployment.CurrentVersion.ToString
