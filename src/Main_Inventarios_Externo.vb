@@ -1,3 +1,4 @@
+Imports DevExpress.XtraBars
 ''' <summary>
 ''' Main window of the external inventory module: picks the working company, applies permissions and
 ''' opens each screen as a tab.

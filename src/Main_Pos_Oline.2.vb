@@ -42,7 +42,7 @@ Partial Public Class Main_Pos_Oline
 
         Try
             Dim myFileVersion As FileVersionInfo
-            myFileVersion = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
+            myFileVersion = FileVersionInfo.GetVersionInfo(System.Windows.Forms.Application.ExecutablePath)
 
 
             ' CurrentVersion is available only for ClickOnce-deployed runs, hence the check.
