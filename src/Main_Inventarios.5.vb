@@ -6,8 +6,8 @@ Partial Public Class Main_Inventarios
 #Region "Botones> Inventarios"
 
     ''' <summary>
-    ''' None of these handlers has a Handles clause. Each runs only if it is attached to its ribbon
-    ''' item with AddHandler. Most create a new screen on every click and pass it to
+    ''' Each handler is joined to its ribbon item by its Handles clause.
+    ''' Most create a new screen on every click and pass it to
     ''' Util.launchRibbon with this window as the host.
     ''' </summary>
     Private Sub btnFichaTecnicaTelas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFichaTecnicaTelas.ItemClick
