@@ -19,7 +19,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Enum RibbonControlColorScheme
         [Default] = 0
-        Yellow = 1
         Blue = 2
         Orange = 3
         Green = 4
@@ -28,7 +27,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Enum RibbonControlStyle
         [Default]
-        Office2007
         Office2010
     End Enum
 
