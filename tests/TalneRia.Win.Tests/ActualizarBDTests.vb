@@ -112,7 +112,9 @@ Public Class ActualizarBDTests
             Assert.False(f.btnActualizar.Enabled)
             Esperar(Function() f.IsDisposed, 600)
             Assert.Contains(Exito, Alertas())
-            Assert.Equal(364L, CLng(Escalar("SELECT count(*) FROM erp_programas WHERE idprograma >= 1000")))
+            Dim programas = GetType(SoluPos.BusinessLogic.Seguridad_BL).GetMethods(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.DeclaredOnly).Select(Function(m) m.Name).ToArray()
+            Assert.Equal(364, programas.Length)
+            Assert.Equal(364L, CLng(Escalar("SELECT count(*) FROM erp_programas WHERE programa = ANY(@p0)", CObj(programas))))
             Assert.Equal("inventarios", Escalar("SELECT modulo FROM erp_programas WHERE programa = 'entradaConOC_inventarios'"))
         Next
     End Sub

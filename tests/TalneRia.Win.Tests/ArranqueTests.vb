@@ -67,7 +67,8 @@ Public Class ArranqueTests
         Iniciar()
         Dim inicio = Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio
         inicio.Show()
-        Assert.Equal({"Administrador"}, inicio.pnlModulos.Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray())
+        Assert.Equal(16, inicio.pnlModulos.Controls.Count)
+        Assert.Equal("Administrador", inicio.pnlModulos.Controls(0).Text)
         inicio.btnAdministrador.PerformClick()
         Bombear()
         Dim admin = Application.OpenForms.OfType(Of Main_Administrador).Last()
