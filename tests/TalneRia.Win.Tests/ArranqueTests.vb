@@ -44,7 +44,7 @@ Public Class ArranqueTests
         f.cmdAceptar.PerformClick()
         Assert.Contains("Ingrese una cadena de conexion", Alertas())
 
-        f.txtConexion.EditValue = CadenaPrueba.Replace("talneria_test", "no_existe_bd")
+        f.txtConexion.EditValue = Text.RegularExpressions.Regex.Replace(CadenaPrueba, "Database=[^;]*", "Database=no_existe_bd")
         f.cmdAceptar.PerformClick()
         Assert.Contains("La cadena de conexion no es correcta", Alertas())
         Assert.True(f.Visible)
