@@ -2,11 +2,44 @@
 ' the first of them in this order: Comercial, Inventarios, Inventarios_Externo, Inventarios_obras, Pos_Oline,
 ' Operaciones, Compras, Distribucion, Produccion, Flota, Asistencia, Documento, BusinessIntelligence,
 ' Gerencial_Ventas, Help_Desk; those of Main_Administrador stay in Pantallas_Administrador.vb.
+''' <summary>
+''' The exchange rate of a currency on a date, as a dialog: Aceptar stores it through Tipo_Cambio_BL and sets
+''' Fecha, Codigo_Moneda and Tag = "1"; Cancelar leaves them. With no date or currency given it offers today and "02".
+''' </summary>
 Public Class TipoCambioEdit : Inherits Pantalla
     Public Property Flag_Pos As Boolean
     Public Property Nuevo As Boolean
     Public Property Fecha As Date
     Public Property Codigo_Moneda As String
+    Public ReadOnly dtpFecha As New DateTimePicker With {.Format = DateTimePickerFormat.Short}
+    Public ReadOnly txtMoneda As New TextBox
+    Public ReadOnly nudComercial As New NumericUpDown With {.DecimalPlaces = 4, .Maximum = 10000}
+    Public ReadOnly nudVenta As New NumericUpDown With {.DecimalPlaces = 4, .Maximum = 10000}
+    Public WithEvents btnAceptar As New Button With {.Text = "Aceptar", .DialogResult = DialogResult.OK}
+    Public WithEvents btnCancelar As New Button With {.Text = "Cancelar", .DialogResult = DialogResult.Cancel}
+    Public Sub New()
+        Dim campos As New TableLayoutPanel With {.Dock = DockStyle.Fill, .ColumnCount = 2}
+        For Each c In {New Label With {.Text = "Fecha"}, dtpFecha, New Label With {.Text = "Moneda"}, txtMoneda,
+                       New Label With {.Text = "Compra"}, nudComercial, New Label With {.Text = "Venta"}, nudVenta}
+            campos.Controls.Add(c)
+        Next
+        Dim botones As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 40, .FlowDirection = FlowDirection.RightToLeft}
+        botones.Controls.AddRange({btnCancelar, btnAceptar})
+        Controls.Add(campos)
+        Controls.Add(botones)
+        AcceptButton = btnAceptar
+        CancelButton = btnCancelar
+    End Sub
+    Private Sub Cargar(sender As Object, e As EventArgs) Handles Me.Load
+        dtpFecha.Value = If(Fecha = Nothing, Date.Today, Fecha)
+        txtMoneda.Text = If(String.IsNullOrEmpty(Codigo_Moneda), "02", Codigo_Moneda)
+    End Sub
+    Private Sub Aceptar(sender As Object, e As EventArgs) Handles btnAceptar.Click
+        SoluPos.BusinessLogic.Tipo_Cambio_BL.Grabar(txtMoneda.Text, dtpFecha.Value.Date, nudComercial.Value, nudVenta.Value)
+        Fecha = dtpFecha.Value.Date
+        Codigo_Moneda = txtMoneda.Text
+        Tag = "1"
+    End Sub
 End Class
 Public Class CambioClave : Inherits Pantalla : End Class
 Public Class VentasEfectivo : Inherits Pantalla : End Class
@@ -57,7 +90,14 @@ Public Class LiquidiacionConsignaciones : Inherits Pantalla
     Public Property Idmodulo As Integer
 End Class
 Public Class ParametrosComercialVentaEdit : Inherits Pantalla
+    ''' <summary>Loads the session branch's sales parameters (comercial_parametros) into AppSettings, each under its column, without showing the form.</summary>
     Public Sub Pto_Vta()
+        Dim tabla = SoluPos.BusinessLogic.BaseDatos.Consultar("SELECT * FROM comercial_parametros WHERE idsucursal = @p0", CInt(Configuration.ConfigurationManager.AppSettings("idsucursal")))
+        For Each fila As DataRow In tabla.Rows
+            For Each columna As DataColumn In tabla.Columns
+                Configuration.ConfigurationManager.AppSettings.Set(columna.ColumnName, If(IsDBNull(fila(columna)), Nothing, CStr(fila(columna))))
+            Next
+        Next
     End Sub
 End Class
 Public Class ParametrosInventariosEdit : Inherits Pantalla
