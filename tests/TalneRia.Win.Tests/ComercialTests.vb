@@ -270,32 +270,28 @@ Public Class ComercialTests
     End Sub
 
     <Fact>
-    Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio()
+    Public Sub Cerrar_pregunta_No_la_deja_y_Si_vuelve_a_Main_Inicio()
         Dim f = Abrir()
-        Dim inicio = Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio
-        Assert.False(inicio.Visible)
         Responder("Salir", "No")
         f.Close()
-        Assert.True(f.Visible)
+        Assert.True(f.Visible AndAlso Not Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio.Visible)
         Cerrar(f)
-        Assert.True(f.IsDisposed)
-        Assert.True(inicio.Visible)
+        Assert.True(f.IsDisposed AndAlso Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio.Visible)
     End Sub
 
     <Fact>
-    Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
+    Public Sub Sin_base_de_datos_el_aviso_lleva_el_error()
         Iniciar()
-        SinBaseDeDatos(
-            Sub()
-                Dim f As New Main_Comercial
-                f.Show()
-                Bombear()
-                Assert.True(f.Visible)
-                Dim avisos = Alertas()
-                Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", avisos)
-                Assert.Contains(avisos, Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
-                Cerrar(f)
-            End Sub)
+        Dim f As Main_Comercial = Nothing
+        SinBaseDeDatos(Sub()
+                           f = New Main_Comercial
+                           f.Show()
+                           Bombear()
+                       End Sub)
+        Assert.True(f.Visible)
+        Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", Alertas())
+        Assert.Contains(Alertas(), Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
+        Cerrar(f)
     End Sub
 
 End Class
