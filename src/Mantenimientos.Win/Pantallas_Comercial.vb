@@ -61,7 +61,9 @@ Public Class ParametrosComercialVentaEdit : Inherits Pantalla
     End Sub
 End Class
 Public Class ParametrosInventariosEdit : Inherits Pantalla
+    ''' <summary>Loads the session company's inventory parameters into AppSettings without showing the form.</summary>
     Public Sub actualizaParametros()
+        ParametrosModulo.Cargar("SELECT * FROM inventarios_parametros WHERE idempresa = @p0", "", "inventarios", CInt(Configuration.ConfigurationManager.AppSettings("idempresa")))
     End Sub
 End Class
 Public Class Man_Caja_Registradora_CB : Inherits Pantalla : End Class

@@ -17,9 +17,22 @@ Public Class ParteSalida : Inherits Pantalla
 End Class
 Public Class ParteSalidaRecepcion : Inherits Pantalla : End Class
 Public Class ParametrosComprasEdit : Inherits Pantalla
+    ''' <summary>Loads the purchasing parameters (one row for every company) into AppSettings, each under "pc_" and its column, without showing the form.</summary>
     Public Sub actualizaParametros()
+        ParametrosModulo.Cargar("SELECT * FROM compras_parametros ORDER BY idcompras_parametros LIMIT 1", "pc_", "compras")
     End Sub
 End Class
+''' <summary>What the parameter screens' refresh methods share: the first row of a module's parameters into AppSettings.</summary>
+Friend Module ParametrosModulo
+    ''' <summary>Each non-null column of the query's first row under prefijo and its name; fails when there is no row.</summary>
+    Sub Cargar(sql As String, prefijo As String, modulo As String, ParamArray valores() As Object)
+        Dim tabla = SoluPos.BusinessLogic.BaseDatos.Consultar(sql, valores)
+        If tabla.Rows.Count = 0 Then Throw New ApplicationException("No hay parámetros de " & modulo & " para la empresa " & Configuration.ConfigurationManager.AppSettings("idempresa") & ".")
+        For Each columna As DataColumn In tabla.Columns
+            If Not IsDBNull(tabla.Rows(0)(columna)) Then Configuration.ConfigurationManager.AppSettings.Set(prefijo & columna.ColumnName, CStr(tabla.Rows(0)(columna)))
+        Next
+    End Sub
+End Module
 Public Class Tran_Documento_Recepcion : Inherits Pantalla : End Class
 Public Class Tran_Documento_Recepcion_Programacion : Inherits Pantalla : End Class
 Public Class Tran_Documento_Recepcion_Rechazado : Inherits Pantalla : End Class
@@ -119,7 +132,21 @@ Public Class RecepcionDespachos : Inherits Pantalla
     Public Property Idmodulo As Integer
 End Class
 Public Class Maquinarias : Inherits Pantalla : End Class
-Public Class ImportacionTelasSylelix : Inherits Pantalla : End Class
+''' <summary>The fabric import as a dialog: Aceptar leaves Tag = "1" (the caller then reports success), Cancelar leaves it as it was.</summary>
+Public Class ImportacionTelasSylelix : Inherits Pantalla
+    Public WithEvents btnAceptar As New Button With {.Text = "Aceptar", .DialogResult = DialogResult.OK}
+    Public WithEvents btnCancelar As New Button With {.Text = "Cancelar", .DialogResult = DialogResult.Cancel}
+    Public Sub New()
+        Dim botones As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 40, .FlowDirection = FlowDirection.RightToLeft}
+        botones.Controls.AddRange({btnCancelar, btnAceptar})
+        Controls.Add(botones)
+        AcceptButton = btnAceptar
+        CancelButton = btnCancelar
+    End Sub
+    Private Sub Aceptar(sender As Object, e As EventArgs) Handles btnAceptar.Click
+        Tag = "1"
+    End Sub
+End Class
 Public Class AnalisisPartidas : Inherits Pantalla : End Class
 Public Class Movimientos : Inherits Pantalla : End Class
 Public Class Rpt_Sunat_12_Inventario_Permanente_Unidad_Fisica_Edit : Inherits Pantalla : End Class

@@ -28,3 +28,4 @@ CREATE TABLE IF NOT EXISTS tipo_cambio (codigo_moneda varchar(20), fecha date, t
 CREATE TABLE IF NOT EXISTS m_tasa_igv (anio integer, mes integer, tasa_igv numeric(18,4), PRIMARY KEY (anio, mes));
 CREATE TABLE IF NOT EXISTS promocion_cruzada (idpromocion_cruzada serial PRIMARY KEY, idsucursal integer, fecha_inicio timestamp, fecha_fin timestamp);
 CREATE TABLE IF NOT EXISTS colas_confirmadas (clave varchar(250) PRIMARY KEY, fecha timestamp DEFAULT now());
+CREATE TABLE IF NOT EXISTS compras_parametros (idcompras_parametros serial PRIMARY KEY);
