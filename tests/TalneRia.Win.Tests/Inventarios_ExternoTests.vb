@@ -1,0 +1,134 @@
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraBars.Ribbon
+Imports SoluPos.BusinessEntities
+Imports TalneRia.Win
+
+Public Class Inventarios_ExternoTests
+
+    Private Shared Function Abrir() As Main_Inventarios_Externo
+        Return AbrirDesdeInicio(Of Main_Inventarios_Externo)(Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio.btnInventarios_Externo)
+    End Function
+
+    ''' <summary>The items a user can click: visible items of the visible groups of the visible pages.</summary>
+    Friend Shared Function Visibles(ribbon As RibbonControl) As List(Of BarItem)
+        Return ribbon.Pages.Where(Function(p) p.Visible).SelectMany(Function(p) p.Groups.Where(Function(g) g.Visible)).
+            SelectMany(Function(g) g.ItemLinks).Where(Function(i) i.Visibility <> BarItemVisibility.Never).ToList()
+    End Function
+
+    <Fact>
+    Public Sub Abrir_pone_el_nombre_de_la_empresa_y_sus_datos()
+        Segunda_Empresa()
+        Global.TalneRia.Win.My.MySettings.Default.usuario_nombre = "USUARIO DE PRUEBA"
+        Dim f = Abrir()
+        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
+        Assert.Equal({1, 2}, CType(f.cbEmpresa.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idempresa"))).ToArray())
+        Assert.Equal("1", Ajuste("codigo_empresa"))
+        Assert.Equal("1", Ajuste("idempresa"))
+        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
+        Assert.Equal("01-4000000", Ajuste("telefono_empresa"))
+        Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
+        Assert.Equal("20100000001", Ajuste("ruc_empresa"))
+        Assert.Null(Ajuste("Agente_retencion"))
+        Assert.Equal("USUARIO DE PRUEBA", f.gNombreUsuario.Caption)
+        Assert.Equal("INVENTARIOS EXTERNO", f.BarStaticItem1.Caption)
+        Assert.Empty(Alertas())
+        Cerrar(f)
+    End Sub
+
+    <Fact>
+    Public Sub Cambiar_de_empresa_en_el_externo_cierra_las_pestanas_y_cambia_los_datos()
+        Segunda_Empresa()
+        Ejecutar("UPDATE empresas SET flag_agente_retencion = 'S' WHERE idempresa = 2")
+        Dim f = Abrir()
+        f.btnGuiasRemision.PerformClick()
+        Assert.Equal(1, Abiertas(f, "GuiaRemision"))
+        f.comboEmpresa.EditValue = 2
+        Bombear()
+        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
+        Assert.Equal("EMPRESA DOS", f.Text)
+        Assert.Equal("2", Ajuste("idempresa"))
+        Assert.Equal("2", Ajuste("codigo_empresa"))
+        Assert.Equal("Jr. Dos 200", Ajuste("direccion_empresa"))
+        Assert.Equal("20200000002", Ajuste("ruc_empresa"))
+        Assert.Equal("S", Ajuste("Agente_retencion"))
+        Assert.Equal(Color.FromArgb(-65536), f.comboEmpresa.Edit.Appearance.BackColor)
+        f.comboEmpresa.EditValue = 1
+        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
+        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
+        Assert.Null(Ajuste("Agente_retencion"))
+        Assert.Equal(Color.White, f.comboEmpresa.Edit.Appearance.BackColor)
+        Cerrar(f)
+    End Sub
+
+    <Fact>
+    Public Sub Los_seis_botones_siguen_el_acceso_a_las_guias()
+        Iniciar()
+        Dim programa = CInt(General.ePrograma.VentMGuiaRemision), acceso = CInt(Definiciones.eTipoAcceso.Consulta)
+        Ejecutar("DELETE FROM erp_acceso WHERE idprograma = @p0 AND idtipoacceso = @p1", programa, acceso)
+        Try
+            Dim f = Abrir()
+            Dim seis = {f.btnGuiasXTrf, f.btnGuiasRemision, f.btnEntradaOC, f.btnStockFecha, f.btnParteMovInternos, f.btnImpresionMasiva}
+            Assert.All(seis, Sub(b) Assert.Equal(BarItemVisibility.Never, b.Visibility))
+            Assert.Equal({CType(f.btnRecepcionDespacho, BarItem)}, Visibles(f.RibbonControl))
+            Cerrar(f)
+        Finally
+            Ejecutar("INSERT INTO erp_acceso (idgrupo, idprograma, idtipoacceso) VALUES (1, @p0, @p1) ON CONFLICT DO NOTHING", programa, acceso)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Cada_boton_abre_su_pantalla_del_modulo_externo()
+        Dim f = Abrir()
+        Dim pantallas As New Dictionary(Of BarItem, Func(Of Form, Boolean)) From {
+            {f.btnParteMovInternos, Function(p) TypeOf p Is Mantenimientos.Win.ParteMovInternos AndAlso CType(p, Object).Idmodulo = 5008 AndAlso Not CType(p, Object).BotonOC},
+            {f.btnGuiasRemision, Function(p) TypeOf p Is Mantenimientos.Win.GuiaRemision AndAlso CType(p, Object).Idmodulo = 5008 AndAlso Not CType(p, Object).flag_impreso},
+            {f.btnEntradaOC, Function(p) TypeOf p Is Mantenimientos.Win.ProductosOC AndAlso CType(p, Object).Idmodulo = 5008},
+            {f.btnRecepcionDespacho, Function(p) TypeOf p Is Mantenimientos.Win.RecepcionDespachos AndAlso CType(p, Object).Idmodulo = 5008},
+            {f.btnGuiasXTrf, Function(p) TypeOf p Is Mantenimientos.Win.GuiasXTrf},
+            {f.btnStockFecha, Function(p) TypeOf p Is Mantenimientos.Win.StockFecha},
+            {f.btnImpresionMasiva, Function(p) TypeOf p Is Mantenimientos.Win.GuiaRemision AndAlso CType(p, Object).flag_impreso AndAlso
+                                      CType(p, Object).Idmodulo = 5008 AndAlso p.Text = "Guias Pendientes Impresión" AndAlso p.Tag = "Guias Pendientes Impresión"}}
+        Assert.Equal(pantallas.Keys.OrderBy(Function(b) b.Name), Visibles(f.RibbonControl).OrderBy(Function(b) b.Name))
+        For Each p In pantallas
+            Dim antes = f.MdiChildren.ToList()
+            p.Key.PerformClick()
+            Dim nuevas = f.MdiChildren.Except(antes).ToList()
+            Assert.True(nuevas.Count = 1 AndAlso nuevas(0).Visible AndAlso p.Value(nuevas(0)), p.Key.Name)
+        Next
+        ' Modelos (no group links it) keeps one tab, found by its Tag.
+        f.btnModelos.PerformClick()
+        f.btnModelos.PerformClick()
+        Assert.Equal(1, Abiertas(f, "ModelosVehiculos"))
+        Cerrar(f)
+    End Sub
+
+    <Fact>
+    Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio_desde_externo()
+        Dim f = Abrir()
+        Dim inicio = Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio
+        Assert.False(inicio.Visible)
+        Responder("Salir", "No")
+        f.Close()
+        Assert.True(f.Visible)
+        Cerrar(f)
+        Assert.True(f.IsDisposed)
+        Assert.True(inicio.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Sin_base_de_datos_el_externo_avisa_y_queda()
+        Iniciar()
+        SinBaseDeDatos(
+            Sub()
+                Dim f As New Main_Inventarios_Externo
+                f.Show()
+                Bombear()
+                Assert.True(f.Visible)
+                Dim avisos = Alertas()
+                Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", avisos)
+                Assert.Contains(avisos, Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
+                Cerrar(f)
+            End Sub)
+    End Sub
+
+End Class
