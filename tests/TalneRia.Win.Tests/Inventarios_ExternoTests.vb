@@ -29,6 +29,7 @@ Public Class Inventarios_ExternoTests
         Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
         Assert.Equal("20100000001", Ajuste("ruc_empresa"))
         Assert.Null(Ajuste("Agente_retencion"))
+        Assert.Equal(CStr(Escalar("SELECT min(idcompras_parametros) FROM compras_parametros")), Ajuste("pc_idcompras_parametros"))
         Assert.Equal("USUARIO DE PRUEBA", f.gNombreUsuario.Caption)
         Assert.Equal("INVENTARIOS EXTERNO", f.BarStaticItem1.Caption)
         Assert.Empty(Alertas())
