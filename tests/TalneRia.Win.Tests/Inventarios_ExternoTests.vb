@@ -15,19 +15,24 @@ Public Class Inventarios_ExternoTests
             SelectMany(Function(g) g.ItemLinks).Where(Function(i) i.Visibility <> BarItemVisibility.Never).ToList()
     End Function
 
-    <Fact>
-    Public Sub Abrir_pone_el_nombre_de_la_empresa_y_sus_datos()
-        Segunda_Empresa()
-        Global.TalneRia.Win.My.MySettings.Default.usuario_nombre = "USUARIO DE PRUEBA"
-        Dim f = Abrir()
+    ''' <summary>The default company as the load leaves it: title, the user's two companies in the combo, its AppSettings.</summary>
+    Friend Shared Sub Empresa_principal_cargada(f As Form, empresas As DataTable)
         Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal({1, 2}, CType(f.cbEmpresa.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idempresa"))).ToArray())
+        Assert.Equal({1, 2}, empresas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idempresa"))).ToArray())
         Assert.Equal("1", Ajuste("codigo_empresa"))
         Assert.Equal("1", Ajuste("idempresa"))
         Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
         Assert.Equal("01-4000000", Ajuste("telefono_empresa"))
         Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
         Assert.Equal("20100000001", Ajuste("ruc_empresa"))
+    End Sub
+
+    <Fact>
+    Public Sub Abrir_pone_el_nombre_de_la_empresa_y_sus_datos()
+        Segunda_Empresa()
+        Global.TalneRia.Win.My.MySettings.Default.usuario_nombre = "USUARIO DE PRUEBA"
+        Dim f = Abrir()
+        Empresa_principal_cargada(f, f.cbEmpresa.DataSource)
         Assert.Null(Ajuste("Agente_retencion"))
         Assert.Equal(CStr(Escalar("SELECT min(idcompras_parametros) FROM compras_parametros")), Ajuste("pc_idcompras_parametros"))
         Assert.Equal("USUARIO DE PRUEBA", f.gNombreUsuario.Caption)
@@ -105,7 +110,16 @@ Public Class Inventarios_ExternoTests
 
     <Fact>
     Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio_desde_externo()
-        Dim f = Abrir()
+        Cerrar_pregunta_y_vuelve(Abrir())
+    End Sub
+
+    <Fact>
+    Public Sub Sin_base_de_datos_el_externo_avisa_y_queda()
+        Sin_base_avisa_y_queda(Function() New Main_Inventarios_Externo)
+    End Sub
+
+    ''' <summary>No keeps the window; Yes closes it and Main_Inicio shows again.</summary>
+    Friend Shared Sub Cerrar_pregunta_y_vuelve(f As Form)
         Dim inicio = Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio
         Assert.False(inicio.Visible)
         Responder("Salir", "No")
@@ -116,12 +130,12 @@ Public Class Inventarios_ExternoTests
         Assert.True(inicio.Visible)
     End Sub
 
-    <Fact>
-    Public Sub Sin_base_de_datos_el_externo_avisa_y_queda()
+    ''' <summary>With the database down, the window opens and its alert carries the error.</summary>
+    Friend Shared Sub Sin_base_avisa_y_queda(crear As Func(Of Form))
         Iniciar()
         SinBaseDeDatos(
             Sub()
-                Dim f As New Main_Inventarios_Externo
+                Dim f = crear()
                 f.Show()
                 Bombear()
                 Assert.True(f.Visible)

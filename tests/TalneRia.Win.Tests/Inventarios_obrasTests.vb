@@ -16,14 +16,7 @@ Public Class Inventarios_obrasTests
         Segunda_Empresa()
         Global.TalneRia.Win.My.MySettings.Default.usuario_nombre = "USUARIO DE PRUEBA"
         Dim f = Abrir()
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal({1, 2}, CType(f.cbEmpresa.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idempresa"))).ToArray())
-        Assert.Equal("1", Ajuste("codigo_empresa"))
-        Assert.Equal("1", Ajuste("idempresa"))
-        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
-        Assert.Equal("01-4000000", Ajuste("telefono_empresa"))
-        Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
-        Assert.Equal("20100000001", Ajuste("ruc_empresa"))
+        Inventarios_ExternoTests.Empresa_principal_cargada(f, f.cbEmpresa.DataSource)
         Assert.Equal(CStr(Escalar("SELECT flag_salidasinstock FROM inventarios_parametros WHERE idempresa = 1")), Ajuste("flag_salidaSinStock"))
         Assert.Equal(Libro("COMPENSACIONES"), Ajuste("codigo_libro_compensacion"))
         Assert.Equal(Libro("REGISTRO DE COMPRAS"), Ajuste("codigo_libro_compra"))
@@ -131,31 +124,12 @@ Public Class Inventarios_obrasTests
 
     <Fact>
     Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio_desde_obras()
-        Dim f = Abrir()
-        Dim inicio = Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio
-        Assert.False(inicio.Visible)
-        Responder("Salir", "No")
-        f.Close()
-        Assert.True(f.Visible)
-        Cerrar(f)
-        Assert.True(f.IsDisposed)
-        Assert.True(inicio.Visible)
+        Inventarios_ExternoTests.Cerrar_pregunta_y_vuelve(Abrir())
     End Sub
 
     <Fact>
     Public Sub Sin_base_de_datos_obras_avisa_y_queda()
-        Iniciar()
-        SinBaseDeDatos(
-            Sub()
-                Dim f As New Main_Inventarios_obras
-                f.Show()
-                Bombear()
-                Assert.True(f.Visible)
-                Dim avisos = Alertas()
-                Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", avisos)
-                Assert.Contains(avisos, Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
-                Cerrar(f)
-            End Sub)
+        Inventarios_ExternoTests.Sin_base_avisa_y_queda(Function() New Main_Inventarios_obras)
     End Sub
 
 End Class
