@@ -274,7 +274,7 @@ Partial Public Class Main_Pos_Oline
                     My.Computer.FileSystem.RenameFile("C:\Torberio-Data\SQLCompact_Torberio.sdf", "SQLCompact_Torberio_" & Definiciones.MiFecha(Now).Replace(":", "").Replace(" ", "_") & ".sdf")
                     ' If the download fails, the database sits only under the renamed backup name,
                     ' and this path is left empty.
-                    My.Computer.Network.DownloadFile("https://storage.googleapis.com/torberio/data/SQLCompact_RabbitMQ.sdf", "C:\Torberio-Data\SQLCompact_Torberio.sdf")
+                    My.Computer.Network.DownloadFile(System.Configuration.ConfigurationManager.AppSettings("UrlAlmacenLocal"), "C:\Torberio-Data\SQLCompact_Torberio.sdf")
                 End If
             End If
         End If

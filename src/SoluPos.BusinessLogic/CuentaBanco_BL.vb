@@ -6,4 +6,9 @@ Public Class CuentaBanco_BL
         Return Consultar("SELECT a.* FROM m_cuenta_banco a WHERE " & filtro & " ORDER BY a.idm_cuenta_banco")
     End Function
 
+    ''' <summary>The point-of-sale cash registers of the branch (flag_pos 'S').</summary>
+    Public Shared Function Lista_Cajas(idsucursal As Integer) As DataTable
+        Return Consultar("SELECT a.* FROM m_cuenta_banco a WHERE a.flag_pos = 'S' AND a.idsucursal = @p0 ORDER BY a.idm_cuenta_banco", idsucursal)
+    End Function
+
 End Class

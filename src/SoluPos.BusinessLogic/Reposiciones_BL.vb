@@ -4,12 +4,12 @@ Imports System.Data.Common
 ''' The transfers of the replenishment that the POS sent to the message server: the local store
 ''' keeps each message (queue, IDORDER, group, txt, validado) until the central database
 ''' (colas_confirmadas) shows it arrived. The local store is an SQLite file (Mono.Data.Sqlite) at
-''' the path the POS window names, where SQL Server Compact is not to be had; its backslashes are
-''' separators, as the program's file calls read them under MONO_IOMAP.
+''' the path the POS window names (read as the window's own file calls read it), where SQL Server
+''' Compact is not to be had.
 ''' </summary>
 Public Class Reposiciones_BL
 
-    Private Shared ReadOnly AlmacenLocal As String = "C:\Torberio-Data\SQLCompact_Torberio.sdf".Replace("\"c, IO.Path.DirectorySeparatorChar)
+    Private Shared ReadOnly AlmacenLocal As String = "C:\Torberio-Data\SQLCompact_Torberio.sdf"
 
     ''' <summary>The messages of the local store whose validado is the one given (validado writable).</summary>
     Public Shared Function TraerDataSqlCompact(validado As String) As DataTable
@@ -28,7 +28,7 @@ Public Class Reposiciones_BL
 
     ''' <summary>Runs one statement on the local store (made with its folder and table when missing) with @p0.. values.</summary>
     Private Shared Function Local(sql As String, ParamArray valores() As Object) As DataTable
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(AlmacenLocal))
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(IO.Path.GetFullPath(AlmacenLocal)))
         Using cn = DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
             cn.ConnectionString = "Data Source=" & AlmacenLocal
             cn.Open()
