@@ -22,7 +22,11 @@ Partial Public Class Main_Pos_Oline
     ''' Permission-based visibility is applied first, then Inicio runs, and h1 is started last.
     ''' </summary>
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.valida_usuario()
+        Try
+            Me.valida_usuario()
+        Catch ex As Exception
+            Me.AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        End Try
         Me.Inicio()
         h1 = New Threading.Thread(AddressOf Hilo1) With {.IsBackground = True}
         h1.Start()

@@ -32,18 +32,21 @@ Public Class PosOlineTests
         If valor Is Nothing Then IO.File.Delete(General.RutaIni) Else IO.File.WriteAllText(General.RutaIni, "[Configuracion]" & vbCrLf & "BOTONES_PRODUCCION=" & valor & vbCrLf)
     End Sub
 
-    ''' <summary>When a window titled so shows (modal ones too), runs the action on it once.</summary>
-    Private Shared Sub AlAbrirse(titulo As String, accion As Action(Of Form))
+    ''' <summary>When a window titled so shows (modal ones too), runs the action on it: once, or on each one until the timer is stopped.</summary>
+    Private Shared Function AlAbrirse(titulo As String, accion As Action(Of Form), Optional cadaVez As Boolean = False) As Timer
         Dim reloj As New Timer With {.Interval = 100}
+        Dim vistas As New HashSet(Of Form)
         AddHandler reloj.Tick,
             Sub()
-                Dim v = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Text = titulo)
+                Dim v = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Text = titulo AndAlso Not vistas.Contains(x))
                 If v Is Nothing Then Exit Sub
-                reloj.Stop()
+                If Not cadaVez Then reloj.Stop()
+                vistas.Add(v)
                 accion(v)
             End Sub
         reloj.Start()
-    End Sub
+        Return reloj
+    End Function
 
     ''' <summary>Fills the inputs of the dialog so titled (name, value, ...) and accepts it.</summary>
     Private Shared Sub Llenar(titulo As String, ParamArray valores() As String)
@@ -85,6 +88,7 @@ Public Class PosOlineTests
     Public Sub Abrir_carga_los_ajustes_de_la_sucursal_y_arranca_el_hilo()
         Ejecutar("INSERT INTO m_forma_pagoventa (idm_forma_pagoventa, codigo_forma_pagoventa, forma_pagoventa, flag_gift_card, flag_tarjeta_credito, imagen) VALUES (90, '90', 'VISA', 'N', 'S', @p0) ON CONFLICT DO NOTHING", New Byte() {1, 2, 3})
         Ejecutar("DELETE FROM erp_acceso WHERE idprograma = @p0", CInt(General.ePrograma.VENTARAPIDA))
+        Global.TalneRia.Win.My.MySettings.Default.usuario_nombre = "USUARIO DE PRUEBA" ' as the session's sign-in leaves it
         Dim f As Main_Pos_Oline
         Try
             f = Abrir()
@@ -94,7 +98,7 @@ Public Class PosOlineTests
         End Try
         Assert.Empty(Alertas())
         Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal("ADMINISTRADOR", f.gNombreUsuario.Caption)
+        Assert.Equal("USUARIO DE PRUEBA", f.gNombreUsuario.Caption)
         Assert.Equal(BarItemVisibility.Never, f.btnVentaRapida.Visibility)
         Assert.Equal(BarItemVisibility.Always, f.btnMovimientoCaja.Visibility)
         Dim esperados As New Dictionary(Of String, String) From {
@@ -127,22 +131,25 @@ Public Class PosOlineTests
         Try
             Dim f = Abrir()
             Assert.Contains("No ha inicializado ninguna Caja", Alertas())
-            Dim mantenimiento = Assert.Single(Application.OpenForms.OfType(Of Man_Caja_Registradora)().Where(Function(x) x.Visible))
-            mantenimiento.Close()
+            ' Inicio's company selection raises EditValueChanged, so the company's loaders run twice.
+            Dim mantenimientos = Application.OpenForms.OfType(Of Man_Caja_Registradora)().Where(Function(x) x.Visible).ToList()
+            Assert.Equal(2, mantenimientos.Count)
+            mantenimientos.ForEach(Sub(m) m.Close())
             Cerrar(f)
 
             Ejecutar("UPDATE m_cuenta_banco SET idsucursal = 1 WHERE idsucursal = 2")
             Ejecutar("INSERT INTO m_cuenta_banco (codigo_banco, cuenta_banco, idsucursal, flag_pos, serie_documento, observacion_documentos, puerto_impresion, flag_touch_panel) VALUES ('02', 'CAJA 2', 1, 'S', '002', 'CAJA DOS', 'COM2', 'S')")
             Dim elegidas = 0
-            AlAbrirse("Man_Caja_Registradora_CB",
+            Dim reloj = AlAbrirse("Man_Caja_Registradora_CB",
                 Sub(v)
                     Dim cb = CType(v, Man_Caja_Registradora_CB)
                     elegidas += 1
                     cb.cboCaja.SelectedIndex = 1
                     cb.btnAceptar.PerformClick()
-                End Sub)
+                End Sub, True)
             f = Abrir()
-            Assert.Equal(1, elegidas)
+            reloj.Stop()
+            Assert.Equal(2, elegidas)
             Assert.Equal({"02", "CAJA 2", "002", "", "CAJA DOS", "COM2", "True"},
                          {"codigo_banco", "cuenta_banco", "serie_documento", "serie_impresora_pos", "observacion_documentos", "puerto_impresion_pos", "flag_touch_panel"}.Select(Function(k) Ajuste(k)))
             Cerrar(f)
@@ -195,10 +202,13 @@ Public Class PosOlineTests
 
     <Fact>
     Public Sub Actualizar_la_base_local_renombra_la_anterior_y_descarga_la_nueva()
+        ' The file served: a store holding one row "NUEVA"; the one in place is empty.
+        Local("DELETE FROM colas")
+        Local("INSERT INTO colas (queue, IDORDER, ""group"", txt) VALUES ('Q', '1', 'A', 'NUEVA')")
+        Dim nueva = IO.Path.GetTempFileName()
+        IO.File.Copy(Almacen, nueva, True)
         Local("DELETE FROM colas")
         Dim antes = IO.File.ReadAllBytes(Almacen)
-        Dim nueva = IO.Path.GetTempFileName()
-        IO.File.WriteAllText(nueva, "NUEVA")
         Dim direccion = Ajuste("UrlAlmacenLocal")
         ConfigurationManager.AppSettings.Set("UrlAlmacenLocal", New Uri(nueva).AbsoluteUri)
         Try
@@ -208,13 +218,14 @@ Public Class PosOlineTests
             Dim copia = Assert.Single(IO.Directory.GetFiles(".", "SQLCompact_Torberio_*.sdf"))
             Assert.Matches("SQLCompact_Torberio_\d{4}-\d{2}-\d{2}_\d{6}\.sdf$", copia)
             Assert.Equal(antes, IO.File.ReadAllBytes(copia))
-            Assert.Equal("NUEVA", IO.File.ReadAllText(Almacen))
+            Assert.Equal({"NUEVA"}, Local("SELECT txt FROM colas").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
             Cerrar(f)
         Finally
             ConfigurationManager.AppSettings.Set("UrlAlmacenLocal", direccion)
-            For Each archivo In IO.Directory.GetFiles(".", "SQLCompact_Torberio*.sdf").Append(nueva)
+            For Each archivo In IO.Directory.GetFiles(".", "SQLCompact_Torberio_*.sdf").Append(nueva)
                 IO.File.Delete(archivo)
             Next
+            Local("DELETE FROM colas")
         End Try
     End Sub
 
@@ -271,7 +282,7 @@ Public Class PosOlineTests
             {"btnRankingProducto", ("RankingProductosComercial", 30)}, {"btnRankingCliente", ("RankingClientes", 30)}, {"btnAvanceMeta", ("AvanceMeta", 30)},
             {"btnProductosVendidos1", ("ProductosVendidos", 30)}, {"btnParteEntrada", ("ParteEntrada", 30)}, {"btnGuiasRemision", ("GuiaRemision", 30)},
             {"btnParteSalida", ("ParteSalida", 30)}, {"btnAnalisisMovimiento", ("AnalisisMovimientos", 30)}, {"btnAnalisisStock", ("AnalisisStock", 30)},
-            {"btnStockFecha", ("StockFecha", 30)}, {"btnKardexProducto", ("KardexProducto", 30)}, {"btnEntreTiendas", ("TransferenciasTiendas", -1)},
+            {"btnStockFecha", ("StockFecha", 30)}, {"btnStockDocumentos", ("Stock", 30)}, {"btnKardexProducto", ("KardexProducto", 30)}, {"btnEntreTiendas", ("TransferenciasTiendas", -1)},
             {"btnSeguimientoTRF", ("SeguimientoTransferencias", -1)}, {"btnRecalcularStock", ("Recalcularkardex", 0)}, {"btnTomaInventario", ("Inventario", 30)},
             {"btnInventarioInicial", ("SaldosIniciales", 30)}, {"btnTipoCambio", ("TipoCambio", 30)}, {"btnVendedores", ("Vendedores", 30)},
             {"btnFormaPago", ("ManFormaPago", -1)}, {"btnRegAsistencia", ("RegAsistencia", -1)}, {"btnincidentes", ("Man_Incidente_Ticket", 30)},
