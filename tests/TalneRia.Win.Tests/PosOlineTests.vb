@@ -202,6 +202,7 @@ Public Class PosOlineTests
 
     <Fact>
     Public Sub Actualizar_la_base_local_renombra_la_anterior_y_descarga_la_nueva()
+        Iniciar()
         ' The file served: a store holding one row "NUEVA"; the one in place is empty.
         Local("DELETE FROM colas")
         Local("INSERT INTO colas (queue, IDORDER, ""group"", txt) VALUES ('Q', '1', 'A', 'NUEVA')")
