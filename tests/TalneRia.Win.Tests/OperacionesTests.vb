@@ -1,0 +1,155 @@
+Imports System.Configuration
+Imports DevExpress.XtraBars
+Imports Mantenimientos.Win
+Imports SoluPos.BusinessEntities
+Imports TalneRia.Win
+
+Public Class OperacionesTests
+
+    ''' <summary>Main_Operaciones opened from Main_Inicio, as the program does.</summary>
+    Private Shared Function Abrir() As Main_Operaciones
+        Return AbrirDesdeInicio(Of Main_Operaciones)(Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio.btnOperaciones)
+    End Function
+
+    ''' <summary>The items the user sees: those of the visible groups of the visible pages that are not hidden.</summary>
+    Private Shared Function Visibles(f As Main_Operaciones) As List(Of BarItem)
+        Return f.RibbonControl.Pages.Cast(Of Ribbon.RibbonPage).Where(Function(p) p.Visible).
+            SelectMany(Function(p) p.Groups.Cast(Of Ribbon.RibbonPageGroup)).Where(Function(g) g.Visible).
+            SelectMany(Function(g) g.ItemLinks.Cast(Of BarItem)).Where(Function(i) i.Visibility <> BarItemVisibility.Never).ToList()
+    End Function
+
+    ''' <summary>Closes the modal window so titled once it shows (a dialog with no buttons of its own).</summary>
+    Private Shared Sub CerrarModal(titulo As String)
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick,
+            Sub()
+                Dim v = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Text = titulo)
+                If v Is Nothing Then Exit Sub
+                reloj.Stop()
+                v.Close()
+            End Sub
+        reloj.Start()
+    End Sub
+
+    <Fact>
+    Public Sub Abrir_carga_la_empresa_el_igv_y_los_parametros()
+        Dim f = Abrir()
+        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
+        Assert.Equal(BarItemVisibility.Always, f.btnIncidentes.Visibility)
+        Assert.Equal("1", Ajuste("idempresa"))
+        Assert.Equal("1", Ajuste("codigo_empresa"))
+        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
+        Assert.Equal("01-4000000", Ajuste("telefono_empresa"))
+        Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
+        Assert.Equal("20100000001", Ajuste("ruc_empresa"))
+        Assert.Equal(0.18D, CDec(Ajuste("igv")))
+        Assert.Equal("S", Ajuste("flag_tiene_pos"))
+        Assert.Equal("N", Ajuste("flag_tiene_ticket"))
+        Assert.Equal("N", Ajuste("flag_numerador_caja"))
+        Assert.Empty(Alertas())
+        Cerrar(f)
+    End Sub
+
+    <Fact>
+    Public Sub Sin_permiso_de_Incidentes_el_boton_se_oculta()
+        Iniciar()
+        Ejecutar("DELETE FROM erp_acceso WHERE idprograma = @p0 AND idtipoacceso = @p1", CInt(General.ePrograma.Incidentes), CInt(Definiciones.eTipoAcceso.Consulta))
+        Try
+            Dim f = Abrir()
+            Assert.Equal(BarItemVisibility.Never, f.btnIncidentes.Visibility)
+            Assert.DoesNotContain(f.btnIncidentes, Visibles(f))
+            Cerrar(f)
+        Finally
+            Ejecutar("INSERT INTO erp_acceso (idgrupo, idprograma, idtipoacceso) VALUES (1, @p0, @p1) ON CONFLICT DO NOTHING", CInt(General.ePrograma.Incidentes), CInt(Definiciones.eTipoAcceso.Consulta))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_los_datos()
+        Iniciar()
+        Segunda_Empresa()
+        Ejecutar("INSERT INTO sys_parametros_comercial (idempresa, flag_tiene_pos, flag_tiene_ticket, flag_numerador_caja) SELECT 2, 'N', 'S', 'S' WHERE NOT EXISTS (SELECT 1 FROM sys_parametros_comercial WHERE idempresa = 2)")
+        Dim f = Abrir()
+        f.btnTipoIncidencias.PerformClick()
+        Assert.Equal(1, Abiertas(f, "Man_Incidentes"))
+        f.comboEmpresa.EditValue = 2
+        Bombear()
+        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
+        Assert.Equal("EMPRESA DOS", f.Text)
+        Assert.Equal("2", Ajuste("idempresa"))
+        Assert.Equal("2", Ajuste("codigo_empresa"))
+        Assert.Equal("Jr. Dos 200", Ajuste("direccion_empresa"))
+        Assert.Equal("20200000002", Ajuste("ruc_empresa"))
+        Assert.Equal("N", Ajuste("flag_tiene_pos"))
+        Assert.Equal("S", Ajuste("flag_tiene_ticket"))
+        f.comboEmpresa.EditValue = 1
+        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
+        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
+        Assert.Equal("S", Ajuste("flag_tiene_pos"))
+        Cerrar(f)
+    End Sub
+
+    <Fact>
+    Public Sub Cada_boton_visible_abre_su_pantalla()
+        Dim f = Abrir()
+        Dim pestanas As New Dictionary(Of BarItem, String) From {
+            {f.btnIncidentes, "Man_Incidente_Ticket"}, {f.btnReporteGastos, "AnalisisGastos"}, {f.btnTipoIncidencias, "Man_Incidentes"},
+            {f.btnTipoLocalizacion, "Man_Tipo_Localizacion"}, {f.btnLocalizacion, "Man_Localizacion"}, {f.btnConceptosGastos, "Man_Conceptos_Gastos"}}
+        Assert.Equal(pestanas.Keys.Concat({f.btnParametros}).OrderBy(Function(i) i.Name), Visibles(f).OrderBy(Function(i) i.Name))
+        For Each p In pestanas
+            p.Key.PerformClick()
+            Assert.Equal(1, Abiertas(f, p.Value))
+        Next
+        Dim ticket = f.MdiChildren.OfType(Of Man_Incidente_Ticket).Single()
+        Assert.Equal("1", ticket.From_Operaciones_Documento)
+        Assert.Equal(5004, ticket.Idmodulo)
+        Assert.Equal(5004, f.MdiChildren.OfType(Of Man_Conceptos_Gastos).Single().Idmodulo)
+
+        Dim ventanas = Application.OpenForms.Count
+        CerrarModal("Man_ParametrosEdit")
+        f.btnParametros.PerformClick() ' modal: returns once the dialog closes
+        Assert.Equal(ventanas, Application.OpenForms.Count)
+        Assert.Empty(f.MdiChildren.OfType(Of Man_ParametrosEdit))
+        Cerrar(f)
+    End Sub
+
+    <Fact>
+    Public Sub Un_boton_fuera_de_los_grupos_abre_su_pantalla()
+        Dim f = Abrir()
+        Assert.DoesNotContain(f.btnClienes, Visibles(f))
+        f.btnClienes.PerformClick()
+        Assert.Equal(1, Abiertas(f, "Clientes"))
+        Assert.Equal(CInt(General.eModulo.Ventas), f.MdiChildren.OfType(Of Clientes).Single().Idmodulo)
+        Cerrar(f)
+    End Sub
+
+    <Fact>
+    Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio()
+        Dim f = Abrir()
+        Dim inicio = Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio
+        Assert.False(inicio.Visible)
+        Responder("Salir", "No")
+        f.Close()
+        Assert.True(f.Visible)
+        Cerrar(f)
+        Assert.True(f.IsDisposed)
+        Assert.True(inicio.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
+        Iniciar()
+        SinBaseDeDatos(
+            Sub()
+                Dim f As New Main_Operaciones
+                f.Show()
+                Bombear()
+                Assert.True(f.Visible)
+                Dim avisos = Alertas()
+                Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", avisos)
+                Assert.Contains(avisos, Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
+                Cerrar(f)
+            End Sub)
+    End Sub
+
+End Class
