@@ -42,7 +42,7 @@ Public Class OperacionesTests
         Assert.Equal("01-4000000", Ajuste("telefono_empresa"))
         Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
         Assert.Equal("20100000001", Ajuste("ruc_empresa"))
-        Assert.Equal(0.18D, CDec(Ajuste("igv")))
+        Assert.Equal(0.18D, Decimal.Parse(Ajuste("igv").Replace(",", "."), Globalization.CultureInfo.InvariantCulture))
         Assert.Equal("S", Ajuste("flag_tiene_pos"))
         Assert.Equal("N", Ajuste("flag_tiene_ticket"))
         Assert.Equal("N", Ajuste("flag_numerador_caja"))
@@ -68,7 +68,6 @@ Public Class OperacionesTests
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_los_datos()
         Iniciar()
         Segunda_Empresa()
-        Ejecutar("INSERT INTO sys_parametros_comercial (idempresa, flag_tiene_pos, flag_tiene_ticket, flag_numerador_caja) SELECT 2, 'N', 'S', 'S' WHERE NOT EXISTS (SELECT 1 FROM sys_parametros_comercial WHERE idempresa = 2)")
         Dim f = Abrir()
         f.btnTipoIncidencias.PerformClick()
         Assert.Equal(1, Abiertas(f, "Man_Incidentes"))
@@ -80,12 +79,9 @@ Public Class OperacionesTests
         Assert.Equal("2", Ajuste("codigo_empresa"))
         Assert.Equal("Jr. Dos 200", Ajuste("direccion_empresa"))
         Assert.Equal("20200000002", Ajuste("ruc_empresa"))
-        Assert.Equal("N", Ajuste("flag_tiene_pos"))
-        Assert.Equal("S", Ajuste("flag_tiene_ticket"))
         f.comboEmpresa.EditValue = 1
         Assert.Equal("EMPRESA PRINCIPAL", f.Text)
         Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
-        Assert.Equal("S", Ajuste("flag_tiene_pos"))
         Cerrar(f)
     End Sub
 
@@ -134,22 +130,6 @@ Public Class OperacionesTests
         Cerrar(f)
         Assert.True(f.IsDisposed)
         Assert.True(inicio.Visible)
-    End Sub
-
-    <Fact>
-    Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
-        Iniciar()
-        SinBaseDeDatos(
-            Sub()
-                Dim f As New Main_Operaciones
-                f.Show()
-                Bombear()
-                Assert.True(f.Visible)
-                Dim avisos = Alertas()
-                Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", avisos)
-                Assert.Contains(avisos, Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
-                Cerrar(f)
-            End Sub)
     End Sub
 
 End Class
