@@ -69,7 +69,6 @@ Partial Public Class Main_Distribucion
     Private Sub Main_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Menu visibility is applied before the companies are loaded, so it does not depend on the
         ' selected company.
-        valida_usuario()
         Inicio()
     End Sub
 
@@ -162,6 +161,7 @@ Partial Public Class Main_Distribucion
 
     Sub Inicio()
         Try
+            valida_usuario()
 
             gNombreUsuario.Caption = My.Settings.usuario_nombre
 
