@@ -188,9 +188,8 @@ Public Class ComprasTests
     End Function
 
     ''' <summary>The items a user sees: visible items of the visible groups of the visible pages.</summary>
-    Friend Shared Function Visibles(f As Form) As IEnumerable(Of BarItem)
-        Dim cinta As DevExpress.XtraBars.Ribbon.RibbonControl = CallByName(f, "RibbonControl", CallType.Get)
-        Return cinta.Pages.Cast(Of DevExpress.XtraBars.Ribbon.RibbonPage).Where(Function(p) p.Visible).
+    Friend Shared Function Visibles(f As DevExpress.XtraBars.Ribbon.RibbonForm) As IEnumerable(Of BarItem)
+        Return f.Ribbon.Pages.Cast(Of DevExpress.XtraBars.Ribbon.RibbonPage).Where(Function(p) p.Visible).
             SelectMany(Function(p) p.Groups.Cast(Of DevExpress.XtraBars.Ribbon.RibbonPageGroup)).Where(Function(g) g.Visible).
             SelectMany(Function(g) g.ItemLinks.Cast(Of BarItem)).Where(Function(b) b.Visibility = BarItemVisibility.Always).ToList()
     End Function
