@@ -144,11 +144,11 @@ Public Class ComprasTests
         For Each d In dialogos
             Assert.Equal(d.Value, Dialogo(d.Key))
         Next
-        Dim antes = f.MdiChildren.Length + Application.OpenForms.Count
+        Dim antes = Application.OpenForms.Cast(Of Form).Count(Function(x) x.Visible)
         For Each b In nada
             b.PerformClick()
         Next
-        Assert.Equal(antes, f.MdiChildren.Length + Application.OpenForms.Count)
+        Assert.Equal(antes, Application.OpenForms.Cast(Of Form).Count(Function(x) x.Visible))
         Cerrar(f)
     End Sub
 

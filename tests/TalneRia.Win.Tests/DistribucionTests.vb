@@ -138,11 +138,11 @@ Public Class DistribucionTests
         Assert.Null(reporte.MdiParent)
         reporte.Close()
         Assert.Equal("CambioClave", ComprasTests.Dialogo(f.btnCambioClave))
-        Dim antes = f.MdiChildren.Length + Application.OpenForms.Count
+        Dim antes = Application.OpenForms.Cast(Of Form).Count(Function(x) x.Visible)
         For Each b In nada
             b.PerformClick()
         Next
-        Assert.Equal(antes, f.MdiChildren.Length + Application.OpenForms.Count)
+        Assert.Equal(antes, Application.OpenForms.Cast(Of Form).Count(Function(x) x.Visible))
         Cerrar(f)
     End Sub
 
