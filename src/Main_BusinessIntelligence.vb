@@ -33,7 +33,6 @@ Public Class Main_BusinessIntelligence
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Permission-based visibility is applied first. Inicio then loads the company and fills
         ' the application menu.
-        valida_usuario()
         Inicio()
     End Sub
 
@@ -64,6 +63,7 @@ Public Class Main_BusinessIntelligence
 
     Sub Inicio()
         Try
+            valida_usuario()
             gNombreUsuario.Caption = My.Settings.usuario_nombre
             ' The culture is changed before any data is loaded, so later text conversions of
             ' numbers and dates use es-PE formats.

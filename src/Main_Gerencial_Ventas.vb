@@ -40,11 +40,10 @@ Public Class Main_Gerencial_Ventas
 
 
     ''' <summary>
-    ''' Buttons are hidden for missing permissions before Inicio runs, so a later error inside
+    ''' Buttons are hidden for missing permissions first in Inicio, so a later error inside
     ''' Inicio cannot leave a forbidden report visible.
     ''' </summary>
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        valida_usuario()
         Inicio()
     End Sub
     Private Sub comboEmpresa_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles comboEmpresa.EditValueChanged
@@ -74,6 +73,7 @@ Public Class Main_Gerencial_Ventas
     End Sub
     Sub Inicio()
         Try
+            valida_usuario()
 
             Me.gNombreUsuario.Caption = My.Settings.usuario_nombre
             My.Application.ChangeCulture("es-PE")   'cultureinfo

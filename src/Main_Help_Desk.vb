@@ -75,12 +75,11 @@ Public Class Main_Help_Desk
     End Sub
 
     ''' <summary>
-    ''' Permissions are applied before Inicio, so hidden buttons are already set when the company
+    ''' Permissions are applied first in Inicio, so hidden buttons are already set when the company
     ''' loads.
     ''' </summary>
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        valida_usuario()
 
         Inicio()
 
@@ -127,6 +126,7 @@ Public Class Main_Help_Desk
 
     Sub Inicio()
         Try
+            valida_usuario()
             gNombreUsuario.Caption = My.Settings.usuario_nombre
             My.Application.ChangeCulture("es-PE")
             ' A user with no assigned companies gets the full list from Lista_CB("").
