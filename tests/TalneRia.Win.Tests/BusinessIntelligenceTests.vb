@@ -16,6 +16,18 @@ Public Class BusinessIntelligenceTests
     ''' <summary>The captions of the application menu for the modules seeded for user 1.</summary>
     Friend Shared ReadOnly Modulos As String() = {"Seguridad", "Compras", "Comercial", "Inventarios", "Distribucion", "Pos", "Produccion", "Gerencial", "Control Asistencia", "HelpDesk", "FLOTAS"}
 
+    ''' <summary>The nine books, the company parameters and the module menu, as BI and Gerencial_Ventas load them.</summary>
+    Friend Shared Sub ProbarLibrosParametrosYModulos(menu As Ribbon.ApplicationMenu)
+        For Each l In Libros
+            Assert.Equal(CStr(Escalar("SELECT codigo_libro FROM libro_contable WHERE libro = @p0", l.Value)), Ajuste(l.Key))
+        Next
+        Assert.Equal("N", Ajuste("flag_asiento_auto_anulado"))
+        For Each clave In {"flag_tiene_pos", "flag_tiene_ticket", "flag_numerador_caja"}
+            Assert.Equal(CStr(Escalar("SELECT " & clave & " FROM sys_parametros_comercial WHERE idempresa = 1")), Ajuste(clave))
+        Next
+        Assert.Equal(Modulos, menu.ItemLinks.Cast(Of BarItem).Select(Function(b) b.Caption).ToArray())
+    End Sub
+
     ''' <summary>Opened from Main_Inicio as the program does, with the session credential given.</summary>
     Private Shared Function Abrir(Optional credencial As General.eCredencial = General.eCredencial.Publica) As Main_BusinessIntelligence
         Iniciar(credencial)
@@ -27,27 +39,10 @@ Public Class BusinessIntelligenceTests
 
     <Fact>
     Public Sub Abrir_carga_empresa_libros_parametros_y_menu_de_modulos()
-        Segunda_Empresa()
-        Global.TalneRia.Win.My.MySettings.Default.usuario_nombre = "USUARIO DE PRUEBA"
+        PrepararApertura()
         Dim f = Abrir()
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal({1, 2}, CType(f.cbEmpresa.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idempresa"))).ToArray())
-        Assert.Equal("1", Ajuste("idempresa"))
-        Assert.Equal("1", Ajuste("codigo_empresa"))
-        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
-        Assert.Equal("01-4000000", Ajuste("telefono_empresa"))
-        Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
-        Assert.Equal("20100000001", Ajuste("ruc_empresa"))
-        For Each l In Libros
-            Assert.Equal(CStr(Escalar("SELECT codigo_libro FROM libro_contable WHERE libro = @p0", l.Value)), Ajuste(l.Key))
-        Next
-        Assert.Equal("N", Ajuste("flag_asiento_auto_anulado"))
-        For Each clave In {"flag_tiene_pos", "flag_tiene_ticket", "flag_numerador_caja"}
-            Assert.Equal(CStr(Escalar("SELECT " & clave & " FROM sys_parametros_comercial WHERE idempresa = 1")), Ajuste(clave))
-        Next
-        Assert.Equal("USUARIO DE PRUEBA", f.gNombreUsuario.Caption)
-        Assert.Equal("GERENCIAL VENTAS", f.BarStaticItem1.Caption)
-        Assert.Equal(Modulos, f.ApplicationMenu1.ItemLinks.Cast(Of BarItem).Select(Function(b) b.Caption).ToArray())
+        ProbarApertura(f, "GERENCIAL VENTAS")
+        ProbarLibrosParametrosYModulos(f.ApplicationMenu1)
         Assert.Equal("btn1", f.ApplicationMenu1.ItemLinks(0).Name)
         Assert.True({f.btnDMVentas, f.btnDMMovimientos, f.btnProfundidad, f.btnDMClientes}.All(Function(b) b.Visibility = BarItemVisibility.Always))
         Assert.True(f.rpRRHH.Visible)
@@ -63,35 +58,22 @@ Public Class BusinessIntelligenceTests
 
     <Fact>
     Public Sub Sin_permisos_oculta_los_botones_y_el_grupo_de_RRHH()
-        Iniciar()
-        ConfigurationManager.AppSettings.Set("usuario_id", "99")
-        Try
+        ComoUsuarioSinGrupos(
+            Sub()
             Dim f = Abrir()
             Assert.True({f.btnDMVentas, f.btnDMMovimientos, f.btnProfundidad, f.btnDMClientes}.All(Function(b) b.Visibility = BarItemVisibility.Never))
             Assert.False(f.rpRRHH.Visible)
             Assert.True({f.btnProfundidadGrilla, f.btnDMVentasTxD, f.btnDMActualizar, f.btnCambioClave}.All(Function(b) b.Visibility = BarItemVisibility.Always))
             Assert.Empty(f.ApplicationMenu1.ItemLinks)
             Cerrar(f)
-        Finally
-            ConfigurationManager.AppSettings.Set("usuario_id", "1")
-        End Try
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_la_empresa()
         Segunda_Empresa()
         Dim f = Abrir()
-        f.btnDMVentas.PerformClick()
-        Assert.Equal(1, Abiertas(f, "DMVentas"))
-        f.comboEmpresa.EditValue = 2
-        Bombear()
-        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        Assert.Equal("2", Ajuste("idempresa"))
-        Assert.Equal("2", Ajuste("codigo_empresa"))
-        f.comboEmpresa.EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal("1", Ajuste("idempresa"))
+        ProbarCambioDeEmpresa(f, f.btnDMVentas)
         Cerrar(f)
     End Sub
 

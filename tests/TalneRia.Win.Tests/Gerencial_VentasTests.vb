@@ -21,27 +21,10 @@ Public Class Gerencial_VentasTests
 
     <Fact>
     Public Sub Abrir_carga_empresa_libros_parametros_y_menu_de_modulos()
-        Segunda_Empresa()
-        Global.TalneRia.Win.My.MySettings.Default.usuario_nombre = "USUARIO DE PRUEBA"
+        PrepararApertura()
         Dim f = Abrir()
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal({1, 2}, CType(f.cbEmpresa.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idempresa"))).ToArray())
-        Assert.Equal("1", Ajuste("idempresa"))
-        Assert.Equal("1", Ajuste("codigo_empresa"))
-        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
-        Assert.Equal("01-4000000", Ajuste("telefono_empresa"))
-        Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
-        Assert.Equal("20100000001", Ajuste("ruc_empresa"))
-        For Each l In BusinessIntelligenceTests.Libros
-            Assert.Equal(CStr(Escalar("SELECT codigo_libro FROM libro_contable WHERE libro = @p0", l.Value)), Ajuste(l.Key))
-        Next
-        Assert.Equal("N", Ajuste("flag_asiento_auto_anulado"))
-        For Each clave In {"flag_tiene_pos", "flag_tiene_ticket", "flag_numerador_caja"}
-            Assert.Equal(CStr(Escalar("SELECT " & clave & " FROM sys_parametros_comercial WHERE idempresa = 1")), Ajuste(clave))
-        Next
-        Assert.Equal("USUARIO DE PRUEBA", f.gNombreUsuario.Caption)
-        Assert.Equal("GERENCIAL VENTAS", f.BarStaticItem1.Caption)
-        Assert.Equal(BusinessIntelligenceTests.Modulos, f.ApplicationMenu1.ItemLinks.Cast(Of BarItem).Select(Function(b) b.Caption).ToArray())
+        ProbarApertura(f, "GERENCIAL VENTAS")
+        BusinessIntelligenceTests.ProbarLibrosParametrosYModulos(f.ApplicationMenu1)
         Assert.True(Controlados(f).All(Function(b) b.Visibility = BarItemVisibility.Always))
         Cerrar(f)
     End Sub
@@ -58,17 +41,14 @@ Public Class Gerencial_VentasTests
 
     <Fact>
     Public Sub Sin_permisos_oculta_los_reportes()
-        Iniciar()
-        ConfigurationManager.AppSettings.Set("usuario_id", "99")
-        Try
+        ComoUsuarioSinGrupos(
+            Sub()
             Dim f = Abrir()
             Assert.True(Controlados(f).All(Function(b) b.Visibility = BarItemVisibility.Never))
             Assert.True({f.btnSeguimientoTRF, f.btnCambioClave, f.btnActualización}.All(Function(b) b.Visibility = BarItemVisibility.Always))
             Assert.Empty(f.ApplicationMenu1.ItemLinks)
             Cerrar(f)
-        Finally
-            ConfigurationManager.AppSettings.Set("usuario_id", "1")
-        End Try
+            End Sub)
     End Sub
 
     <Fact>
@@ -76,17 +56,7 @@ Public Class Gerencial_VentasTests
         Segunda_Empresa()
         Dim f = Abrir()
         f.btnAnalisisVenta2.PerformClick()
-        f.btnCostoVentas.PerformClick()
-        Assert.Equal(2, f.MdiChildren.Count(Function(c) c.Visible))
-        f.comboEmpresa.EditValue = 2
-        Bombear()
-        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        Assert.Equal("2", Ajuste("idempresa"))
-        Assert.Equal("2", Ajuste("codigo_empresa"))
-        f.comboEmpresa.EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal("1", Ajuste("idempresa"))
+        ProbarCambioDeEmpresa(f, f.btnCostoVentas)
         Cerrar(f)
     End Sub
 

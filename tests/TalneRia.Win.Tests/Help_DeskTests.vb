@@ -12,37 +12,24 @@ Public Class Help_DeskTests
 
     <Fact>
     Public Sub Abrir_carga_la_empresa_y_su_color()
-        Segunda_Empresa()
-        Global.TalneRia.Win.My.MySettings.Default.usuario_nombre = "USUARIO DE PRUEBA"
+        PrepararApertura()
         Dim f = Abrir()
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal({1, 2}, CType(f.cbEmpresa.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idempresa"))).ToArray())
-        Assert.Equal("1", Ajuste("idempresa"))
-        Assert.Equal("1", Ajuste("codigo_empresa"))
-        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
-        Assert.Equal("01-4000000", Ajuste("telefono_empresa"))
-        Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
-        Assert.Equal("20100000001", Ajuste("ruc_empresa"))
+        ProbarApertura(f, "HELP DESK")
         Assert.Equal(Color.White, f.comboEmpresa.Edit.Appearance.BackColor)
-        Assert.Equal("USUARIO DE PRUEBA", f.gNombreUsuario.Caption)
-        Assert.Equal("HELP DESK", f.BarStaticItem1.Caption)
         Assert.True({f.btnBuscarVentas, f.btnClientesHD, f.btnNCPendientes, f.btnValesConsumo, f.btnSucursales, f.btnUsuariosHD, f.btnAlmacen, f.btnPrivilegiosAlmacen}.All(Function(b) b.Visibility = BarItemVisibility.Always))
         Cerrar(f)
     End Sub
 
     <Fact>
     Public Sub Sin_permisos_oculta_los_botones_controlados()
-        Iniciar()
-        ConfigurationManager.AppSettings.Set("usuario_id", "99")
-        Try
+        ComoUsuarioSinGrupos(
+            Sub()
             Dim f = Abrir()
             Assert.True({f.btnBuscarVentas, f.btnClientesHD, f.btnNCPendientes, f.btnValesConsumo, f.btnSucursales, f.btnUsuariosHD, f.btnAlmacen, f.btnPrivilegiosAlmacen}.All(Function(b) b.Visibility = BarItemVisibility.Never))
             Assert.True({f.btnNC, f.btnVisorTxTDinet, f.btnCambioClave, f.btnActualizarHD}.All(Function(b) b.Visibility = BarItemVisibility.Always))
             Assert.Equal("EMPRESA PRINCIPAL", f.Text) ' no companies of its own: the full list
             Cerrar(f)
-        Finally
-            ConfigurationManager.AppSettings.Set("usuario_id", "1")
-        End Try
+            End Sub)
     End Sub
 
     <Fact>
@@ -50,20 +37,14 @@ Public Class Help_DeskTests
         Segunda_Empresa()
         Ejecutar("UPDATE empresas SET flag_agente_retencion = 'S' WHERE idempresa = 2")
         Dim f = Abrir()
-        f.btnBuscarVentas.PerformClick()
-        Assert.Equal(1, Abiertas(f, "BuscarDocumentosVentas"))
-        f.comboEmpresa.EditValue = 2
-        Bombear()
-        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        Assert.Equal("2", Ajuste("idempresa"))
-        Assert.Equal("2", Ajuste("codigo_empresa"))
-        Assert.Equal("Jr. Dos 200", Ajuste("direccion_empresa"))
-        Assert.Equal("20200000002", Ajuste("ruc_empresa"))
-        Assert.Equal("S", Ajuste("agente_retencion"))
-        Assert.Equal(Color.FromArgb(-65536), f.comboEmpresa.Edit.Appearance.BackColor)
-        f.comboEmpresa.EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
+        ProbarCambioDeEmpresa(f, f.btnBuscarVentas,
+            Sub()
+                Assert.Equal("Jr. Dos 200", Ajuste("direccion_empresa"))
+                Assert.Equal("20200000002", Ajuste("ruc_empresa"))
+                Assert.Equal("S", Ajuste("agente_retencion"))
+                Assert.Equal(Color.FromArgb(-65536), f.comboEmpresa.Edit.Appearance.BackColor)
+            End Sub)
+        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
         Assert.Equal(Color.White, f.comboEmpresa.Edit.Appearance.BackColor)
         Cerrar(f)
     End Sub
@@ -140,6 +121,56 @@ End Class
 
 ''' <summary>Checks that the BI, sales-management and help-desk windows share (their code is alike).</summary>
 Friend Module PruebaVentanasGerenciales
+
+    ''' <summary>A control of the window (Friend, so not reached late-bound from here).</summary>
+    Private Function Miembro(f As Object, nombre As String) As Object
+        Return f.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f)
+    End Function
+
+    ''' <summary>A second company and the user's name as the sign-in leaves it, before a window opens.</summary>
+    Public Sub PrepararApertura()
+        Segunda_Empresa()
+        Global.TalneRia.Win.My.MySettings.Default.usuario_nombre = "USUARIO DE PRUEBA"
+    End Sub
+
+    ''' <summary>Title, combo rows, status bar and the company values that the window writes on open.</summary>
+    Public Sub ProbarApertura(f As Object, estado As String)
+        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
+        Assert.Equal({1, 2}, CType(Miembro(f, "cbEmpresa").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idempresa"))).ToArray())
+        For Each a In {("idempresa", "1"), ("codigo_empresa", "1"), ("direccion_empresa", "Av. Principal 100"), ("telefono_empresa", "01-4000000"),
+                       ("cabecera_reporte_empresa", "EMPRESA PRINCIPAL S.A."), ("ruc_empresa", "20100000001")}
+            Assert.Equal(a.Item2, Ajuste(a.Item1))
+        Next
+        Assert.Equal("USUARIO DE PRUEBA", Miembro(f, "gNombreUsuario").Caption)
+        Assert.Equal(estado, Miembro(f, "BarStaticItem1").Caption)
+    End Sub
+
+    ''' <summary>The window opened by a user with no group and no company of its own (the full list).</summary>
+    Public Sub ComoUsuarioSinGrupos(accion As Action)
+        Iniciar()
+        ConfigurationManager.AppSettings.Set("usuario_id", "99")
+        Try
+            accion()
+        Finally
+            ConfigurationManager.AppSettings.Set("usuario_id", "1")
+        End Try
+    End Sub
+
+    ''' <summary>With a tab open, the second company closes the tabs and takes the title and keys; the first comes back.</summary>
+    Public Sub ProbarCambioDeEmpresa(f As Object, pestana As BarItem, Optional enLaSegunda As Action = Nothing)
+        pestana.PerformClick()
+        Assert.NotEmpty(CType(f.MdiChildren, Form()).Where(Function(c) c.Visible))
+        Miembro(f, "comboEmpresa").EditValue = 2
+        Bombear()
+        Assert.Empty(CType(f.MdiChildren, Form()).Where(Function(c) c.Visible))
+        Assert.Equal("EMPRESA DOS", f.Text)
+        Assert.Equal("2", Ajuste("idempresa"))
+        Assert.Equal("2", Ajuste("codigo_empresa"))
+        enLaSegunda?.Invoke()
+        Miembro(f, "comboEmpresa").EditValue = 1
+        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
+        Assert.Equal("1", Ajuste("idempresa"))
+    End Sub
 
     ''' <summary>Cambio de Clave opens its dialog (closed here once shown); Buscar Actualización opens nothing outside ClickOnce.</summary>
     Public Sub BotonesDeUtilidades(f As Form, cambioClave As BarItem, actualizacion As BarItem)
