@@ -34,10 +34,8 @@ Public Class Main_Asistencia
 
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Permissions are applied before Inicio. If Inicio fails part-way, the ribbon entries are
+        ' Inicio applies the permissions first. If it fails part-way, the ribbon entries are
         ' still limited to what the user may explore.
-        valida_usuario()
-
         Inicio()
 
     End Sub
@@ -90,6 +88,7 @@ Public Class Main_Asistencia
 
     Public Sub Inicio()
         Try
+            valida_usuario()
 
             Dim afv As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
 

@@ -30,7 +30,6 @@ Public Class Main_Documento
     ''' Access-based visibility is settled before Inicio loads the companies and selects one.
     ''' </summary>
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.valida_usuario()
         Me.Inicio()
     End Sub
     Private Sub comboEmpresa_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboEmpresa.EditValueChanged
@@ -65,6 +64,7 @@ Public Class Main_Documento
     End Sub
     Public Sub Inicio()
         Try
+            valida_usuario()
             Dim info As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
 
             If My.Application.IsNetworkDeployed Then

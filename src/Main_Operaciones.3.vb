@@ -29,7 +29,6 @@ Partial Public Class Main_Operaciones
 
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Role-based visibility is applied before Inicio loads the company data.
-        Call valida_usuario()
         Inicio()
     End Sub
 
@@ -58,6 +57,7 @@ Partial Public Class Main_Operaciones
     End Sub
     Public Sub Inicio()
         Try
+            valida_usuario()
             Dim versionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
             ' The deployment version is appended only for network-deployed installs. Otherwise the
             ' caption stays as designed.

@@ -42,7 +42,7 @@ Public Class OperacionesTests
         Assert.Equal("01-4000000", Ajuste("telefono_empresa"))
         Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
         Assert.Equal("20100000001", Ajuste("ruc_empresa"))
-        Assert.Equal(0.18D, Decimal.Parse(Ajuste("igv").Replace(",", "."), Globalization.CultureInfo.InvariantCulture))
+        Assert.Equal(18D, Decimal.Parse(Ajuste("igv").Replace(",", "."), Globalization.CultureInfo.InvariantCulture))
         Assert.Equal("S", Ajuste("flag_tiene_pos"))
         Assert.Equal("N", Ajuste("flag_tiene_ticket"))
         Assert.Equal("N", Ajuste("flag_numerador_caja"))
