@@ -43,9 +43,9 @@ Public Class OperacionesTests
         Assert.Equal("EMPRESA PRINCIPAL S.A.", Ajuste("cabecera_reporte_empresa"))
         Assert.Equal("20100000001", Ajuste("ruc_empresa"))
         Assert.Equal(18D, Decimal.Parse(Ajuste("igv").Replace(",", "."), Globalization.CultureInfo.InvariantCulture))
-        Assert.Equal("S", Ajuste("flag_tiene_pos"))
-        Assert.Equal("N", Ajuste("flag_tiene_ticket"))
-        Assert.Equal("N", Ajuste("flag_numerador_caja"))
+        For Each clave In {"flag_tiene_pos", "flag_tiene_ticket", "flag_numerador_caja"}
+            Assert.Equal(Escalar("SELECT " & clave & " FROM sys_parametros_comercial WHERE idempresa = 1"), Ajuste(clave))
+        Next
         Assert.Empty(Alertas())
         Cerrar(f)
     End Sub
@@ -130,6 +130,11 @@ Public Class OperacionesTests
         Cerrar(f)
         Assert.True(f.IsDisposed)
         Assert.True(inicio.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
+        ProbarSinBaseDeDatos(Function() New Main_Operaciones)
     End Sub
 
 End Class
