@@ -109,7 +109,8 @@ Public Class InventariosTests
     <Fact>
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_los_datos()
         Segunda_Empresa()
-        Ejecutar("INSERT INTO inventarios_parametros (idempresa, flag_salidasinstock) SELECT 2, 'S' WHERE NOT EXISTS (SELECT 1 FROM inventarios_parametros WHERE idempresa = 2)")
+        Ejecutar("DELETE FROM inventarios_parametros WHERE idempresa = 2")
+        Ejecutar("INSERT INTO inventarios_parametros (idempresa, flag_salidasinstock) VALUES (2, 'S')")
         Dim f = Abrir()
         f.btnStock.PerformClick()
         Assert.Equal(1, Abiertas(f, "Stock"))
