@@ -45,7 +45,6 @@ fi
 for i in $(seq 60); do rabbitmqctl -q status >/dev/null 2>&1 && break; sleep 2; done
 rabbitmqctl -q await_startup >/dev/null
 
-export MONO_IOMAP=all
 if [ "$modo" = test ]; then
   dotnet build tests/TalneRia.Win.Tests -v q -nologo
   xvfb-run -a dotnet test tests/TalneRia.Win.Tests --no-build -v q -nologo

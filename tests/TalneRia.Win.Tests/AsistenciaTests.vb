@@ -40,6 +40,7 @@ Public Class AsistenciaTests
 
     <Fact>
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_los_datos()
+        Segunda_Empresa() ' before the load: the combo lists it
         Dim f = Abrir()
         CambiaDeEmpresa(f, f.comboEmpresa, f.btnDivision, "MantenimientoDivision")
         Cerrar(f)

@@ -36,6 +36,7 @@ Public Class DocumentoTests
 
     <Fact>
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_los_datos()
+        Segunda_Empresa() ' before the load: the combo lists it
         Dim f = Abrir()
         CambiaDeEmpresa(f, f.comboEmpresa, f.btnAlmacen, "Man_Almacen_Doc")
         Cerrar(f)

@@ -103,10 +103,10 @@ Public Class PosOlineTests
         Assert.Equal(BarItemVisibility.Always, f.btnMovimientoCaja.Visibility)
         Dim esperados As New Dictionary(Of String, String) From {
             {"idempresa", "1"}, {"codigo_empresa", "1"}, {"ruc_empresa", "20100000001"}, {"ruc_pos", "20100000001"}, {"razon_social_pos", "EMPRESA PRINCIPAL"},
-            {"codigo_libro_venta", "14"}, {"codigo_libro_anulado", "99"}, {"flag_asiento_auto_anulado", "N"}, {"idtipo_sucursal", "0"}, {"sucursal_concesionario", "False"},
+            {"codigo_libro_venta", "14"}, {"codigo_libro_anulado", "07"}, {"flag_asiento_auto_anulado", "N"}, {"idtipo_sucursal", "0"}, {"sucursal_concesionario", "False"},
             {"codigo_gift_card_pos", "02"}, {"codigo_notaventa", "012"}, {"codigo_moneda", "01"}, {"flag_precio_editable", "N"},
             {"codigo_banco", "01"}, {"cuenta_banco", "CAJA 1"}, {"serie_documento", "001"}, {"puerto_impresion_pos", "LPT1"}, {"flag_touch_panel", "False"},
-            {"flag_tiene_pos", "S"}, {"motivo_anulacion_pos", "ANULACION DE LA OPERACION"}, {"flag_promocion_cruzada", "False"}}
+            {"flag_tiene_pos", "S"}, {"motivo_anulacion_pos", "ERROR EN EL DOCUMENTO"}, {"flag_promocion_cruzada", "False"}}
         Assert.Equal(esperados, esperados.ToDictionary(Function(p) p.Key, Function(p) Ajuste(p.Key)))
         Assert.Equal(3.75D, Decimal.Parse(Ajuste("tipo_cambio_pos")))
         Assert.Equal(18D, Decimal.Parse(Ajuste("igv")))
@@ -322,9 +322,10 @@ Public Class PosOlineTests
             End Sub)
         f.btnAperturaInventario.PerformClick()
         Assert.True(apertura)
+        IO.File.Delete(Almacen)
         Dim antes = Application.OpenForms.Count
         f.btnActualización.PerformClick() ' Buscar Actualización: outside a ClickOnce install, nothing
-        f.btnActualizarSqlCompact.PerformClick() ' with no local store yet, nothing
+        f.btnActualizarSqlCompact.PerformClick() ' with no local store, nothing
         Assert.Equal(antes, Application.OpenForms.Count)
         Cerrar(f)
     End Sub

@@ -41,6 +41,7 @@ Public Class ProduccionTests
 
     <Fact>
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_los_datos()
+        Segunda_Empresa() ' before the load: the combo lists it
         Dim f = Abrir()
         CambiaDeEmpresa(f, f.comboEmpresa, f.btnMarcas, "Man_Marca", DatosDeEmpresa(f.comboEmpresa))
         Cerrar(f)
@@ -115,7 +116,6 @@ Friend Module VentanaDeModulo
     ''' both company keys follow, and the window's own values are checked by datos.
     ''' </summary>
     Sub CambiaDeEmpresa(f As Form, combo As BarEditItem, boton As BarItem, pantalla As String, Optional datos As Action(Of Integer) = Nothing)
-        Segunda_Empresa()
         boton.PerformClick()
         Assert.Equal(1, Abiertas(f, pantalla))
         For Each n In {2, 1}
