@@ -85,7 +85,6 @@ Partial Public Class Main_Comercial
 
     End Sub
     Private Sub Main_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
-        valida_usuario()
 
         Inicio()
     End Sub

@@ -12,6 +12,7 @@ Partial Public Class Main_Comercial
     Private TC_Venta As Decimal
     Public Sub Inicio()
         Try
+            valida_usuario()
             ' This runs first so that Tipo_Cambio_Comercial and TC_Venta hold the latest stored
             ' rates before Tipo_Cambio uses them as fallbacks.
             TipoCambioCero()

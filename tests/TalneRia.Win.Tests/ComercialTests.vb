@@ -181,13 +181,13 @@ Public Class ComercialTests
             f.comboEmpresa.EditValue = 2
             Bombear()
             Assert.Equal({"Cajas"}, f.MdiChildren.Where(Function(c) c.Visible).Select(Function(c) c.Name).ToArray())
-            Assert.Equal("EMPRESA DOS", f.Text)
+            Assert.StartsWith("EMPRESA DOS", f.Text) ' the open tab adds " - [Cajas]"
             For Each e In {({"idempresa", "2"}), ({"codigo_empresa", "2"}), ({"direccion_empresa", "Jr. Dos 200"}), ({"ruc_empresa", "20200000002"}),
                            ({"RucEmisor", "20200000002"}), ({"RazonSocialEmisor", "EMPRESA DOS"}), ({"IsFacElectronica", "1"}), ({"idtipo_sucursal", "2"})}
                 Assert.True(e(1) = Ajuste(e(0)), e(0) & ": " & Ajuste(e(0)))
             Next
             f.comboEmpresa.EditValue = 1
-            Assert.Equal("EMPRESA PRINCIPAL", f.Text)
+            Assert.StartsWith("EMPRESA PRINCIPAL", f.Text)
             Assert.Equal("20100000001", Ajuste("ruc_empresa"))
         Finally
             Ejecutar("UPDATE m_sucursales SET flag_factura_electronica = '0', tipo_sucursal = 0 WHERE idsucursal = 1")
