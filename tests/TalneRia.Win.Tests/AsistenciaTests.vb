@@ -68,4 +68,9 @@ Public Class AsistenciaTests
         CierraConPregunta(Abrir())
     End Sub
 
+    <Fact>
+    Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
+        SinBaseDeDatosAvisa(Of Main_Asistencia)()
+    End Sub
+
 End Class

@@ -96,12 +96,12 @@ Public Class BusinessIntelligenceTests
 
     <Fact>
     Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio()
-        ProbarCierre(Abrir())
+        CierraConPregunta(Abrir())
     End Sub
 
     <Fact>
     Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
-        ProbarSinBaseDeDatos(Function() New Main_BusinessIntelligence)
+        SinBaseDeDatosAvisa(Of Main_BusinessIntelligence)()
     End Sub
 
 End Class

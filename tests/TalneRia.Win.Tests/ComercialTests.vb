@@ -271,27 +271,12 @@ Public Class ComercialTests
 
     <Fact>
     Public Sub Cerrar_pregunta_No_la_deja_y_Si_vuelve_a_Main_Inicio()
-        Dim f = Abrir()
-        Responder("Salir", "No")
-        f.Close()
-        Assert.True(f.Visible AndAlso Not Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio.Visible)
-        Cerrar(f)
-        Assert.True(f.IsDisposed AndAlso Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio.Visible)
+        CierraConPregunta(Abrir())
     End Sub
 
     <Fact>
     Public Sub Sin_base_de_datos_el_aviso_lleva_el_error()
-        Iniciar()
-        Dim f As Main_Comercial = Nothing
-        SinBaseDeDatos(Sub()
-                           f = New Main_Comercial
-                           f.Show()
-                           Bombear()
-                       End Sub)
-        Assert.True(f.Visible)
-        Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", Alertas())
-        Assert.Contains(Alertas(), Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
-        Cerrar(f)
+        SinBaseDeDatosAvisa(Of Main_Comercial)()
     End Sub
 
 End Class

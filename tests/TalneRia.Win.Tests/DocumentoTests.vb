@@ -58,4 +58,9 @@ Public Class DocumentoTests
         CierraConPregunta(Abrir())
     End Sub
 
+    <Fact>
+    Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
+        SinBaseDeDatosAvisa(Of Main_Documento)()
+    End Sub
+
 End Class

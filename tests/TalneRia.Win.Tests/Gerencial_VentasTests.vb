@@ -92,12 +92,12 @@ Public Class Gerencial_VentasTests
 
     <Fact>
     Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio()
-        ProbarCierre(Abrir())
+        CierraConPregunta(Abrir())
     End Sub
 
     <Fact>
     Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
-        ProbarSinBaseDeDatos(Function() New Main_Gerencial_Ventas)
+        SinBaseDeDatosAvisa(Of Main_Gerencial_Ventas)()
     End Sub
 
 End Class

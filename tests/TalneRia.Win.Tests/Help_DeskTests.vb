@@ -109,12 +109,12 @@ Public Class Help_DeskTests
 
     <Fact>
     Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio()
-        ProbarCierre(Abrir())
+        CierraConPregunta(Abrir())
     End Sub
 
     <Fact>
     Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
-        ProbarSinBaseDeDatos(Function() New Main_Help_Desk)
+        SinBaseDeDatosAvisa(Of Main_Help_Desk)()
     End Sub
 
 End Class
@@ -190,32 +190,6 @@ Friend Module PruebaVentanasGerenciales
         Dim antes = Application.OpenForms.Count
         actualizacion.PerformClick()
         Assert.Equal(antes, Application.OpenForms.Count)
-    End Sub
-
-    Public Sub ProbarCierre(f As Form)
-        Dim inicio = Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio
-        Assert.False(inicio.Visible)
-        Responder("Salir", "No")
-        f.Close()
-        Assert.True(f.Visible)
-        Cerrar(f)
-        Assert.True(f.IsDisposed)
-        Assert.True(inicio.Visible)
-    End Sub
-
-    Public Sub ProbarSinBaseDeDatos(crear As Func(Of Form))
-        Iniciar()
-        SinBaseDeDatos(
-            Sub()
-                Dim f = crear()
-                f.Show()
-                Bombear()
-                Assert.True(f.Visible)
-                Dim avisos = Alertas()
-                Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", avisos)
-                Assert.Contains(avisos, Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
-                Cerrar(f)
-            End Sub)
     End Sub
 
 End Module

@@ -110,40 +110,12 @@ Public Class Inventarios_ExternoTests
 
     <Fact>
     Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio_desde_externo()
-        Cerrar_pregunta_y_vuelve(Abrir())
+        CierraConPregunta(Abrir())
     End Sub
 
     <Fact>
     Public Sub Sin_base_de_datos_el_externo_avisa_y_queda()
-        Sin_base_avisa_y_queda(Function() New Main_Inventarios_Externo)
-    End Sub
-
-    ''' <summary>No keeps the window; Yes closes it and Main_Inicio shows again.</summary>
-    Friend Shared Sub Cerrar_pregunta_y_vuelve(f As Form)
-        Dim inicio = Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio
-        Assert.False(inicio.Visible)
-        Responder("Salir", "No")
-        f.Close()
-        Assert.True(f.Visible)
-        Cerrar(f)
-        Assert.True(f.IsDisposed)
-        Assert.True(inicio.Visible)
-    End Sub
-
-    ''' <summary>With the database down, the window opens and its alert carries the error.</summary>
-    Friend Shared Sub Sin_base_avisa_y_queda(crear As Func(Of Form))
-        Iniciar()
-        SinBaseDeDatos(
-            Sub()
-                Dim f = crear()
-                f.Show()
-                Bombear()
-                Assert.True(f.Visible)
-                Dim avisos = Alertas()
-                Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", avisos)
-                Assert.Contains(avisos, Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
-                Cerrar(f)
-            End Sub)
+        SinBaseDeDatosAvisa(Of Main_Inventarios_Externo)()
     End Sub
 
 End Class

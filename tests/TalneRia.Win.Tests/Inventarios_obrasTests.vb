@@ -124,12 +124,12 @@ Public Class Inventarios_obrasTests
 
     <Fact>
     Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio_desde_obras()
-        Inventarios_ExternoTests.Cerrar_pregunta_y_vuelve(Abrir())
+        CierraConPregunta(Abrir())
     End Sub
 
     <Fact>
     Public Sub Sin_base_de_datos_obras_avisa_y_queda()
-        Inventarios_ExternoTests.Sin_base_avisa_y_queda(Function() New Main_Inventarios_obras)
+        SinBaseDeDatosAvisa(Of Main_Inventarios_obras)()
     End Sub
 
 End Class

@@ -121,20 +121,12 @@ Public Class OperacionesTests
 
     <Fact>
     Public Sub Cerrar_pregunta_y_vuelve_a_Main_Inicio()
-        Dim f = Abrir()
-        Dim inicio = Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio
-        Assert.False(inicio.Visible)
-        Responder("Salir", "No")
-        f.Close()
-        Assert.True(f.Visible)
-        Cerrar(f)
-        Assert.True(f.IsDisposed)
-        Assert.True(inicio.Visible)
+        CierraConPregunta(Abrir())
     End Sub
 
     <Fact>
     Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
-        ProbarSinBaseDeDatos(Function() New Main_Operaciones)
+        SinBaseDeDatosAvisa(Of Main_Operaciones)()
     End Sub
 
 End Class

@@ -346,18 +346,7 @@ Public Class PosOlineTests
 
     <Fact>
     Public Sub Sin_base_de_datos_avisa_y_la_ventana_queda()
-        Iniciar()
-        SinBaseDeDatos(
-            Sub()
-                Dim f As New Main_Pos_Oline
-                f.Show()
-                Bombear()
-                Assert.True(f.Visible)
-                Dim avisos = Alertas()
-                Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", avisos)
-                Assert.Contains(avisos, Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
-                Cerrar(f)
-            End Sub)
+        SinBaseDeDatosAvisa(Of Main_Pos_Oline)()
     End Sub
 
 End Class

@@ -176,33 +176,4 @@ Friend Module VentanaDeModulo
         End Try
     End Sub
 
-    ''' <summary>No keeps the window; Yes closes it and Main_Inicio shows again.</summary>
-    Sub CierraConPregunta(f As Form)
-        Dim inicio = Global.TalneRia.Win.My.MyProject.Forms.Main_Inicio
-        Assert.False(inicio.Visible)
-        Responder("Salir", "No")
-        f.Close()
-        Assert.True(f.Visible)
-        Cerrar(f)
-        Assert.True(f.IsDisposed)
-        Assert.True(inicio.Visible)
-    End Sub
-
-    ''' <summary>With the database down the window opens and its alert carries the error.</summary>
-    Sub SinBaseDeDatosAvisa(Of T As {Form, New})()
-        Iniciar()
-        Dim f As T = Nothing
-        SinBaseDeDatos(
-            Sub()
-                f = New T
-                f.Show()
-                Bombear()
-                Assert.True(f.Visible)
-                Dim avisos = Alertas()
-                Assert.Contains("Comuniquese con el Departamento de Soporte Tecnico del Sistema", avisos)
-                Assert.Contains(avisos, Function(a) a.Contains("127.0.0.1") OrElse a.Contains("connect") OrElse a.Contains("Connection"))
-            End Sub)
-        Cerrar(f) ' with the database back: Produccion reads the permissions again when it closes
-    End Sub
-
 End Module
