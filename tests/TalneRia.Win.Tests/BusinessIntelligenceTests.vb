@@ -73,7 +73,7 @@ Public Class BusinessIntelligenceTests
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_la_empresa()
         Segunda_Empresa()
         Dim f = Abrir()
-        ProbarCambioDeEmpresa(f, f.btnDMVentas)
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnDMVentas, "DMVentas")
         Cerrar(f)
     End Sub
 

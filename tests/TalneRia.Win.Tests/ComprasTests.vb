@@ -67,20 +67,17 @@ Public Class ComprasTests
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_los_datos()
         Parametros_Segunda_Empresa()
         Dim f = Abrir()
-        f.btnAlmacen.PerformClick()
-        Assert.Equal(1, Abiertas(f, "Man_Almacen"))
-        f.comboEmpresa.EditValue = 2
-        Bombear()
-        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        Assert.Equal({"2", "2", "Jr. Dos 200", "20200000002", "S"}, {Ajuste("idempresa"), Ajuste("codigo_empresa"), Ajuste("direccion_empresa"), Ajuste("ruc_empresa"), Ajuste("Agente_retencion")})
-        Assert.Equal({"S", "2026-03-31", "S", "5"}, Bloqueo())
-        Assert.Equal(Color.FromArgb(-65536), f.comboEmpresa.Edit.Appearance.BackColor)
-        f.comboEmpresa.EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
-        Assert.Equal("N", Ajuste("flag_bloquear_periodo"))
-        Assert.Equal(Color.White, f.comboEmpresa.Edit.Appearance.BackColor)
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnAlmacen, "Man_Almacen",
+            Sub(n)
+                Assert.Equal({"Av. Principal 100", "Jr. Dos 200"}(n - 1), Ajuste("direccion_empresa"))
+                Assert.Equal({Color.White, Color.FromArgb(-65536)}(n - 1), f.comboEmpresa.Edit.Appearance.BackColor)
+                If n = 1 Then
+                    Assert.Equal("N", Ajuste("flag_bloquear_periodo"))
+                Else
+                    Assert.Equal({"20200000002", "S"}, {Ajuste("ruc_empresa"), Ajuste("Agente_retencion")})
+                    Assert.Equal({"S", "2026-03-31", "S", "5"}, Bloqueo())
+                End If
+            End Sub)
         Assert.Empty(Alertas())
         Cerrar(f)
     End Sub

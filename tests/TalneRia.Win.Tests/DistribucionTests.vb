@@ -72,16 +72,7 @@ Public Class DistribucionTests
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_la_empresa()
         Segunda_Empresa()
         Dim f = Abrir()
-        f.btnClienes.PerformClick()
-        Assert.Equal(1, Abiertas(f, "Clientes"))
-        f.comboEmpresa.EditValue = 2
-        Bombear()
-        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        Assert.Equal({"2", "2"}, {Ajuste("idempresa"), Ajuste("codigo_empresa")})
-        f.comboEmpresa.EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal({"1", "1"}, {Ajuste("idempresa"), Ajuste("codigo_empresa")})
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnClienes, "Clientes")
         Assert.Empty(Alertas())
         Cerrar(f)
     End Sub

@@ -56,7 +56,7 @@ Public Class Gerencial_VentasTests
         Segunda_Empresa()
         Dim f = Abrir()
         f.btnAnalisisVenta2.PerformClick()
-        ProbarCambioDeEmpresa(f, f.btnCostoVentas)
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnCostoVentas, "CostoVentas")
         Cerrar(f)
     End Sub
 

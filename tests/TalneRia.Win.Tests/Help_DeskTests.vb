@@ -37,15 +37,14 @@ Public Class Help_DeskTests
         Segunda_Empresa()
         Ejecutar("UPDATE empresas SET flag_agente_retencion = 'S' WHERE idempresa = 2")
         Dim f = Abrir()
-        ProbarCambioDeEmpresa(f, f.btnBuscarVentas,
-            Sub()
-                Assert.Equal("Jr. Dos 200", Ajuste("direccion_empresa"))
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnBuscarVentas, "BuscarDocumentosVentas",
+            Sub(n)
+                Assert.Equal({"Av. Principal 100", "Jr. Dos 200"}(n - 1), Ajuste("direccion_empresa"))
+                Assert.Equal({Color.White, Color.FromArgb(-65536)}(n - 1), f.comboEmpresa.Edit.Appearance.BackColor)
+                If n = 1 Then Exit Sub
                 Assert.Equal("20200000002", Ajuste("ruc_empresa"))
                 Assert.Equal("S", Ajuste("agente_retencion"))
-                Assert.Equal(Color.FromArgb(-65536), f.comboEmpresa.Edit.Appearance.BackColor)
             End Sub)
-        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
-        Assert.Equal(Color.White, f.comboEmpresa.Edit.Appearance.BackColor)
         Cerrar(f)
     End Sub
 
@@ -154,22 +153,6 @@ Friend Module PruebaVentanasGerenciales
         Finally
             ConfigurationManager.AppSettings.Set("usuario_id", "1")
         End Try
-    End Sub
-
-    ''' <summary>With a tab open, the second company closes the tabs and takes the title and keys; the first comes back.</summary>
-    Public Sub ProbarCambioDeEmpresa(f As Object, pestana As BarItem, Optional enLaSegunda As Action = Nothing)
-        pestana.PerformClick()
-        Assert.NotEmpty(CType(f.MdiChildren, Form()).Where(Function(c) c.Visible))
-        Miembro(f, "comboEmpresa").EditValue = 2
-        Bombear()
-        Assert.Empty(CType(f.MdiChildren, Form()).Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        Assert.Equal("2", Ajuste("idempresa"))
-        Assert.Equal("2", Ajuste("codigo_empresa"))
-        enLaSegunda?.Invoke()
-        Miembro(f, "comboEmpresa").EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal("1", Ajuste("idempresa"))
     End Sub
 
     ''' <summary>Cambio de Clave opens its dialog (closed here once shown); Buscar Actualización opens nothing outside ClickOnce.</summary>

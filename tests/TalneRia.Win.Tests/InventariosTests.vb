@@ -112,20 +112,15 @@ Public Class InventariosTests
         Ejecutar("DELETE FROM inventarios_parametros WHERE idempresa = 2")
         Ejecutar("INSERT INTO inventarios_parametros (idempresa, flag_salidasinstock) VALUES (2, 'S')")
         Dim f = Abrir()
-        f.btnStock.PerformClick()
-        Assert.Equal(1, Abiertas(f, "Stock"))
-        f.comboEmpresa.EditValue = 2
-        Bombear()
-        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        For Each p In {"codigo_empresa=2", "idempresa=2", "grupofaro_empresa=EMPRESA DOS", "direccion_empresa=Jr. Dos 200", "ruc_empresa=20200000002", "flag_salidaSinStock=S"}
-            Assert.Equal(p, p.Split("="c)(0) & "=" & Ajuste(p.Split("="c)(0)))
-        Next
-        Assert.Equal(Color.FromArgb(-65536), f.comboEmpresa.Edit.Appearance.BackColor)
-        f.comboEmpresa.EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal("N", Ajuste("flag_salidaSinStock"))
-        Assert.Equal(Color.White, f.comboEmpresa.Edit.Appearance.BackColor)
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnStock, "Stock",
+            Sub(n)
+                Assert.Equal({"N", "S"}(n - 1), Ajuste("flag_salidaSinStock"))
+                Assert.Equal({Color.White, Color.FromArgb(-65536)}(n - 1), f.comboEmpresa.Edit.Appearance.BackColor)
+                If n = 1 Then Exit Sub
+                For Each p In {"grupofaro_empresa=EMPRESA DOS", "direccion_empresa=Jr. Dos 200", "ruc_empresa=20200000002"}
+                    Assert.Equal(p, p.Split("="c)(0) & "=" & Ajuste(p.Split("="c)(0)))
+                Next
+            End Sub)
         Assert.Empty(Alertas())
         Cerrar(f)
     End Sub

@@ -46,23 +46,13 @@ Public Class Inventarios_ExternoTests
         Segunda_Empresa()
         Ejecutar("UPDATE empresas SET flag_agente_retencion = 'S' WHERE idempresa = 2")
         Dim f = Abrir()
-        f.btnGuiasRemision.PerformClick()
-        Assert.Equal(1, Abiertas(f, "GuiaRemision"))
-        f.comboEmpresa.EditValue = 2
-        Bombear()
-        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        Assert.Equal("2", Ajuste("idempresa"))
-        Assert.Equal("2", Ajuste("codigo_empresa"))
-        Assert.Equal("Jr. Dos 200", Ajuste("direccion_empresa"))
-        Assert.Equal("20200000002", Ajuste("ruc_empresa"))
-        Assert.Equal("S", Ajuste("Agente_retencion"))
-        Assert.Equal(Color.FromArgb(-65536), f.comboEmpresa.Edit.Appearance.BackColor)
-        f.comboEmpresa.EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
-        Assert.Null(Ajuste("Agente_retencion"))
-        Assert.Equal(Color.White, f.comboEmpresa.Edit.Appearance.BackColor)
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnGuiasRemision, "GuiaRemision",
+            Sub(n)
+                Assert.Equal({"Av. Principal 100", "Jr. Dos 200"}(n - 1), Ajuste("direccion_empresa"))
+                Assert.Equal({Nothing, "S"}(n - 1), Ajuste("Agente_retencion"))
+                Assert.Equal({Color.White, Color.FromArgb(-65536)}(n - 1), f.comboEmpresa.Edit.Appearance.BackColor)
+                If n = 2 Then Assert.Equal("20200000002", Ajuste("ruc_empresa"))
+            End Sub)
         Cerrar(f)
     End Sub
 

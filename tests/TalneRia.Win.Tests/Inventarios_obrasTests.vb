@@ -49,17 +49,7 @@ Public Class Inventarios_obrasTests
     Public Sub Cambiar_de_empresa_en_obras_cierra_las_pestanas_y_cambia_la_empresa()
         Segunda_Empresa()
         Dim f = Abrir()
-        f.btnStock.PerformClick()
-        Assert.Equal(1, Abiertas(f, "Stock"))
-        f.comboEmpresa.EditValue = 2
-        Bombear()
-        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        Assert.Equal("2", Ajuste("codigo_empresa"))
-        Assert.Equal("2", Ajuste("idempresa"))
-        f.comboEmpresa.EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal("1", Ajuste("idempresa"))
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnStock, "Stock")
         Cerrar(f)
     End Sub
 

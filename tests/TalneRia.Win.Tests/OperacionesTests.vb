@@ -69,19 +69,11 @@ Public Class OperacionesTests
         Iniciar()
         Segunda_Empresa()
         Dim f = Abrir()
-        f.btnTipoIncidencias.PerformClick()
-        Assert.Equal(1, Abiertas(f, "Man_Incidentes"))
-        f.comboEmpresa.EditValue = 2
-        Bombear()
-        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        Assert.Equal("2", Ajuste("idempresa"))
-        Assert.Equal("2", Ajuste("codigo_empresa"))
-        Assert.Equal("Jr. Dos 200", Ajuste("direccion_empresa"))
-        Assert.Equal("20200000002", Ajuste("ruc_empresa"))
-        f.comboEmpresa.EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal("Av. Principal 100", Ajuste("direccion_empresa"))
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnTipoIncidencias, "Man_Incidentes",
+            Sub(n)
+                Assert.Equal({"Av. Principal 100", "Jr. Dos 200"}(n - 1), Ajuste("direccion_empresa"))
+                If n = 2 Then Assert.Equal("20200000002", Ajuste("ruc_empresa"))
+            End Sub)
         Cerrar(f)
     End Sub
 

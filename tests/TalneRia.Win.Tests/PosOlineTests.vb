@@ -260,17 +260,11 @@ Public Class PosOlineTests
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_recarga_sus_ajustes()
         Segunda_Empresa()
         Dim f = Abrir()
-        f.btnMovimientoCaja.PerformClick()
-        Assert.Equal(1, Abiertas(f, "Con_Movimiento_Cuenta_Banco"))
-        f.comboEmpresa.EditValue = 2
-        Bombear()
-        Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-        Assert.Equal("EMPRESA DOS", f.Text)
-        Assert.Equal({"2", "2", "20200000002", "20200000002", "EMPRESA DOS", "Jr. Dos 200"},
-                     {"idempresa", "codigo_empresa", "ruc_empresa", "ruc_pos", "razon_social_pos", "direccion_empresa"}.Select(Function(k) Ajuste(k)))
-        f.comboEmpresa.EditValue = 1
-        Assert.Equal("EMPRESA PRINCIPAL", f.Text)
-        Assert.Equal("20100000001", Ajuste("ruc_pos"))
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnMovimientoCaja, "Con_Movimiento_Cuenta_Banco",
+            Sub(n)
+                Assert.Equal({"20100000001", "20200000002"}(n - 1), Ajuste("ruc_pos"))
+                If n = 2 Then Assert.Equal({"20200000002", "EMPRESA DOS", "Jr. Dos 200"}, {"ruc_empresa", "razon_social_pos", "direccion_empresa"}.Select(Function(k) Ajuste(k)))
+            End Sub)
         Cerrar(f)
     End Sub
 

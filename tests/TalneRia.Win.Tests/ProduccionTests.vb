@@ -111,24 +111,6 @@ Friend Module VentanaDeModulo
                End Sub
     End Function
 
-    ''' <summary>
-    ''' With a tab open, picks the second company and then the first: the tabs close, the title and
-    ''' both company keys follow, and the window's own values are checked by datos.
-    ''' </summary>
-    Sub CambiaDeEmpresa(f As Form, combo As BarEditItem, boton As BarItem, pantalla As String, Optional datos As Action(Of Integer) = Nothing)
-        boton.PerformClick()
-        Assert.Equal(1, Abiertas(f, pantalla))
-        For Each n In {2, 1}
-            combo.EditValue = n
-            Bombear()
-            Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
-            Assert.Equal({"EMPRESA PRINCIPAL", "EMPRESA DOS"}(n - 1), f.Text)
-            Assert.Equal(CStr(n), Ajuste("idempresa"))
-            Assert.Equal(CStr(n), Ajuste("codigo_empresa"))
-            datos?.Invoke(n)
-        Next
-    End Sub
-
     ''' <summary>Each item opens its screen once, as a tab carrying that Tag, however often it is clicked.</summary>
     Sub UnaPestanaPorTag(f As Form, botones As Dictionary(Of BarItem, String()))
         For Each p In botones

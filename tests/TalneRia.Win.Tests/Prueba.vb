@@ -147,4 +147,22 @@ Public Module Prueba
         Cerrar(f) ' with the database back (Produccion reads the permissions again when it closes)
     End Sub
 
+    ''' <summary>
+    ''' With a tab open, picks the second company and then the first: the tabs close, the title and
+    ''' both company keys follow, and the window's own values are checked by datos.
+    ''' </summary>
+    Public Sub CambiaDeEmpresa(f As Form, combo As DevExpress.XtraBars.BarEditItem, boton As DevExpress.XtraBars.BarItem, pantalla As String, Optional datos As Action(Of Integer) = Nothing)
+        boton.PerformClick()
+        Assert.Equal(1, Abiertas(f, pantalla))
+        For Each n In {2, 1}
+            combo.EditValue = n
+            Bombear()
+            Assert.Empty(f.MdiChildren.Where(Function(c) c.Visible))
+            Assert.Equal({"EMPRESA PRINCIPAL", "EMPRESA DOS"}(n - 1), f.Text)
+            Assert.Equal(CStr(n), Ajuste("idempresa"))
+            Assert.Equal(CStr(n), Ajuste("codigo_empresa"))
+            datos?.Invoke(n)
+        Next
+    End Sub
+
 End Module
