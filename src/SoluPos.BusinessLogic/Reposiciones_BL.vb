@@ -27,7 +27,7 @@ Public Class Reposiciones_BL
     End Sub
 
     ''' <summary>Runs one statement on the local store (made with its folder and table when missing) with @p0.. values.</summary>
-    Private Shared Function Local(sql As String, ParamArray valores() As Object) As DataTable
+    Friend Shared Function Local(sql As String, ParamArray valores() As Object) As DataTable
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(IO.Path.GetFullPath(AlmacenLocal)))
         Using cn = DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
             cn.ConnectionString = "Data Source=" & AlmacenLocal

@@ -1,5 +1,4 @@
 Imports System.Configuration
-Imports System.Data.Common
 Imports System.Reflection
 Imports DevExpress.XtraBars
 Imports Mantenimientos.Win
@@ -65,23 +64,7 @@ Public Class PosOlineTests
 
     ''' <summary>Runs one statement on the local store (made first when missing).</summary>
     Private Shared Function Local(sql As String, ParamArray valores() As Object) As DataTable
-        SoluPos.BusinessLogic.Reposiciones_BL.TraerDataSqlCompact("NO")
-        Using cn = DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
-            cn.ConnectionString = "Data Source=" & Almacen
-            cn.Open()
-            Using cmd = cn.CreateCommand()
-                cmd.CommandText = sql
-                For i = 0 To valores.Length - 1
-                    Dim p = cmd.CreateParameter()
-                    p.ParameterName = "@p" & i
-                    p.Value = valores(i)
-                    cmd.Parameters.Add(p)
-                Next
-                Dim t As New DataTable
-                t.Load(cmd.ExecuteReader())
-                Return t
-            End Using
-        End Using
+        Return SoluPos.BusinessLogic.Reposiciones_BL.Local(sql, valores)
     End Function
 
     <Fact>
