@@ -20,8 +20,12 @@ fi
 
 # PostgreSQL
 version=$(ls /etc/postgresql | sort -n | tail -1)
+# A server ended without a stop (as a machine's processes end before CI) leaves its socket lock behind;
+# when another process of postgres's holds the number in it, the start refuses. No server answers here: drop it.
+su postgres -c "pg_isready -q" || rm -f /var/run/postgresql/.s.PGSQL.*.lock
 pg_ctlcluster "$version" main start 2>/dev/null || true
-until su postgres -c "pg_isready -q"; do sleep 1; done
+for i in $(seq 60); do su postgres -c "pg_isready -q" && break; sleep 1; done
+su postgres -c "pg_isready -q" || { echo "PostgreSQL did not start" >&2; exit 1; }
 db=talneria; [ "$modo" = test ] && db=talneria_test
 su postgres -c "psql -q -v ON_ERROR_STOP=1" <<SQL
 DO \$\$ BEGIN
