@@ -64,16 +64,11 @@ Public Class Gerencial_VentasTests
     Public Sub Cada_boton_abre_su_pantalla_con_sus_valores()
         Dim f = Abrir()
         ' One tab by Tag: a second click brings the first one forward.
-        Dim unicas = {(f.btnAnalisisVenta2, "AnalisisVentas", "AnalisisVentas"), (f.btnVentaVendedor2, "VentasVendedor", "VentasVendedor"),
-                      (f.btnRankingCliente2, "RankingClientes", "RankingClientes"), (f.btnMovimientoCaja, "Con_Movimiento_Cuenta_Banco", "Con_Movimiento_Cuenta_Banco"),
-                      (f.btnAnalisisMovimiento, "AnalisisMovimientos", "AnalisisMovimientos"), (f.btnAnalisisStock, "AnalisisStock", "AnalisisStock"),
-                      (f.btnStockFecha, "StockFecha", "StockFechaCosto")}
-        For Each p In unicas
-            p.Item1.PerformClick()
-            p.Item1.PerformClick()
-            Assert.Equal(1, Abiertas(f, p.Item2))
-            Assert.Equal(p.Item3, CStr(f.MdiChildren.First(Function(c) c.GetType().Name = p.Item2).Tag))
-        Next
+        UnaPestanaPorTag(f, New Dictionary(Of BarItem, String()) From {
+            {f.btnAnalisisVenta2, {"AnalisisVentas", "AnalisisVentas"}}, {f.btnVentaVendedor2, {"VentasVendedor", "VentasVendedor"}},
+            {f.btnRankingCliente2, {"RankingClientes", "RankingClientes"}}, {f.btnMovimientoCaja, {"Con_Movimiento_Cuenta_Banco", "Con_Movimiento_Cuenta_Banco"}},
+            {f.btnAnalisisMovimiento, {"AnalisisMovimientos", "AnalisisMovimientos"}}, {f.btnAnalisisStock, {"AnalisisStock", "AnalisisStock"}},
+            {f.btnStockFecha, {"StockFecha", "StockFechaCosto"}}})
         Assert.Equal(CInt(General.eModulo.Gerencial), f.MdiChildren.OfType(Of Mantenimientos.Win.AnalisisVentas).Single().Idmodulo)
         Dim stock = f.MdiChildren.OfType(Of Mantenimientos.Win.StockFecha).Single()
         Assert.True(stock.Costos)

@@ -157,19 +157,7 @@ Friend Module PruebaVentanasGerenciales
 
     ''' <summary>Cambio de Clave opens its dialog (closed here once shown); Buscar Actualización opens nothing outside ClickOnce.</summary>
     Public Sub BotonesDeUtilidades(f As Form, cambioClave As BarItem, actualizacion As BarItem)
-        Dim visto = False
-        Dim reloj As New Timer With {.Interval = 100}
-        AddHandler reloj.Tick,
-            Sub()
-                Dim d = Application.OpenForms.OfType(Of Mantenimientos.Win.CambioClave).FirstOrDefault(Function(x) x.Visible)
-                If d Is Nothing Then Exit Sub
-                reloj.Stop()
-                visto = True
-                d.Close()
-            End Sub
-        reloj.Start()
-        cambioClave.PerformClick()
-        Assert.True(visto)
+        Assert.Equal("CambioClave", Dialogo(cambioClave))
         Dim antes = Application.OpenForms.Count
         actualizacion.PerformClick()
         Assert.Equal(antes, Application.OpenForms.Count)
