@@ -93,10 +93,17 @@ Public Class ActualizarBDTests
     <Fact>
     Public Sub Cerrar_durante_la_pasada_pregunta_y_No_la_deja_abierta()
         Iniciar()
-        Dim f = Iniciar_Pasada("CAMPOS", "Sí")
-        Responder("Salir", "No")
-        f.Close()
-        Assert.True(f.Visible)
+        ' A lock on the pass's first table keeps the worker busy until the answer is given.
+        Dim f As Actualizar_BD
+        Using bloqueo As New Npgsql.NpgsqlConnection(CadenaPrueba)
+            bloqueo.Open()
+            Dim tx = bloqueo.BeginTransaction()
+            Call New Npgsql.NpgsqlCommand("LOCK TABLE cabecera_documento_caja IN ACCESS EXCLUSIVE MODE", bloqueo, tx).ExecuteNonQuery()
+            f = Iniciar_Pasada("CAMPOS", "Sí")
+            Responder("Salir", "No")
+            f.Close()
+            Assert.True(f.Visible)
+        End Using
         Esperar(Function() f.IsDisposed, 600)
         Assert.Contains(Exito, Alertas())
     End Sub
