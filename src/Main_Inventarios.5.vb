@@ -287,7 +287,7 @@ Partial Public Class Main_Inventarios
         Util.launchRibbon(Me, Frm_Re)
     End Sub
 
-    Private Sub btnGenerarAnulados_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnGenerarAnulados_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGenerarAnulados.ItemClick
 
     End Sub
 
