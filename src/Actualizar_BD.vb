@@ -33,9 +33,10 @@ Public Class Actualizar_BD
                             MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
                 ' CancelAsync needs WorkerSupportsCancellation = True, which the designer sets;
                 ' without it this line throws InvalidOperationException. It only raises
-                ' CancellationPending and does not wait for the worker, so the close continues
-                ' immediately.
+                ' CancellationPending and does not wait for the worker, so the window stays open
+                ' until the pass ends and RunWorkerCompleted closes it.
                 BackgroundWorker1.CancelAsync()
+                e.Cancel = True
             Else
                 ' Keeps the window open so the running pass can finish and Procesar_Fin can report
                 ' it.
@@ -81,6 +82,9 @@ Public Class Actualizar_BD
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Procesar_Fin()
+        If BackgroundWorker1.CancellationPending AndAlso Not Me.IsDisposed Then
+            Me.Close()
+        End If
     End Sub
 
     Private Sub btnMin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMin.Click

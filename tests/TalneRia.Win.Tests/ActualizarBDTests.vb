@@ -91,7 +91,7 @@ Public Class ActualizarBDTests
     End Sub
 
     <Fact>
-    Public Sub Cerrar_durante_la_pasada_pregunta_y_No_la_deja_abierta()
+    Public Sub Cerrar_durante_la_pasada_pregunta_y_la_ventana_espera_a_que_termine()
         Iniciar()
         ' A lock on the pass's first table keeps the worker busy until the answer is given.
         Dim f As Actualizar_BD
@@ -101,6 +101,10 @@ Public Class ActualizarBDTests
             Call New Npgsql.NpgsqlCommand("LOCK TABLE cabecera_documento_caja IN ACCESS EXCLUSIVE MODE", bloqueo, tx).ExecuteNonQuery()
             f = Iniciar_Pasada("CAMPOS", "Sí")
             Responder("Salir", "No")
+            f.Close()
+            Assert.True(f.Visible)
+            ' Yes leaves the window open until the pass ends and closes it.
+            Responder("Salir", "Yes")
             f.Close()
             Assert.True(f.Visible)
         End Using
