@@ -72,6 +72,7 @@ Public Class Actualizar_BD_Accesos
     ''' is the one place that puts the controls back.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed Then Exit Sub
         Procesar_Fin()
     End Sub
 
@@ -154,6 +155,12 @@ Public Class Actualizar_BD_Accesos
 
     End Sub
 
+    Private Sub Verificar_Cancelacion()
+        If BackgroundWorker1.CancellationPending Then
+            Throw New OperationCanceledException()
+        End If
+    End Sub
+
     Sub Seguridad_Inicio()
 
         ' Cleared here as well, so the result is also correct when this method is called without
@@ -196,6 +203,7 @@ Public Class Actualizar_BD_Accesos
             SoluPos.BusinessLogic.Seguridad_BL.CostoBA()
             SoluPos.BusinessLogic.Seguridad_BL.BrandManagerBA()
 
+            Verificar_Cancelacion()
             'compra
             SoluPos.BusinessLogic.Seguridad_BL.solicitud()
             SoluPos.BusinessLogic.Seguridad_BL.solicitudPorUsuario()
@@ -249,6 +257,7 @@ Public Class Actualizar_BD_Accesos
             SoluPos.BusinessLogic.Seguridad_BL.Edicion_Rapida_OC()
             SoluPos.BusinessLogic.Seguridad_BL.OC_PackingList()
 
+            Verificar_Cancelacion()
             SoluPos.BusinessLogic.Seguridad_BL.entradaConOC_inventarios()
             SoluPos.BusinessLogic.Seguridad_BL.parteEntrada_inventarios()
             SoluPos.BusinessLogic.Seguridad_BL.guiaIngreso_inventarios()
@@ -365,11 +374,13 @@ Public Class Actualizar_BD_Accesos
             SoluPos.BusinessLogic.Seguridad_BL.Edicion_Rapida_Inventarios()
             SoluPos.BusinessLogic.Seguridad_BL.DevolucionCD()
 
+            Verificar_Cancelacion()
             SoluPos.BusinessLogic.Seguridad_BL.crearPT()
             SoluPos.BusinessLogic.Seguridad_BL.crearTelas()
             SoluPos.BusinessLogic.Seguridad_BL.crearAvios()
             SoluPos.BusinessLogic.Seguridad_BL.crearOtros()
 
+            Verificar_Cancelacion()
             SoluPos.BusinessLogic.Seguridad_BL.liquidacionVentas_distribucion()
             SoluPos.BusinessLogic.Seguridad_BL.liquidacionComodato_distribucion()
             SoluPos.BusinessLogic.Seguridad_BL.liquidacionCaja_distribucion()
@@ -423,6 +434,7 @@ Public Class Actualizar_BD_Accesos
             SoluPos.BusinessLogic.Seguridad_BL.recordVendedores_distribucion()
             SoluPos.BusinessLogic.Seguridad_BL.contabilizarVentas_distribucion()
 
+            Verificar_Cancelacion()
             SoluPos.BusinessLogic.Seguridad_BL.registroVentas_comercial()
             SoluPos.BusinessLogic.Seguridad_BL.facturas_comercial()
             SoluPos.BusinessLogic.Seguridad_BL.boletas_comercial()
@@ -472,6 +484,7 @@ Public Class Actualizar_BD_Accesos
             SoluPos.BusinessLogic.Seguridad_BL.Comercial_Sucursales()
             SoluPos.BusinessLogic.Seguridad_BL.Comercial_Millas_Benefit()
 
+            Verificar_Cancelacion()
             'SOLUPOS
             SoluPos.BusinessLogic.Seguridad_BL.ventaRapida_posOnline()
             SoluPos.BusinessLogic.Seguridad_BL.listaVentas_posOnline()
@@ -510,6 +523,7 @@ Public Class Actualizar_BD_Accesos
             SoluPos.BusinessLogic.Seguridad_BL.DescuentoGlobal()
 
 
+            Verificar_Cancelacion()
             SoluPos.BusinessLogic.Seguridad_BL.analisisVentas_gerencial()
             SoluPos.BusinessLogic.Seguridad_BL.VentasVendedor_gerencial()
             SoluPos.BusinessLogic.Seguridad_BL.rankingProducto_gerencial()
@@ -527,6 +541,7 @@ Public Class Actualizar_BD_Accesos
 
             SoluPos.BusinessLogic.Seguridad_BL.BI_DMClientes()
 
+            Verificar_Cancelacion()
             SoluPos.BusinessLogic.Seguridad_BL.Registro_Asistencia()
             SoluPos.BusinessLogic.Seguridad_BL.Analisis_Asistencia()
             SoluPos.BusinessLogic.Seguridad_BL.Registro_Asistencia_Manual()
@@ -540,6 +555,7 @@ Public Class Actualizar_BD_Accesos
             SoluPos.BusinessLogic.Seguridad_BL.RRHH_Modalidad()
             SoluPos.BusinessLogic.Seguridad_BL.Aprobacion_Incidentes()
 
+            Verificar_Cancelacion()
             SoluPos.BusinessLogic.Seguridad_BL.btnOT()
             SoluPos.BusinessLogic.Seguridad_BL.btnOD()
             SoluPos.BusinessLogic.Seguridad_BL.btnPresupuestadoEjecutado()
@@ -574,6 +590,7 @@ Public Class Actualizar_BD_Accesos
 
             SoluPos.BusinessLogic.Seguridad_BL.Gift_Card_Corporativo()
 
+            Verificar_Cancelacion()
             'Help Desk
             SoluPos.BusinessLogic.Seguridad_BL.Help_Desk_Sucursales()
 
@@ -591,6 +608,7 @@ Public Class Actualizar_BD_Accesos
 
             SoluPos.BusinessLogic.Seguridad_BL.Help_Desk_Privilegios_Almacenes()
 
+            Verificar_Cancelacion()
             'Inventarios externo
             SoluPos.BusinessLogic.Seguridad_BL.Inventarios_Externo_Accesos()
 
