@@ -80,6 +80,7 @@ Public Class Main_Administrador
         For Each vChildForm As Form In Me.MdiChildren
             If vChildForm.Tag = tabName Then
                 vChildForm.Focus()
+                Frm_Documentos.Dispose()
                 Exit Sub
             End If
         Next
@@ -300,6 +301,7 @@ Public Class Main_Administrador
         For Each vChildForm As Form In Me.MdiChildren
             If vChildForm.Tag = tabName Then
                 vChildForm.Focus()
+                Frm_RankingTablas.Dispose()
                 Exit Sub
             End If
         Next
@@ -315,6 +317,7 @@ Public Class Main_Administrador
         For Each vChildForm As Form In Me.MdiChildren
             If vChildForm.Tag = tabName Then
                 vChildForm.Focus()
+                Frm_Incidencias.Dispose()
                 Exit Sub
             End If
         Next
@@ -330,6 +333,7 @@ Public Class Main_Administrador
         For Each vChildForm As Form In Me.MdiChildren
             If vChildForm.Tag = tabName Then
                 vChildForm.Focus()
+                Frm_EditorFormularios.Dispose()
                 Exit Sub
             End If
         Next
@@ -372,6 +376,7 @@ Public Class Main_Administrador
         For Each vChildForm As Form In Me.MdiChildren
             If vChildForm.Tag = tabName Then
                 vChildForm.Focus()
+                Frm_RabbitPedidos.Dispose()
                 Exit Sub
             End If
         Next
@@ -388,6 +393,7 @@ Public Class Main_Administrador
         For Each vChildForm As Form In Me.MdiChildren
             If vChildForm.Tag = tabName Then
                 vChildForm.Focus()
+                Frm_RabbitTransferenciasLocales.Dispose()
                 Exit Sub
             End If
         Next
@@ -404,6 +410,7 @@ Public Class Main_Administrador
         For Each vChildForm As Form In Me.MdiChildren
             If vChildForm.Tag = tabName Then
                 vChildForm.Focus()
+                Frm_RabbitPedidos2.Dispose()
                 Exit Sub
             End If
         Next
@@ -425,6 +432,7 @@ Public Class Main_Administrador
         For Each vChildForm As Form In Me.MdiChildren
             If vChildForm.Tag = tabName Then
                 vChildForm.Focus()
+                Frm_RabbitDescarga.Dispose()
                 Exit Sub
             End If
         Next
