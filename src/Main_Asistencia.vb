@@ -264,6 +264,7 @@ Public Class Main_Asistencia
         Dim frm = New RegistroAsistencias()
         ' This form opens modally, not as a tab, so the company cannot change while it is open.
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub btnAnalisisAsistencia_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisAsistencia.ItemClick
@@ -294,12 +295,14 @@ Public Class Main_Asistencia
     Private Sub btnCambioClave_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCambioClave.ItemClick
         Dim frm = New CambioClave()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub btnActualización_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualización.ItemClick
         ' A Main_Administrador is created only to run its update routine; it is never shown here.
         Dim generador = New Main_Administrador()
         generador.InstallUpdateSyncWithInfo()
+        generador.Dispose()
     End Sub
 
 
