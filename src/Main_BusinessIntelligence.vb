@@ -189,9 +189,8 @@ Public Class Main_BusinessIntelligence
 
             BE_Tipo_Cambio = Tipo_Cambio_BL.Obtener("02", Now.Date())
             ConfigurationManager.AppSettings.Set("tipo_cambio_pos", BE_Tipo_Cambio.Tipo_Cambio_Comercial)
-            ' In this branch tipo_cambio is taken from TC_Venta. The other branch uses
-            ' Tipo_Cambio_Comercial. If the rate is still 0 after the dialog, 0 is stored.
-            My.Settings.tipo_cambio = BE_Tipo_Cambio.TC_Venta
+            ' If the rate is still 0 after the dialog, 0 is stored.
+            My.Settings.tipo_cambio = BE_Tipo_Cambio.Tipo_Cambio_Comercial
         Else
             ConfigurationManager.AppSettings.Set("tipo_cambio_pos", BE_Tipo_Cambio.Tipo_Cambio_Comercial)
             My.Settings.tipo_cambio = BE_Tipo_Cambio.Tipo_Cambio_Comercial
@@ -216,6 +215,13 @@ Public Class Main_BusinessIntelligence
                     ConfigurationManager.AppSettings.Set("codigo_empresa", Fila("idempresa"))
                     ConfigurationManager.AppSettings.Set("idempresa", Fila("idempresa"))
                 Next
+
+                ' While Inicio has the combo disabled it loads these itself after the selection.
+                If comboEmpresa.Enabled Then
+                    Libro_Automatico()
+                    Empresa()
+                    parametrosEmpresa()
+                End If
 
                 If comboEmpresa.Enabled And Me.IsInitializing Then
                 End If

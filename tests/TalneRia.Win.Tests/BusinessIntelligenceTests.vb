@@ -73,7 +73,7 @@ Public Class BusinessIntelligenceTests
     Public Sub Cambiar_de_empresa_cierra_las_pestanas_y_cambia_la_empresa()
         Segunda_Empresa()
         Dim f = Abrir()
-        CambiaDeEmpresa(f, f.comboEmpresa, f.btnDMVentas, "DMVentas")
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnDMVentas, "DMVentas", Sub(n) Assert.Equal({"Av. Principal 100", "Jr. Dos 200"}(n - 1), Ajuste("direccion_empresa")))
         Cerrar(f)
     End Sub
 
