@@ -60,8 +60,9 @@ Partial Public Class Main_Comercial
     ''' blocked until this dialog closes, and the click handler does not return until then.
     ''' </summary>
     Private Sub btnMaestroRutas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMaestroRutas.ItemClick
-        Dim frmmain As New Mantenimientos.Win.Man_MaestroRutas
-        frmmain.ShowDialog()
+        Using frmmain As New Mantenimientos.Win.Man_MaestroRutas
+            frmmain.ShowDialog()
+        End Using
     End Sub
     Private Sub btnParametrosSurtido_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametrosSurtido.ItemClick
         Dim frmmain As New Mantenimientos.Win.MaestroRepo
@@ -72,8 +73,9 @@ Partial Public Class Main_Comercial
     ''' returns and let other menu items open while the parameters are being edited.
     ''' </summary>
     Private Sub btnParametrosReposicion_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametrosReposicion.ItemClick
-        Dim frmmain As New Mantenimientos.Win.Transferencias_Parametro
-        frmmain.ShowDialog()
+        Using frmmain As New Mantenimientos.Win.Transferencias_Parametro
+            frmmain.ShowDialog()
+        End Using
     End Sub
     Private Sub btnParametrosMaximos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametrosMaximos.ItemClick
         Dim frmmain As New Mantenimientos.Win.Man_ParametroMax
@@ -126,6 +128,7 @@ Partial Public Class Main_Comercial
         ' written. A different document screen needs a different code, not a second handler.
         frm.Codigo_documento = "005"
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub btnImpresionEtiquetasComercial_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImpresionEtiquetasComercial.ItemClick
         Dim frmMain As New Mantenimientos.Win.ImpresionEtiquetas
