@@ -50,6 +50,7 @@ Partial Public Class Main_Compras
         ' it closes, and the application's other windows cannot take input meanwhile.
         Dim cambio As New CambioClave
         cambio.ShowDialog()
+        cambio.Dispose()
     End Sub
 
     Private Sub btnGruposAprobaciones_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGruposAprobaciones.ItemClick
@@ -124,13 +125,15 @@ Partial Public Class Main_Compras
         ' screens while it is open.
         Dim x As New ParametrosComprasEdit
         x.ShowDialog()
+        x.Dispose()
     End Sub
 
     Private Sub btnResumenCompras_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnResumenCompras.ItemClick
         Dim x As New ResumenCompras
-        ' The summary is modal as well. Nothing runs after ShowDialog here, so closing it simply
-        ' returns control to the ribbon.
+        ' The summary is modal as well. Once it is closed the form is disposed and control
+        ' returns to the ribbon.
         x.ShowDialog()
+        x.Dispose()
     End Sub
     Private Sub btnActualizacion_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizacion.ItemClick
         ' A fresh Main_Administrador is created only to reach InstallUpdateSyncWithInfo, and it is
