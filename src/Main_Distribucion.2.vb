@@ -332,7 +332,7 @@ Partial Public Class Main_Distribucion
             Dim form As New Mantenimientos.Win.ReporteLiquidacionCaja
             form.Show()
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
 
 
@@ -416,6 +416,7 @@ Partial Public Class Main_Distribucion
     End Sub
 
     Private Sub btnRankingProducto_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingProducto.CheckedChanged
+        If Not btnRankingProducto.Checked Then Exit Sub
         Dim form As New Mantenimientos.Win.RankingProductosComercial
         form.Idmodulo = 29
         Mantenimientos.Win.Util.launchRibbon(Me, form)

@@ -119,9 +119,9 @@ Public Class DistribucionTests
         For Each p In pestanas
             Assert.Equal(p.Value, ComprasTests.Pestana(f, p.Key, p.Value))
         Next
-        ' The check item opens its screen again when a click unchecks it.
-        Assert.Equal("RankingProductosComercial Idmodulo=29", ComprasTests.Pestana(f, f.btnRankingProducto, "RankingProductosComercial Idmodulo=29"))
-        Assert.Equal(2, Abiertas(f, "RankingProductosComercial"))
+        ' A click that unchecks the check item opens nothing.
+        f.btnRankingProducto.PerformClick()
+        Assert.Equal(1, Abiertas(f, "RankingProductosComercial"))
         ' Liquidación de caja opens as a window of its own.
         f.btnReporteLiquidacion.PerformClick()
         Dim reporte = Application.OpenForms.OfType(Of Mantenimientos.Win.ReporteLiquidacionCaja).Single()
