@@ -143,8 +143,8 @@ Public Class Main_Documento
             Dim i As Short = 0
             Dim Form_Init As System.Windows.Forms.Form
             For Each Form_Init In Me.MdiChildren
-                Form_Init.Dispose()
                 Form_Init.Close()
+                Form_Init.Dispose()
             Next
             ' A non-numeric or empty selection leaves the title and the company keys as they were.
             ' Child forms are already closed by this point.
