@@ -219,7 +219,7 @@ Public Class Main_Gerencial_Ventas
             f.ShowDialog()
             BE_Tipo_Cambio = Tipo_Cambio_BL.Obtener("02", Now.Date)
             ConfigurationManager.AppSettings.Set("tipo_cambio_pos", BE_Tipo_Cambio.Tipo_Cambio_Comercial)
-            My.Settings.tipo_cambio = BE_Tipo_Cambio.TC_Venta
+            My.Settings.tipo_cambio = BE_Tipo_Cambio.Tipo_Cambio_Comercial
         Else
             ConfigurationManager.AppSettings.Set("tipo_cambio_pos", BE_Tipo_Cambio.Tipo_Cambio_Comercial)
             My.Settings.tipo_cambio = BE_Tipo_Cambio.Tipo_Cambio_Comercial
@@ -251,6 +251,8 @@ Public Class Main_Gerencial_Ventas
                     ConfigurationManager.AppSettings.Set("idempresa", Fila("idempresa"))
 
                 Next
+                Empresa()
+                parametrosEmpresa()
             End If
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)

@@ -56,7 +56,7 @@ Public Class Gerencial_VentasTests
         Segunda_Empresa()
         Dim f = Abrir()
         f.btnAnalisisVenta2.PerformClick()
-        CambiaDeEmpresa(f, f.comboEmpresa, f.btnCostoVentas, "CostoVentas")
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnCostoVentas, "CostoVentas", Sub(n) Assert.Equal({"Av. Principal 100", "Jr. Dos 200"}(n - 1), Ajuste("direccion_empresa")))
         Cerrar(f)
     End Sub
 
