@@ -67,7 +67,7 @@ Public Class Main_Help_Desk
         objIncidencia.Telefono_usuario = ""
         objIncidencia.Data = ""
         objIncidencia.Email = ""
-        objIncidencia.Idmodulo = eModulo.Acceso
+        objIncidencia.Idmodulo = eModulo.HelpDesk
         ' The user comes from AppSettings("usuario_id"), the same key Inicio uses to load
         ' companies.
         objIncidencia.codigo_usuario = ConfigurationManager.AppSettings("usuario_id")

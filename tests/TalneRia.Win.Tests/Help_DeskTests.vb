@@ -99,7 +99,7 @@ Public Class Help_DeskTests
         Assert.Equal("Un_error_no_atendido_guarda_una_incidencia", fila("target_site"))
         Assert.Contains("Help_DeskTests", CStr(fila("stack_trace")))
         Assert.False(String.IsNullOrEmpty(CStr(fila("ip"))))
-        Assert.Equal(CInt(General.eModulo.Acceso), fila("idmodulo"))
+        Assert.Equal(CInt(General.eModulo.HelpDesk), fila("idmodulo"))
         Using imagen = Image.FromStream(New IO.MemoryStream(CType(fila("imagen"), Byte())))
             Assert.Equal(SystemInformation.VirtualScreen.Size, imagen.Size) ' the whole screen
         End Using
