@@ -78,8 +78,8 @@ Partial Public Class Main_Inventarios
         Try
             Dim i As Int16 = 0
             For Each f As Form In Me.MdiChildren
-                f.Dispose()
                 f.Close()
+                f.Dispose()
                 i = i + 1
             Next
 
