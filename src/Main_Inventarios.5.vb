@@ -28,6 +28,7 @@ Partial Public Class Main_Inventarios
         ' blocked until it closes.
         Dim Frm_CambiarClave As New CambioClave
         Frm_CambiarClave.ShowDialog()
+        Frm_CambiarClave.Dispose()
     End Sub
 
     Private Sub btnImpresoras_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImpresoras.ItemClick
@@ -103,13 +104,17 @@ Partial Public Class Main_Inventarios
             Dim frm_importar_Telas As ImportacionTelasSylelix
             Dim dtEmpresa As New DataTable
             frm_importar_Telas = New ImportacionTelasSylelix
-            frm_importar_Telas.ShowDialog()
-            ' ShowDialog blocks until the import window closes, so Tag holds its final value here.
-            ' The success alert appears only when that window left Tag equal to 1. If it closed
-            ' without setting Tag, no alert is shown.
-            If frm_importar_Telas.Tag = 1 Then
-                AlertControl1.Show(Me, "Éxito", "Proceso terminado.", "", My.Resources.accept)
-            End If
+            Try
+                frm_importar_Telas.ShowDialog()
+                ' ShowDialog blocks until the import window closes, so Tag holds its final value here.
+                ' The success alert appears only when that window left Tag equal to 1. If it closed
+                ' without setting Tag, no alert is shown.
+                If frm_importar_Telas.Tag = 1 Then
+                    AlertControl1.Show(Me, "Éxito", "Proceso terminado.", "", My.Resources.accept)
+                End If
+            Finally
+                frm_importar_Telas.Dispose()
+            End Try
 
 
         Catch ex As Exception
@@ -367,6 +372,7 @@ Partial Public Class Main_Inventarios
         Dim ObjFrm As New Man_MaestroRutas
         ' This is modal, so the main window waits until the routes master closes.
         ObjFrm.ShowDialog()
+        ObjFrm.Dispose()
     End Sub
 
 
@@ -374,6 +380,7 @@ Partial Public Class Main_Inventarios
         Dim Frm_Parametro_Tp As New Transferencias_Parametro()
         ' This is modal, so the main window waits until the transfer parameters dialog closes.
         Frm_Parametro_Tp.ShowDialog()
+        Frm_Parametro_Tp.Dispose()
 
     End Sub
 
