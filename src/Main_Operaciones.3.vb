@@ -180,7 +180,7 @@ Partial Public Class Main_Operaciones
             ' dialog just saved.
             Me.BE_Tipo_Cambio = Tipo_Cambio_BL.Obtener("02", Now.Date)
             ConfigurationManager.AppSettings.Set("tipo_cambio_pos", BE_Tipo_Cambio.Tipo_Cambio_Comercial)
-            My.Settings.tipo_cambio = BE_Tipo_Cambio.TC_Venta
+            My.Settings.tipo_cambio = BE_Tipo_Cambio.Tipo_Cambio_Comercial
         Else
             ConfigurationManager.AppSettings.Set("tipo_cambio_pos", BE_Tipo_Cambio.Tipo_Cambio_Comercial)
             My.Settings.tipo_cambio = BE_Tipo_Cambio.Tipo_Cambio_Comercial
