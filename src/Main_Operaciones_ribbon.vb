@@ -107,7 +107,13 @@ Partial Public Class Main_Operaciones
         Util.launchRibbon(Me, frmConceptoGasto)
     End Sub
     Private Sub btnReporteGastos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnReporteGastos.ItemClick
-        ' A newly created form is not yet visible, so each click opens another report window.
+        ' A report window that is already open is focused instead of opening another.
+        For Each frmAbierto As Form In Me.MdiChildren
+            If TypeOf frmAbierto Is AnalisisGastos Then
+                frmAbierto.Focus()
+                Exit Sub
+            End If
+        Next
         Dim frmReporte As New AnalisisGastos
         frmReporte.MdiParent = Me
         If frmReporte.Visible Then

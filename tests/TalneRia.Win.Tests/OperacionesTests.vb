@@ -88,6 +88,8 @@ Public Class OperacionesTests
             p.Key.PerformClick()
             Assert.Equal(1, Abiertas(f, p.Value))
         Next
+        f.btnReporteGastos.PerformClick() ' the open report gets the focus
+        Assert.Equal(1, Abiertas(f, "AnalisisGastos"))
         Dim ticket = f.MdiChildren.OfType(Of Man_Incidente_Ticket).Single()
         Assert.Equal("1", ticket.From_Operaciones_Documento)
         Assert.Equal(5004, ticket.Idmodulo)
