@@ -220,6 +220,7 @@ Partial Public Class Main_Pos_Oline
     Private Sub btnParametros_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametros.ItemClick
         Dim fTran As New Mantenimientos.Win.ParametrosComercialVentaEdit()
         fTran.ShowDialog()
+        fTran.Dispose()
     End Sub
 
     ''' <summary>
@@ -361,7 +362,6 @@ Partial Public Class Main_Pos_Oline
         Dim fTran As New Mantenimientos.Win.ListaVentas()
         fTran.idmodulo = eModulo.Pos
         fTran.TBTarjeta = TbImages
-        Mantenimientos.Win.Util.launchRibbon(Me, fTran)
 
         For Each mChildForm As Form In Me.MdiChildren
             If mChildForm.Tag = "ListaVentas" Then
@@ -370,6 +370,7 @@ Partial Public Class Main_Pos_Oline
             End If
         Next
         fTran.Tag = "ListaVentas"
+        Mantenimientos.Win.Util.launchRibbon(Me, fTran)
         fTran.MdiParent = Me
         fTran.Show()
 

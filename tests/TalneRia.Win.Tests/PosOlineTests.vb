@@ -277,6 +277,9 @@ Public Class PosOlineTests
             If esperado.Modulo >= 0 Then Assert.Equal(esperado.Modulo, CInt(CallByName(tab, "Idmodulo", CallType.Get)))
         Next
         Assert.True(CType(f.MdiChildren.First(Function(c) TypeOf c Is Con_Movimiento_Cuenta_Banco), Con_Movimiento_Cuenta_Banco).Flag_pos)
+        f.btnListaVentas.PerformClick() ' a second click focuses the open list
+        f.btnListaVentas.PerformClick()
+        Assert.Equal(1, Abiertas(f, "ListaVentas"))
 
         f.btnVentaRapida.PerformClick()
         Dim venta = Assert.Single(Application.OpenForms.OfType(Of VentaRapidaRetail)().Where(Function(x) x.Visible AndAlso x.MdiParent Is Nothing))
