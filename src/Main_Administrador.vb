@@ -157,8 +157,8 @@ Public Class Main_Administrador
             ' Any company change, including the ones Inicio triggers, disposes every open child
             ' window, so unsaved edits in them are lost.
             For Each vChildForm As Form In Me.MdiChildren
-                vChildForm.Dispose()
                 vChildForm.Close()
+                vChildForm.Dispose()
             Next
 
             ' A non-numeric EditValue, such as Nothing while the lookup shows its null text, skips

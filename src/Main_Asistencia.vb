@@ -178,8 +178,8 @@ Public Class Main_Asistencia
             ' working with the previous company's data. MdiChildren returns an array, so removing
             ' children does not disturb the loop.
             For Each frm_eliminar In Me.MdiChildren
-                frm_eliminar.Dispose()
                 frm_eliminar.Close()
+                frm_eliminar.Dispose()
             Next
 
             ' A non-numeric value, such as an empty selection, skips the update. The previous

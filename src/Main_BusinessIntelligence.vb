@@ -203,8 +203,8 @@ Public Class Main_BusinessIntelligence
             ' Every open child form is discarded on a company change, so no form opened under the
             ' previous company stays open.
             For Each frm As System.Windows.Forms.Form In Me.MdiChildren()
-                frm.Dispose()
                 frm.Close()
+                frm.Dispose()
             Next
 
             ' A cleared or non-numeric selection leaves the title and company keys unchanged.

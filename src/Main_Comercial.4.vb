@@ -156,8 +156,8 @@ Partial Public Class Main_Comercial
             For Each MdiChild As Form In Me.MdiChildren
                 If MdiChild.Name = ventana_no_cierra Then
                 Else
-                    MdiChild.Dispose()
                     MdiChild.Close()
+                    MdiChild.Dispose()
                 End If
             Next
 

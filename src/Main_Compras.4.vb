@@ -103,8 +103,8 @@ Partial Public Class Main_Compras
             ' Every open screen is dropped on a company switch, so none keeps working with the
             ' previous company's id.
             For Each Formulario As Form In Me.MdiChildren
-                Formulario.Dispose()
                 Formulario.Close()
+                Formulario.Dispose()
             Next
 
             ' A cleared or non-numeric value skips the update. The open screens have already been

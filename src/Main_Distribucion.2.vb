@@ -26,8 +26,8 @@ Partial Public Class Main_Distribucion
             ' MdiChildren returns an array, so closing forms inside this loop does not change the
             ' sequence being walked.
             For Each frm In Me.MdiChildren
-                frm.Dispose()
                 frm.Close()
+                frm.Dispose()
             Next
             ' An empty or non-numeric selection leaves the title and settings unchanged. Only
             ' numeric values reach the filter below, where the value is spliced in as text.

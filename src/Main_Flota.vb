@@ -81,8 +81,8 @@ Public Class Main_Flota
             ' Every open child window is disposed on a company change, so screens opened
             ' afterwards read the new company's settings.
             For Each reporte In Me.MdiChildren
-                reporte.Dispose()
                 reporte.Close()
+                reporte.Dispose()
             Next
             ' A cleared or non-numeric selection leaves the previous company's settings in place.
             If IsNumeric(comboEmpresa.EditValue) Then

@@ -237,8 +237,8 @@ Public Class Main_Gerencial_Ventas
             ' does not disturb the iteration. Every open report is closed, so none keeps working
             ' with the previous company's settings.
             For Each f In Me.MdiChildren
-                f.Dispose()
                 f.Close()
+                f.Dispose()
             Next
 
             ' A non-numeric EditValue, such as Nothing while the list is empty, changes nothing,

@@ -181,8 +181,8 @@ Public Class Main_Help_Desk
             ' Every open screen is discarded without a prompt, so none keeps data from the
             ' previous company.
             For Each BarraForm In Me.MdiChildren
-                BarraForm.Dispose()
                 BarraForm.Close()
+                BarraForm.Dispose()
             Next BarraForm
 
             ' Children are already closed even when the value is not numeric, for example when the

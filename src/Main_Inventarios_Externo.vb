@@ -93,8 +93,8 @@ Public Class Main_Inventarios_Externo
             ' MdiChildren returns an array, so closing tabs inside the loop does not disturb it;
             ' every open tab is closed before the company switch.
             For Each auxFormulario In MdiChildren
-                auxFormulario.Dispose()
                 auxFormulario.Close()
+                auxFormulario.Dispose()
             Next
 
 

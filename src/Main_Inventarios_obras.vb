@@ -84,8 +84,8 @@ Public Class Main_Inventarios_obras
             ' Every open screen is discarded before the company changes, so no tab keeps working
             ' with settings loaded for the previous company.
             For Each frm In Me.MdiChildren
-                frm.Dispose()
                 frm.Close()
+                frm.Dispose()
             Next
             ' A non-numeric value, such as an empty selection, skips the whole switch and leaves
             ' the current company's settings in place.

@@ -193,8 +193,8 @@ Partial Public Class Main_Operaciones
             ' Every MDI child is closed before switching, so no open screen keeps working with the
             ' previous company's settings.
             For Each Frm In Me.MdiChildren
-                Frm.Dispose()
                 Frm.Close()
+                Frm.Dispose()
             Next
 
             ' A non-numeric selection skips the company keys. Empresa, Prmtro and

@@ -264,8 +264,8 @@ Partial Public Class Main_Pos_Oline
             ' Child windows are closed first so none keep working with the previous company's
             ' settings.
             For Each FormHijo As Form In Me.MdiChildren
-                FormHijo.Dispose()
                 FormHijo.Close()
+                FormHijo.Dispose()
             Next
 
             ' A non-numeric selection keeps the current company's settings, but the loaders below

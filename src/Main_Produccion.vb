@@ -129,8 +129,8 @@ Public Class Main_Produccion
             ' children, so no window stays open across a company switch. MdiChildren returns an
             ' array, so disposing forms inside the loop does not disturb the iteration.
             For Each h In MdiChildren
-                h.Dispose()
                 h.Close()
+                h.Dispose()
             Next
             ' Skips Nothing, which the lookup shows as its NullText, and any non-numeric value.
             If IsNumeric(comboEmpresa.EditValue) Then
