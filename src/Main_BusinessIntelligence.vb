@@ -353,12 +353,14 @@ Public Class Main_BusinessIntelligence
     Private Sub btnCambioClave_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCambioClave.ItemClick
         Dim F_CClave As New Mantenimientos.Win.CambioClave
         F_CClave.ShowDialog()
+        F_CClave.Dispose()
     End Sub
 
     Private Sub btnActualización_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualización.ItemClick
         ' The form is created only to run the update check and is never shown.
         Dim fActual As New Main_Administrador
         fActual.InstallUpdateSyncWithInfo()
+        fActual.Dispose()
     End Sub
 
 

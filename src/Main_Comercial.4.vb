@@ -452,6 +452,7 @@ Partial Public Class Main_Comercial
     Private Sub btnParametros_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametros.ItemClick
         Dim frm As New ParametrosComercialVentaEdit
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     ''' <summary>

@@ -399,6 +399,7 @@ Partial Public Class Main_Comercial
         ' closed.
         Dim oForm As New CambioClave
         oForm.ShowDialog()
+        oForm.Dispose()
     End Sub
 
     Private Sub btnBuscarActualizacion_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnBuscarActualizacion.ItemClick
@@ -406,6 +407,7 @@ Partial Public Class Main_Comercial
         ' is never shown.
         Dim oForm As New Main_Administrador
         oForm.InstallUpdateSyncWithInfo()
+        oForm.Dispose()
     End Sub
 
     Private Sub btnGenerarDocMasivos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGenerarDocMasivos.ItemClick

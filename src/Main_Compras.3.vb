@@ -141,6 +141,7 @@ Partial Public Class Main_Compras
         ' and this window does not respond, until the call completes.
         Dim mainAdmin = New Main_Administrador
         mainAdmin.InstallUpdateSyncWithInfo()
+        mainAdmin.Dispose()
     End Sub
 
 	Private Sub btnFirmas_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFirmas.ItemClick

@@ -458,6 +458,7 @@ Partial Public Class Main_Distribucion
     Private Sub btnCambioClave_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCambioClave.ItemClick
         Dim form As New Mantenimientos.Win.CambioClave
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub btnRecordVendedor_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecordVendedor.ItemClick

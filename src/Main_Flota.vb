@@ -145,6 +145,7 @@ Public Class Main_Flota
     Private Sub btnCambioClave_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim I As New Mantenimientos.Win.CambioClave
         I.ShowDialog()
+        I.Dispose()
     End Sub
 
 
@@ -173,6 +174,7 @@ Public Class Main_Flota
     Private Sub btnActualizacion_ItemClick_1(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizacion.ItemClick
         Dim I As New Main_Administrador
         I.InstallUpdateSyncWithInfo()
+        I.Dispose()
 
     End Sub
 

@@ -440,6 +440,7 @@ Public Class Main_Gerencial_Ventas
     Private Sub btnCambioClave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCambioClave.ItemClick
         Dim FrmP As New CambioClave
         FrmP.ShowDialog()
+        FrmP.Dispose()
     End Sub
 
     Private Sub btnActualización_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualización.ItemClick
@@ -448,6 +449,7 @@ Public Class Main_Gerencial_Ventas
         ' never shown.
         Dim instance As Main_Administrador = New Main_Administrador
         instance.InstallUpdateSyncWithInfo()
+        instance.Dispose()
 
     End Sub
 

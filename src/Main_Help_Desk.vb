@@ -253,6 +253,7 @@ Public Class Main_Help_Desk
         Dim form As New Mantenimientos.Win.CambioClave
 
         form.ShowDialog()
+        form.Dispose()
 
     End Sub
 
@@ -288,6 +289,7 @@ Public Class Main_Help_Desk
         Dim form As New Main_Administrador
         ' Main_Administrador is created only to run its update check and is never shown.
         form.InstallUpdateSyncWithInfo()
+        form.Dispose()
     End Sub
 
     Private Sub btnUsuariosHD_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUsuariosHD.ItemClick

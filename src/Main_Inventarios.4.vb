@@ -508,6 +508,7 @@ Partial Public Class Main_Inventarios
         Dim form As New Mantenimientos.Win.ImpresionMasivaDocumentos
         form.Codigo_documento = "005"
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub btnPrepararDespacho_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrepararDespacho.ItemClick

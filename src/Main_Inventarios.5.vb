@@ -56,6 +56,7 @@ Partial Public Class Main_Inventarios
         ' not shown, and the call runs synchronously on the UI thread.
         Dim nFrm As New Main_Administrador
         nFrm.InstallUpdateSyncWithInfo()
+        nFrm.Dispose()
     End Sub
 
     Private Sub btnTrabajadores_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTrabajadores.ItemClick

@@ -185,6 +185,7 @@ Public Class Main_Inventarios_Externo
     Private Sub btnCambioClave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim vFormularioPadre As New Mantenimientos.Win.CambioClave
         vFormularioPadre.ShowDialog()
+        vFormularioPadre.Dispose()
     End Sub
     Private Sub btnMarcas_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim vFormularioPadre As New Mantenimientos.Win.MarcasVehiculo
@@ -201,6 +202,7 @@ Public Class Main_Inventarios_Externo
     Private Sub btnActualizacion_ItemClick_1(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizacion.ItemClick
         Dim vFormularioPadre As New Main_Administrador
         vFormularioPadre.InstallUpdateSyncWithInfo()
+        vFormularioPadre.Dispose()
     End Sub
     Private Sub btnModelos_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnModelos.ItemClick
         Dim vFormularioPadre As New Mantenimientos.Win.ModelosVehiculos

@@ -452,6 +452,7 @@ Partial Public Class Main_Operaciones
     Private Sub btnCambioClave_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCambioClave.ItemClick
         Dim Frm_CambioClave As New Mantenimientos.Win.CambioClave
         Frm_CambioClave.ShowDialog()
+        Frm_CambioClave.Dispose()
     End Sub
 
     ''' <summary>
@@ -460,6 +461,7 @@ Partial Public Class Main_Operaciones
     Private Sub btnActualización_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualización.ItemClick
         Dim frm As New Main_Administrador
         frm.InstallUpdateSyncWithInfo()
+        frm.Dispose()
     End Sub
 
     Private Sub btnKardexProducto_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKardexProducto.ItemClick

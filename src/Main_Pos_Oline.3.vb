@@ -307,6 +307,7 @@ Partial Public Class Main_Pos_Oline
         If dt.Rows.Count > 1 Then
             Dim Frm As New Mantenimientos.Win.Man_Caja_Registradora_CB
             Frm.ShowDialog()
+            Frm.Dispose()
         ElseIf dt.Rows.Count = 0 Then
             AlertControl1.Show(Me, "Error", "No ha inicializado ninguna Caja", "error", My.Resources.problema)
             Dim fCaja As New Mantenimientos.Win.Man_Caja_Registradora()

@@ -85,6 +85,7 @@ Partial Public Class Main_Pos_Oline
     Private Sub btnCambioClave_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCambioClave.ItemClick
         Dim mForm As New Mantenimientos.Win.CambioClave
         mForm.ShowDialog()
+        mForm.Dispose()
     End Sub
 
     Private Sub btnActualización_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualización.ItemClick
@@ -93,6 +94,7 @@ Partial Public Class Main_Pos_Oline
         ' The update runs through a new, unshown administrator form instance and keeps this form's
         ' thread until it returns.
         mUpdateMedulo.InstallUpdateSyncWithInfo()
+        mUpdateMedulo.Dispose()
     End Sub
 
     Private Sub btnKardexProducto_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKardexProducto.ItemClick

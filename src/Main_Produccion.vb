@@ -301,11 +301,13 @@ Public Class Main_Produccion
     Private Sub btnClave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClave.ItemClick
         Dim frm As New Mantenimientos.Win.CambioClave
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub btnBuscarActualizacion_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnBuscarActualizacion.ItemClick
         ' Main_Administrador is created only to run its update routine; it is not shown here.
         Dim frm As New Main_Administrador
         frm.InstallUpdateSyncWithInfo()
+        frm.Dispose()
     End Sub
     Private Sub btnRptOD_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRptOD.ItemClick
         Dim frm As New Mantenimientos.Win.Orden_Desarrollo_Reporte
