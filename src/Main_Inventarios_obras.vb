@@ -101,6 +101,8 @@ Public Class Main_Inventarios_obras
                 ' skipped and Load calls Inicio directly.
                 If comboEmpresa.Enabled And Me.IsInitializing Then
                     Inicio()
+                ElseIf comboEmpresa.Enabled Then
+                    Empresa()
                 End If
             End If
 

@@ -49,7 +49,7 @@ Public Class Inventarios_obrasTests
     Public Sub Cambiar_de_empresa_en_obras_cierra_las_pestanas_y_cambia_la_empresa()
         Segunda_Empresa()
         Dim f = Abrir()
-        CambiaDeEmpresa(f, f.comboEmpresa, f.btnStock, "Stock")
+        CambiaDeEmpresa(f, f.comboEmpresa, f.btnStock, "Stock", Sub(n) Assert.Equal({"Av. Principal 100", "Jr. Dos 200"}(n - 1), Ajuste("direccion_empresa")))
         Cerrar(f)
     End Sub
 
