@@ -23,7 +23,7 @@ Public Class Actualizar_BD
     ''' Procesar_Fin, while an upgrade is running. When no run is active, the close goes ahead
     ''' without a prompt.
     ''' </summary>
-    Private Sub Con_Analisis_Logistico_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Actualizar_BD_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' IsBusy is already False by the time RunWorkerCompleted fires. The Me.Close in
         ' Procesar_Fin therefore never reaches this prompt.
         If BackgroundWorker1.IsBusy = True Then
@@ -64,7 +64,7 @@ Public Class Actualizar_BD
     ''' <summary>
     ''' Handles both the click and the F5 shortcut of btnActualizar.
     ''' </summary>
-    Private Sub btnImportar_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizar.ItemClick
+    Private Sub btnActualizar_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizar.ItemClick
         Procesar()
     End Sub
 

@@ -21,7 +21,7 @@ Public Class Actualizar_BD_Accesos
     ''' While the worker is running, closing needs confirmation. Only an explicit Yes lets the form
     ''' close. No, Cancel or dismissing the box keeps the form open and the work goes on.
     ''' </summary>
-    Private Sub Con_Analisis_Logistico_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Actualizar_BD_Accesos_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' When no update is running, the form closes without asking.
         If BackgroundWorker1.IsBusy = True Then
@@ -53,7 +53,7 @@ Public Class Actualizar_BD_Accesos
     ''' <summary>
     ''' Bound to btnActualizar, which also fires on F5.
     ''' </summary>
-    Private Sub btnImportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizar.ItemClick
+    Private Sub btnActualizar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizar.ItemClick
         Procesar()
     End Sub
 
@@ -86,7 +86,7 @@ Public Class Actualizar_BD_Accesos
     ''' <summary>
     ''' Runs when the form loads, before any update can be started.
     ''' </summary>
-    Private Sub Actualizar_BD_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Actualizar_BD_Accesos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ValidaUsuario()
     End Sub
 

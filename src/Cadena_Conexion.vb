@@ -2,7 +2,7 @@ Imports SoluPos.BusinessEntities
 Imports SoluPos.BusinessLogic
 Public Class Cadena_Conexion
 
-    Private Sub Credencial_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Cadena_Conexion_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
         ' Any close other than a successful Aceptar, including the title-bar button, leaves
         ' DialogResult not OK, so End stops the whole application.

@@ -32,7 +32,7 @@ Public Class Main_Administrador
     ''' <summary>
     ''' Closing this window shows Main_Inicio again instead of ending the application here.
     ''' </summary>
-    Private Sub Main_Acceso_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Main_Inicio.Show()
     End Sub
     Private Sub comboEmpresa_EditValueChanged(sender As Object, e As EventArgs) Handles comboEmpresa.EditValueChanged

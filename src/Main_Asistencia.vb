@@ -46,7 +46,7 @@ Public Class Main_Asistencia
 
     End Sub
 
-    Private Sub Main_Acceso_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' Runs only after the close was confirmed in FormClosing, and returns the user to the
         ' start window.

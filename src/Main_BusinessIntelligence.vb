@@ -39,7 +39,7 @@ Public Class Main_BusinessIntelligence
     Private Sub comboEmpresa_EditValueChanged(sender As Object, e As EventArgs) Handles comboEmpresa.EditValueChanged
         Cambiar_Empresa()
     End Sub
-    Private Sub Main_Acceso_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Closing this window brings back the default Main_Inicio instance. This runs only if
         ' FormClosing was not cancelled.
         Main_Inicio.Show()

@@ -120,7 +120,7 @@ Partial Public Class Main_Comercial
 
     End Sub
 
-    Private Sub Main_Acceso_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         RemoveHandler AppDomain.CurrentDomain.UnhandledException, AddressOf MyHandler
         Main_Inicio.Show()
     End Sub

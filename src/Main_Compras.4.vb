@@ -20,7 +20,7 @@ Partial Public Class Main_Compras
     End Sub
     Public Sub MyHandler(ByVal sender As Object, ByVal args As UnhandledExceptionEventArgs)
     End Sub
-    Private Sub Main_Acceso_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' This runs only when the close was not cancelled in FormClosing.
         Main_Inicio.Show()
     End Sub

@@ -318,7 +318,7 @@ Partial Public Class Main_Distribucion
     ''' Same screen as Transferencia, switched to cheques through Transferencia_cheques. The Tag is
     ''' shared with Transferencia.
     ''' </summary>
-    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCheques.ItemClick
+    Private Sub btnCheques_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCheques.ItemClick
         Dim form As New Mantenimientos.Win.Tran_Transferencia_Banco
         form.Transferencia_cheques = True
         form.Tag = "Tran_Transferencia_Banco"

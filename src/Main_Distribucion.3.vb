@@ -76,7 +76,7 @@ Partial Public Class Main_Distribucion
         Cambiar_Empresa()
     End Sub
 
-    Private Sub Main_Acceso_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub Main_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' This only runs when closing was not cancelled, so the start window returns only after
         ' the user confirms.
         RemoveHandler AppDomain.CurrentDomain.UnhandledException, AddressOf MyHandler

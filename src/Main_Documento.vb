@@ -35,7 +35,7 @@ Public Class Main_Documento
     Private Sub comboEmpresa_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboEmpresa.EditValueChanged
         Cambiar_Empresa()
     End Sub
-    Private Sub Main_Acceso_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' This runs only after a confirmed close, and it brings back Main_Inicio.
         Main_Inicio.Show()
@@ -209,7 +209,7 @@ Public Class Main_Documento
         System.Configuration.ConfigurationManager.AppSettings.Set("idsucursal_fiscal", ea.idsucursal_fiscal)
         System.Configuration.ConfigurationManager.AppSettings.Set("idsucursal_cd", ea.idsucursal_cd)
     End Sub
-    Private Sub btnRegAsistencia_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRegDocumento.ItemClick
+    Private Sub btnRegDocumento_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRegDocumento.ItemClick
         Dim f As New Mantenimientos.Win.RegistroDocumentos
         Mantenimientos.Win.Util.launchRibbon(Me, f)
     End Sub

@@ -3,7 +3,7 @@ Public Class Main_Flota
     ''' <summary>
     ''' Runs only if the closing confirmation was not cancelled, and brings the start window back.
     ''' </summary>
-    Private Sub Main_Acceso_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Main_Inicio.Show()
     End Sub
     Dim TB_Empresa As New DataTable

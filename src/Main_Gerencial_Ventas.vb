@@ -376,7 +376,7 @@ Public Class Main_Gerencial_Ventas
 
     End Sub
 
-    Private Sub vrnAnalisisVenta2_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta2.ItemClick
+    Private Sub btnAnalisisVenta2_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta2.ItemClick
         Dim Frm As New AnalisisVentas
         Dim frmAux As Form
 
@@ -528,7 +528,7 @@ Public Class Main_Gerencial_Ventas
 
     End Sub
 
-    Private Sub Main_Acceso_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' FormClosed runs only when FormClosing was not cancelled. Closing returns the user to the
         ' Main_Inicio default instance.
         Main_Inicio.Show()

@@ -92,7 +92,7 @@ Public Class Main_Help_Desk
     End Sub
 
 
-    Private Sub Main_Acceso_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub Main_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
 
         ' Runs only when FormClosing did not cancel, and shows Main_Inicio again.
         RemoveHandler AppDomain.CurrentDomain.UnhandledException, AddressOf MyHandler

@@ -7,7 +7,7 @@ Partial Public Class Main_Inventarios
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
 #Region "Eventos"
-    Private Sub Main_Acceso_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Main_Inicio.Show()
     End Sub
 
@@ -110,7 +110,7 @@ Partial Public Class Main_Inventarios
         End Try
     End Sub
 
-    Private Sub btnRecalcularStcoks_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecalcularStocks.ItemClick
+    Private Sub btnRecalcularStocks_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecalcularStocks.ItemClick
         Dim form As New Mantenimientos.Win.Recalcularkardex
         form.Show()
     End Sub
@@ -150,7 +150,7 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub btnRcepcionParteSalida_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionParteSalida.ItemClick
+    Private Sub btnRecepcionParteSalida_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionParteSalida.ItemClick
         Dim form As New Mantenimientos.Win.ParteSalidaRecepcion
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
@@ -284,13 +284,13 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAlmacenes.ItemClick
+    Private Sub btnAlmacenes_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAlmacenes.ItemClick
         Dim form As New Mantenimientos.Win.Man_Almacen
         form.Idmodulo = 28
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMovimientoAlmacenes.ItemClick
+    Private Sub btnMovimientoAlmacenes_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMovimientoAlmacenes.ItemClick
         Dim form As New Mantenimientos.Win.Man_Almacen_Movimiento
         form.Idmodulo = 28
         Mantenimientos.Win.Util.launchRibbon(Me, form)
@@ -327,7 +327,7 @@ Partial Public Class Main_Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
-    Private Sub BarButtonItem10_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisMovimiento.ItemClick
+    Private Sub btnAnalisisMovimiento_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisMovimiento.ItemClick
         Dim form As New Mantenimientos.Win.AnalisisMovimientos
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub

@@ -74,7 +74,7 @@ Partial Public Class Main_Inventarios
         Util.launchRibbon(Me, Frm_SkuClientes)
     End Sub
 
-    Private Sub btnRecepcionDespacion_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionDespachos.ItemClick
+    Private Sub btnRecepcionDespachos_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionDespachos.ItemClick
         Dim Frm_RD As New RecepcionDespachos()
 
         ' Module id 28 is assigned before launch. The same value is used for Solicitudes,

@@ -8,7 +8,7 @@ Public Class Main_Inventarios_Externo
     ''' Companies offered in the combo, also used to look up the selected company's name and id.
     ''' </summary>
     Dim TB_Empresa As New DataTable
-    Private Sub Main_Acceso_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Closing this window shows Main_Inicio again; this only runs when the close was not
         ' cancelled.
         Main_Inicio.Show()

@@ -13,7 +13,7 @@ Public Class Main_Inventarios_obras
     ''' <summary>
     ''' After this window closes, the start window is shown again.
     ''' </summary>
-    Private Sub Main_Acceso_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Main_Inicio.Show()
     End Sub
 
@@ -331,7 +331,7 @@ Public Class Main_Inventarios_obras
         If frm.Visible Then frm.Focus() Else frm.Show()
     End Sub
 
-    Private Sub BarButtonItem10_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisMovimiento.ItemClick
+    Private Sub btnAnalisisMovimiento_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisMovimiento.ItemClick
         Dim frm As New Mantenimientos.Win.AnalisisMovimientos
         frm.MdiParent = Me
         If frm.Visible Then frm.Focus() Else frm.Show()

@@ -224,7 +224,7 @@ Partial Public Class Main_Operaciones
 
 #Region "BOTONES RIBBON OPERACIONES"
 
-    Private Sub btnbtnLocalizacion_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLocalizacion.ItemClick
+    Private Sub btnLocalizacion_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLocalizacion.ItemClick
         Dim frm As New Mantenimientos.Win.Man_Localizacion
         frm.MdiParent = Me
         If frm.Visible Then
@@ -419,7 +419,7 @@ Partial Public Class Main_Operaciones
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub vrnAnalisisVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta2.ItemClick
+    Private Sub btnAnalisisVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta2.ItemClick
         Dim frm As New Mantenimientos.Win.AnalisisVentas
         frm.idmodulo = 30
         Mantenimientos.Win.Util.launchRibbon(Me, frm)

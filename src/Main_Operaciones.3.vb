@@ -36,7 +36,7 @@ Partial Public Class Main_Operaciones
         Cambiar_Empresa()
     End Sub
 
-    Private Sub Main_Acceso_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Main_Inicio.Show()
     End Sub
 
@@ -369,7 +369,7 @@ Partial Public Class Main_Operaciones
         End If
     End Sub
 
-    Private Sub BarButtonItem2_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTipoCambio.ItemClick
+    Private Sub btnTipoCambio_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTipoCambio.ItemClick
         Dim Form As New TipoCambio
         Form.Idmodulo = eModulo.Ventas
         Form.MdiParent = Me

@@ -98,7 +98,7 @@ Partial Public Class Main_Pos_Oline
             fTran.Show()
         End If
     End Sub
-    Private Sub BarButtonItem2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTipoCambio.ItemClick
+    Private Sub btnTipoCambio_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTipoCambio.ItemClick
         Dim fTran As New Mantenimientos.Win.TipoCambio()
         fTran.Idmodulo = eModulo.Pos
         fTran.MdiParent = Me

@@ -44,7 +44,7 @@ Partial Public Class Main_Pos_Oline
     ''' This runs only when FormClosing was not cancelled, so h1 is stopped and Main_Inicio is shown
     ''' again only after the user answers Yes.
     ''' </summary>
-    Private Sub Main_Acceso_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         h1.Abort()
         ' This loop waits on the UI thread until h1 stops reporting IsAlive, and Main_Inicio is
         ' shown only after that.

@@ -51,7 +51,7 @@ Partial Public Class Main_Pos_Oline
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
-    Private Sub vrnAnalisisVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta2.ItemClick
+    Private Sub btnAnalisisVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta2.ItemClick
         Dim mForm As New Mantenimientos.Win.AnalisisVentas
         mForm.idmodulo = 30
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)

@@ -19,7 +19,7 @@ Public Class Main_Produccion
     ''' <summary>
     ''' Closing this window shows Main_Inicio again.
     ''' </summary>
-    Private Sub Main_Acceso_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Main_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Main_Inicio.Show()
 
         Dim oVersionInfo As System.Diagnostics.FileVersionInfo
@@ -228,7 +228,7 @@ Public Class Main_Produccion
     ''' The new form is built before the check and dropped if a window tagged "ProductosProceso" is
     ''' already open; that window is focused instead.
     ''' </summary>
-    Private Sub BarButtonItem11_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnOT.ItemClick
+    Private Sub btnOT_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnOT.ItemClick
         Dim ProductosProceso As New Mantenimientos.Win.ProductosProceso
         For Each _form As Form In Me.MdiChildren
             If _form.Tag = "ProductosProceso" Then
@@ -240,7 +240,7 @@ Public Class Main_Produccion
         ProductosProceso.MdiParent = Me
         ProductosProceso.Show()
     End Sub
-    Private Sub BarButtonItem2_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFase.ItemClick
+    Private Sub btnFase_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFase.ItemClick
         Dim frm As New Mantenimientos.Win.Man_fase
         For Each _form As Form In Me.MdiChildren
             If _form.Tag = "mand_fase" Then
@@ -252,7 +252,7 @@ Public Class Main_Produccion
         frm.MdiParent = Me
         frm.Show()
     End Sub
-    Private Sub BarButtonItem3_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnResponsables.ItemClick
+    Private Sub btnResponsables_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnResponsables.ItemClick
         Dim frm As New Mantenimientos.Win.Man_Responsable
         For Each _form As Form In Me.MdiChildren
             If _form.Tag = "man_responsable" Then
@@ -338,7 +338,7 @@ Public Class Main_Produccion
         Util.launchRibbon(Me, frm)
     End Sub
 
-    Private Sub BarButtonItem4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCaracteristicas.ItemClick
+    Private Sub btnCaracteristicas_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCaracteristicas.ItemClick
         Dim frm As New Mantenimientos.Win.Caracteristicas
         frm.ShowDialog()
     End Sub
