@@ -67,7 +67,7 @@ Partial Public Class Main_Comercial
             incidencias.Telefono_usuario = ""
             incidencias.Data = ""
             incidencias.Email = ""
-            incidencias.Idmodulo = 26
+            incidencias.Idmodulo = General.eModulo.Comercial
             ' The user id is whatever the settings hold at the moment of the error.
             incidencias.codigo_usuario = System.Configuration.ConfigurationManager.AppSettings("usuario_id")
 

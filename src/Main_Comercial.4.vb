@@ -430,7 +430,7 @@ Partial Public Class Main_Comercial
 
     Private Sub btnListaPrecios_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListaPrecios.ItemClick
         Dim frm As New ListaPrecio
-        frm.idmodulo = 26
+        frm.idmodulo = General.eModulo.Comercial
         Util.launchRibbon(Me, frm)
     End Sub
 

@@ -123,7 +123,7 @@ Partial Public Class Main_Comercial
         Dim oForm As New AnalisisVentas
         ' Every screen here that takes a module id receives 26. Change them together so that all
         ' screens opened from this window report the same module.
-        oForm.idmodulo = 26
+        oForm.idmodulo = SoluPos.BusinessEntities.General.eModulo.Comercial
         Util.launchRibbon(Me, oForm)
     End Sub
 
@@ -160,7 +160,7 @@ Partial Public Class Main_Comercial
 
     Private Sub btnProductos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProductos.ItemClick
         Dim oForm As New Man_Producto
-        oForm.Idmodulo = 26
+        oForm.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Comercial
         oForm.ManProductos = True
         Util.launchRibbon(Me, oForm)
     End Sub
@@ -272,7 +272,7 @@ Partial Public Class Main_Comercial
 
     Private Sub btnAnalisisDistribucionComercial_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisDistribucionComercial.ItemClick
         Dim oForm As New AnalisisDistribucionComercial
-        oForm.idmodulo = 26
+        oForm.idmodulo = SoluPos.BusinessEntities.General.eModulo.Comercial
         Util.launchRibbon(Me, oForm)
     End Sub
 
@@ -333,7 +333,7 @@ Partial Public Class Main_Comercial
 
     Private Sub btnTipoNC_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTipoNC.ItemClick
         Dim oForm As New TipoNotaCredito
-        oForm.idmodulo = 26
+        oForm.idmodulo = SoluPos.BusinessEntities.General.eModulo.Comercial
         Util.launchRibbon(Me, oForm)
     End Sub
 
@@ -359,7 +359,7 @@ Partial Public Class Main_Comercial
 
     Private Sub btnIncidenteTicket_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnIncidenteTicket.ItemClick
         Dim oForm As New Man_Incidente_Ticket
-        oForm.Idmodulo = 26
+        oForm.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Comercial
         Util.launchRibbon(Me, oForm)
     End Sub
 
@@ -390,7 +390,7 @@ Partial Public Class Main_Comercial
 
     Private Sub btnBandejaCierreCaja_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnBandejaCierreCaja.ItemClick
         Dim oForm As New BandejaCierreCaja
-        oForm.idmodulo = 26
+        oForm.idmodulo = SoluPos.BusinessEntities.General.eModulo.Comercial
         Util.launchRibbon(Me, oForm)
     End Sub
 
@@ -417,7 +417,7 @@ Partial Public Class Main_Comercial
 
     Private Sub btnSucursales_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSucursales.ItemClick
         Dim oForm As New Sucursales
-        oForm.idModulo = 26
+        oForm.idModulo = SoluPos.BusinessEntities.General.eModulo.Comercial
         Util.launchRibbon(Me, oForm)
     End Sub
 
@@ -463,7 +463,7 @@ Partial Public Class Main_Comercial
 
     Private Sub RptConcesionario_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RptConcesionario.ItemClick
         Dim oForm As New ListaVentasC
-        oForm.idmodulo = 26
+        oForm.idmodulo = SoluPos.BusinessEntities.General.eModulo.Comercial
         Util.launchRibbon(Me, oForm)
     End Sub
 

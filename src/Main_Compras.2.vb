@@ -213,7 +213,7 @@ Partial Public Class Main_Compras
 
     Private Sub btnAreasTrabajo_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAreasTrabajo.ItemClick
         Dim frm As New Man_Area_Trabajo
-        frm.idmodulo = 22
+        frm.idmodulo = eModulo.Compras
         launchRibbon(Me, frm)
     End Sub
 

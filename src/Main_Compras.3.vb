@@ -100,7 +100,7 @@ Partial Public Class Main_Compras
         x.Tag = "SolicitudesPorUsuario"
         ' The literal 22 is also given to Firmas in btnFirmas_ItemClick. The two are separate
         ' literals, so editing one leaves the other unchanged.
-        x.Idmodulo = 22
+        x.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Compras
         Util.launchRibbon(Me, x)
     End Sub
 
@@ -148,7 +148,7 @@ Partial Public Class Main_Compras
 		Dim x As New Firmas
 		' The same module number 22 is used for Solicitudes in btnSolicitudesUsuario_ItemClick.
 		' Both are independent literals.
-		x.Idmodulo = 22
+		x.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Compras
 		Util.launchRibbon(Me, x)
     End Sub
     Private Sub btntendencianPrecios_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btntendencianPrecios.ItemClick

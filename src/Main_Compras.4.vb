@@ -133,51 +133,51 @@ Partial Public Class Main_Compras
 
     Private Sub btnAlmacen_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAlmacen.ItemClick
         Dim Win As New Mantenimientos.Win.Man_Almacen
-        Win.Idmodulo = 22
+        Win.Idmodulo = General.eModulo.Compras
         Mantenimientos.Win.Util.launchRibbon(Me, Win)
     End Sub
 
     Private Sub btnMovimiento_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMovimiento.ItemClick
         Dim Win As New Mantenimientos.Win.Man_Almacen_Movimiento
-        Win.Idmodulo = 22
+        Win.Idmodulo = General.eModulo.Compras
         Mantenimientos.Win.Util.launchRibbon(Me, Win)
     End Sub
 
     Private Sub btnProducto_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProducto.ItemClick
         Dim Win As New Mantenimientos.Win.Man_Producto
         Win.ManProductos = True
-        Win.Idmodulo = 22
+        Win.Idmodulo = General.eModulo.Compras
         Mantenimientos.Win.Util.launchRibbon(Me, Win)
     End Sub
 
     Private Sub btnMarca_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMarca.ItemClick
         Dim Win As New Mantenimientos.Win.Man_Marca
-        Win.Idmodulo = 22
+        Win.Idmodulo = General.eModulo.Compras
         Mantenimientos.Win.Util.launchRibbon(Me, Win)
     End Sub
 
     Private Sub btnFamiliaProductos_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFamiliaProductos.ItemClick
         Dim Win As New Mantenimientos.Win.Man_Familia
-        Win.Idmodulo = 22
+        Win.Idmodulo = General.eModulo.Compras
         Mantenimientos.Win.Util.launchRibbon(Me, Win)
     End Sub
 
     Private Sub btnUnidadMedida_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUnidadMedida.ItemClick
         Dim Win As New Mantenimientos.Win.Man_Unidad_Medida
-        Win.Idmodulo = 22
+        Win.Idmodulo = General.eModulo.Compras
         Mantenimientos.Win.Util.launchRibbon(Me, Win)
     End Sub
 
     Private Sub btnProveedor_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProveedor.ItemClick
         Dim Win As New Mantenimientos.Win.Man_Proveedor
-        Win.Idmodulo = 22
+        Win.Idmodulo = General.eModulo.Compras
         Mantenimientos.Win.Util.launchRibbon(Me, Win)
     End Sub
 
     Private Sub btnSolicitud_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSolicitud.ItemClick
         Dim Win As New Mantenimientos.Win.Solicitudes
         Win.Filtrar_usuario = False
-        Win.Idmodulo = 22
+        Win.Idmodulo = General.eModulo.Compras
         Mantenimientos.Win.Util.launchRibbon(Me, Win)
     End Sub
 

@@ -186,7 +186,7 @@ Partial Public Class Main_Distribucion
 
     Private Sub btnListaPrecios_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListaPrecios.ItemClick
         Dim form As New Mantenimientos.Win.ListaPrecio
-        form.idmodulo = 29
+        form.idmodulo = eModulo.Distribucion
         form.Tag = "ListaPrecio"
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
@@ -418,7 +418,7 @@ Partial Public Class Main_Distribucion
     Private Sub btnRankingProducto_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingProducto.CheckedChanged
         If Not btnRankingProducto.Checked Then Exit Sub
         Dim form As New Mantenimientos.Win.RankingProductosComercial
-        form.Idmodulo = 29
+        form.Idmodulo = eModulo.Distribucion
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
@@ -426,7 +426,7 @@ Partial Public Class Main_Distribucion
         Dim form As New Mantenimientos.Win.RankingClientes
         form.Tag = "RankingClientes"
         form.MdiParent = Me
-        form.Idmodulo = 29
+        form.Idmodulo = eModulo.Distribucion
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 

@@ -56,7 +56,7 @@ Partial Public Class Main_Distribucion
         obj.Telefono_usuario = ""
         obj.Data = ""
         obj.Email = ""
-        obj.Idmodulo = 29
+        obj.Idmodulo = eModulo.Distribucion
         ' This is the same usuario_id key that Inicio uses to load the user's companies.
         obj.codigo_usuario = ConfigurationManager.AppSettings("usuario_id")
 

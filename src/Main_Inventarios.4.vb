@@ -124,7 +124,7 @@ Partial Public Class Main_Inventarios
     Private Sub btnParteEntrada_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParteEntrada.ItemClick
         Dim form As New Mantenimientos.Win.ParteEntrada
         ' The same module value 28 is passed to every screen opened here that takes Idmodulo.
-        form.Idmodulo = 28
+        form.Idmodulo = General.eModulo.Inventarios
         form.BotonOC = False
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
@@ -146,7 +146,7 @@ Partial Public Class Main_Inventarios
 
     Private Sub btnParteSalida_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParteSalida.ItemClick
         Dim form As New Mantenimientos.Win.ParteSalida
-        form.Idmodulo = 28
+        form.Idmodulo = General.eModulo.Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
@@ -157,7 +157,7 @@ Partial Public Class Main_Inventarios
 
     Private Sub btnGuiaRemision_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGuiaRemision.ItemClick
         Dim form As New Mantenimientos.Win.GuiaRemision
-        form.Idmodulo = 28
+        form.Idmodulo = General.eModulo.Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
@@ -280,25 +280,25 @@ Partial Public Class Main_Inventarios
 
     Private Sub btnProveedor_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProveedor.ItemClick
         Dim form As New Mantenimientos.Win.Man_Proveedor
-        form.Idmodulo = 28
+        form.Idmodulo = General.eModulo.Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
     Private Sub btnAlmacenes_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAlmacenes.ItemClick
         Dim form As New Mantenimientos.Win.Man_Almacen
-        form.Idmodulo = 28
+        form.Idmodulo = General.eModulo.Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
     Private Sub btnMovimientoAlmacenes_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMovimientoAlmacenes.ItemClick
         Dim form As New Mantenimientos.Win.Man_Almacen_Movimiento
-        form.Idmodulo = 28
+        form.Idmodulo = General.eModulo.Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
     Private Sub btnProductos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProductos.ItemClick
         Dim form As New Mantenimientos.Win.Man_Producto
-        form.Idmodulo = 28
+        form.Idmodulo = General.eModulo.Inventarios
         form.ManProductos = True
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
@@ -396,7 +396,7 @@ Partial Public Class Main_Inventarios
 
     Private Sub btnSolicitud_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSolicitud.ItemClick
         Dim form As New Mantenimientos.Win.Solicitudes
-        form.Idmodulo = 28
+        form.Idmodulo = General.eModulo.Inventarios
         Mantenimientos.Win.Util.launchRibbon(Me, form)
     End Sub
 
@@ -428,7 +428,7 @@ Partial Public Class Main_Inventarios
 
     Private Sub btnGuiaIngreso_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGuiaIngreso.ItemClick
         Dim form As New Mantenimientos.Win.GuiaRemision
-        form.Idmodulo = 28
+        form.Idmodulo = General.eModulo.Inventarios
         form.Tag = "GuiaRemisionIngreso"
         form.GuiaIngreso = True
         Mantenimientos.Win.Util.launchRibbon(Me, form)

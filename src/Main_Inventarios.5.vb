@@ -80,7 +80,7 @@ Partial Public Class Main_Inventarios
         ' Module id 28 is assigned before launch. The same value is used for Solicitudes,
         ' Tran_Requerimiento_Kardex_TRF and PrivilegiosAlmacen in this window, so changing it here
         ' alone would make them disagree.
-        Frm_RD.Idmodulo = 28
+        Frm_RD.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Inventarios
         Util.launchRibbon(Me, Frm_RD)
     End Sub
 
@@ -95,7 +95,7 @@ Partial Public Class Main_Inventarios
         ' The module id matches the other screens opened with 28.
         frm.Filtrar_usuario = True
         frm.Tag = "SolicitudesPorUsuario"
-        frm.Idmodulo = 28
+        frm.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Inventarios
         Util.launchRibbon(Me, frm)
     End Sub
 
@@ -311,7 +311,7 @@ Partial Public Class Main_Inventarios
 
         ' Module id is set before launch, with the same value 28 used by the other screens of this
         ' window.
-        frm_Requerimientos.IdModulo = 28
+        frm_Requerimientos.IdModulo = SoluPos.BusinessEntities.General.eModulo.Inventarios
         Util.launchRibbon(Me, frm_Requerimientos)
     End Sub
     Private Sub btnTransferenciasTelas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTransferenciasTelas.ItemClick
@@ -338,7 +338,7 @@ Partial Public Class Main_Inventarios
         Dim frm As New PrivilegiosAlmacen
         ' Module id is set before launch, with the same value 28 as the other screens of this
         ' window.
-        frm.Idmodulo = 28
+        frm.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Inventarios
         Util.launchRibbon(Me, frm)
     End Sub
 

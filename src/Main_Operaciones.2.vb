@@ -63,7 +63,7 @@ Partial Public Class Main_Operaciones
 #Region "BOTONES RIBBON PARAMETROS"
     Private Sub btnListaPrecios_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListaPrecios.ItemClick
         Dim frm As New Mantenimientos.Win.ListaPrecio
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
 
         frm.MdiParent = Me
         If frm.Visible Then
@@ -242,18 +242,18 @@ Partial Public Class Main_Operaciones
 #Region "BOTONES RIBBON POS"
     Private Sub btnCierreCaja_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCierreCaja.ItemClick
         Dim frm As New Mantenimientos.Win.CierreCaja
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
     Private Sub btnStock_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStockDocumentos.ItemClick
         Dim frm As New Mantenimientos.Win.Stock
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
     Private Sub btnMovimientoCaja_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMovimientoCaja.ItemClick
         Dim frm As New Mantenimientos.Win.Con_Movimiento_Cuenta_Banco
         frm.Flag_pos = True
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 #End Region
@@ -309,72 +309,72 @@ Partial Public Class Main_Operaciones
     End Sub
     Private Sub btnAnalisisVenta_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta.ItemClick
         Dim frm As New Mantenimientos.Win.AnalisisVentas
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
     Private Sub btnVentaVenderes_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVentaVenderes.ItemClick
         Dim frm As New Mantenimientos.Win.VentasVendedor
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnRankingProducto_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingProducto.ItemClick
         Dim frm As New Mantenimientos.Win.RankingProductosComercial
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnRankingCliente_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingCliente.ItemClick
         Dim frm As New Mantenimientos.Win.RankingClientes
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnParteEntrada_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParteEntrada.ItemClick
         Dim frm As New Mantenimientos.Win.ParteEntrada
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnParteSalida_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParteSalida.ItemClick
         Dim frm As New Mantenimientos.Win.ParteSalida
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnProveedores_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProveedores.ItemClick
         Dim frm As New Mantenimientos.Win.Man_Proveedor
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnStockFecha_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStockFecha.ItemClick
         Dim frm As New Mantenimientos.Win.StockFecha
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnStock2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStock2.ItemClick
         Dim frm As New Mantenimientos.Win.Stock
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnAnalisisMovimiento_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisMovimiento.ItemClick
         Dim frm As New Mantenimientos.Win.AnalisisMovimientos
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnAnalisisStock_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisStock.ItemClick
         Dim frm As New Mantenimientos.Win.AnalisisStock
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnTomaInventario_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTomaInventario.ItemClick
         Dim frm As New Mantenimientos.Win.Inventario
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
@@ -392,60 +392,60 @@ Partial Public Class Main_Operaciones
     End Sub
     Private Sub btnInventarioInicial_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnInventarioInicial.ItemClick
         Dim frm As New Mantenimientos.Win.SaldosIniciales
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
     Private Sub btnListaConsignaciones_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListaConsignaciones.ItemClick
         Dim frm As New Mantenimientos.Win.consignaciones
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnLiquidarConsignaciones_ItemClick_1(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLiquidarConsignaciones.ItemClick
         Dim frm As New Mantenimientos.Win.LiquidiacionConsignaciones
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
     Private Sub btnStockConListaPrecios_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStockConListaPrecios.ItemClick
         Dim frm As New Mantenimientos.Win.StockConListaPrecios
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnProductos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As New Mantenimientos.Win.Man_Producto
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         frm.ManProductos = True
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnAnalisisVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta2.ItemClick
         Dim frm As New Mantenimientos.Win.AnalisisVentas
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnVentaVendedor2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVentaVendedor2.ItemClick
         Dim frm As New Mantenimientos.Win.VentasVendedor
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnRankingVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingproductos2.ItemClick
         Dim frm As New Mantenimientos.Win.RankingProductosComercial
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnRankingCliente2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingCliente2.ItemClick
         Dim frm As New Mantenimientos.Win.RankingClientes
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnImpresionEtiquetas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImpresionEtiquetas.ItemClick
         Dim frm As New Mantenimientos.Win.ImpresionEtiquetas
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
@@ -466,19 +466,19 @@ Partial Public Class Main_Operaciones
 
     Private Sub btnKardexProducto_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKardexProducto.ItemClick
         Dim frm As New Mantenimientos.Win.KardexProducto
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnProductosVendidos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProductosVendidos.ItemClick
         Dim frm As New Mantenimientos.Win.ProductosVendidos
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
 
     Private Sub btnDevolucionDinero_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDevolucionDinero.ItemClick
         Dim frm As New Mantenimientos.Win.DevolucionDinero
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Mantenimientos.Win.Util.launchRibbon(Me, frm)
     End Sub
     ''' <summary>
@@ -486,7 +486,7 @@ Partial Public Class Main_Operaciones
     ''' </summary>
     Private Sub btnRecalcular_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecalcular.ItemClick
         Dim frm As New Mantenimientos.Win.Recalcularkardex
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         frm.Show()
     End Sub
     Private Sub btnNuevaTarjeta_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNuevaTarjeta.ItemClick

@@ -65,17 +65,17 @@ Partial Public Class Main_Operaciones
     End Sub
     Private Sub btnRecepcionDespachos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionDespachos.ItemClick
         Dim frm As New RecepcionDespachos
-        frm.Idmodulo = 30
+        frm.Idmodulo = General.eModulo.Pos
         Util.launchRibbon(Me, frm)
     End Sub
     Private Sub btnGiftCard_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGiftCard.ItemClick
         Dim frm As New Tran_GiftCard
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Util.launchRibbon(Me, frm)
     End Sub
     Private Sub btnCuentasXCobrar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCuentasXCobrar.ItemClick
         Dim frm As New Tran_Cuentas_x_Cobrar
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Util.launchRibbon(Me, frm)
     End Sub
     Private Sub btnEntreTiendas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEntreTiendas.ItemClick
@@ -84,7 +84,7 @@ Partial Public Class Main_Operaciones
     End Sub
     Private Sub btnAvanceMeta_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAvanceMeta.ItemClick
         Dim frm As New AvanceMeta
-        frm.idmodulo = 30
+        frm.idmodulo = General.eModulo.Pos
         Util.launchRibbon(Me, frm)
     End Sub
     Private Sub btnSeguimientoTRF_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSeguimientoTRF.ItemClick

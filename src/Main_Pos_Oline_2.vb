@@ -21,64 +21,64 @@ Partial Public Class Main_Pos_Oline
 
     Private Sub btnInventarioInicial_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnInventarioInicial.ItemClick
         Dim mForm As New Mantenimientos.Win.SaldosIniciales
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
     Private Sub btnListaConsignaciones_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListaConsignaciones.ItemClick
         Dim mForm As New Mantenimientos.Win.consignaciones
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
     Private Sub btnLiquidarConsignaciones_ItemClick_1(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLiquidarConsignaciones.ItemClick
         Dim mForm As New Mantenimientos.Win.LiquidiacionConsignaciones
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
 
     End Sub
 
     Private Sub btnStockConListaPrecios_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnStockConListaPrecios.ItemClick
         Dim mForm As New Mantenimientos.Win.StockConListaPrecios
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
     Private Sub btnProductos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProductos.ItemClick
         Dim mForm As New Mantenimientos.Win.Man_Producto
-        mForm.Idmodulo = 30
+        mForm.Idmodulo = General.eModulo.Pos
         mForm.ManProductos = True
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
     Private Sub btnAnalisisVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVenta2.ItemClick
         Dim mForm As New Mantenimientos.Win.AnalisisVentas
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
     Private Sub btnVentaVendedor2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVentaVendedor2.ItemClick
         Dim mForm As New Mantenimientos.Win.VentasVendedor
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
     Private Sub btnRankingVenta2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingproductos2.ItemClick
         Dim mForm As New Mantenimientos.Win.RankingProductosComercial
-        mForm.Idmodulo = 30
+        mForm.Idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
 
     End Sub
 
     Private Sub btnRankingCliente2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRankingCliente2.ItemClick
         Dim mForm As New Mantenimientos.Win.RankingClientes
-        mForm.Idmodulo = 30
+        mForm.Idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
     Private Sub btnImpresionEtiquetas_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImpresionEtiquetas.ItemClick
         Dim mForm As New Mantenimientos.Win.ImpresionEtiquetas
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
@@ -99,19 +99,19 @@ Partial Public Class Main_Pos_Oline
 
     Private Sub btnKardexProducto_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKardexProducto.ItemClick
         Dim mForm As New Mantenimientos.Win.KardexProducto
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
     Private Sub btnProductosVendidos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProductosVendidos.ItemClick
         Dim mForm As New Mantenimientos.Win.ProductosVendidos
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
     Private Sub btnDevolucionDinero_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDevolucionDinero.ItemClick
         Dim mForm As New Mantenimientos.Win.DevolucionDinero
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
@@ -120,7 +120,7 @@ Partial Public Class Main_Pos_Oline
 
     Private Sub btnRecalcular_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecalcular.ItemClick
         Dim mForm As New Mantenimientos.Win.Recalcularkardex
-        mForm.Idmodulo = 30
+        mForm.Idmodulo = General.eModulo.Pos
         ' Shown as a separate window, not docked through launchRibbon like the other
         ' Recalcularkardex button.
         mForm.Show()
@@ -203,7 +203,7 @@ Partial Public Class Main_Pos_Oline
         mForm.Flag_merma = "S"
         mForm.Form_merma = New Mantenimientos.Win.RecepcionDespachosMerma
         mForm.Formulario = Me
-        mForm.Idmodulo = 30
+        mForm.Idmodulo = General.eModulo.Pos
         ' Modal: the main window waits until a dispatch type is chosen or the dialog closes.
         mForm.ShowDialog()
 
@@ -211,7 +211,7 @@ Partial Public Class Main_Pos_Oline
 
     Private Sub btnGiftCard_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGiftCard.ItemClick
         Dim mForm As New Mantenimientos.Win.Tran_GiftCard
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         ' The gift card screen gets this form's image table, so both share the same table.
         mForm.TBTarjeta = TbImages
 
@@ -220,7 +220,7 @@ Partial Public Class Main_Pos_Oline
 
     Private Sub btnCuentasXCobrar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCuentasXCobrar.ItemClick
         Dim mForm As New Mantenimientos.Win.Tran_Cuentas_x_Cobrar
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
@@ -231,7 +231,7 @@ Partial Public Class Main_Pos_Oline
 
     Private Sub btnAvanceMeta_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAvanceMeta.ItemClick
         Dim mForm As New Mantenimientos.Win.AvanceMeta
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
@@ -247,7 +247,7 @@ Partial Public Class Main_Pos_Oline
 
     Private Sub btnincidentes_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnincidentes.ItemClick
         Dim mForm As New Mantenimientos.Win.Man_Incidente_Ticket
-        mForm.Idmodulo = 30
+        mForm.Idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
@@ -368,7 +368,7 @@ Partial Public Class Main_Pos_Oline
     Private Sub BarButtonItem2_ItemClick_1(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
         Dim mForm As New Mantenimientos.Win.ListaVentasC
         mForm.Tag = "Lista Concesionario Tortevex"
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 #End Region
@@ -377,13 +377,13 @@ Partial Public Class Main_Pos_Oline
 
     Private Sub btnVentasVendedorRDCDetalle_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVentasVendedorRDCDetalle.ItemClick
         Dim mForm As New Mantenimientos.Win.VentasVendedorRDCDetalle
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
     Private Sub btnProductosVendidos1_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProductosVendidos1.ItemClick
         Dim mForm As New Mantenimientos.Win.ProductosVendidos
-        mForm.idmodulo = 30
+        mForm.idmodulo = General.eModulo.Pos
         Call Mantenimientos.Win.Util.launchRibbon(Me, mForm)
     End Sub
 
