@@ -182,10 +182,10 @@ Public Class Main_Administrador
         Try
             ' IIf yields 0 or 1, which Visibility takes as BarItemVisibility.Always or Never. A
             ' denied Ver permission hides the button.
-            btnManEstado.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Estados, Definiciones.eTipoAcceso.Ver), 0, 1)
-            btnManErpGrupo.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Erp_Grupo, Definiciones.eTipoAcceso.Ver), 0, 1)
-            btnManErpAccesoGrupo.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Erp_Acceso, Definiciones.eTipoAcceso.Ver), 0, 1)
-            btnManParametro.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Man_Parametro, Definiciones.eTipoAcceso.Ver), 0, 1)
+            btnManEstado.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Estados, Definiciones.eTipoAcceso.Ver), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+            btnManErpGrupo.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Erp_Grupo, Definiciones.eTipoAcceso.Ver), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+            btnManErpAccesoGrupo.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Erp_Acceso, Definiciones.eTipoAcceso.Ver), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+            btnManParametro.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Man_Parametro, Definiciones.eTipoAcceso.Ver), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
 
             ' Or evaluates both comparisons. The Autorizaciones button shows only for the Publica
             ' or Facturacion credential.

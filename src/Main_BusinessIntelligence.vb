@@ -54,10 +54,10 @@ Public Class Main_BusinessIntelligence
         ' The IIf result maps onto BarItemVisibility, where 0 is Always and 1 is Never. Only these
         ' four buttons and the RR. HH. group are gated, all on write access. Every other button
         ' stays visible.
-        btnDMVentas.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.BI_Ventas, Definiciones.eTipoAcceso.Escritura), 0, 1)
-        btnDMMovimientos.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.BI_Logistica_Movimientos, Definiciones.eTipoAcceso.Escritura), 0, 1)
-        btnProfundidad.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.BI_Profundidad, Definiciones.eTipoAcceso.Escritura), 0, 1)
-        btnDMClientes.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.BI_Clientes, Definiciones.eTipoAcceso.Escritura), 0, 1)
+        btnDMVentas.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.BI_Ventas, Definiciones.eTipoAcceso.Escritura), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        btnDMMovimientos.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.BI_Logistica_Movimientos, Definiciones.eTipoAcceso.Escritura), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        btnProfundidad.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.BI_Profundidad, Definiciones.eTipoAcceso.Escritura), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        btnDMClientes.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.BI_Clientes, Definiciones.eTipoAcceso.Escritura), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
         rpRRHH.Visible = IIf(UsuarioBL.EsAccesible(General.ePrograma.BI_REPORT_BI_VENTAS_METAS, Definiciones.eTipoAcceso.Escritura), True, False)
     End Sub
 
