@@ -1,4 +1,0 @@
-Partial Class Main_Distribucion
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class Main_Pos_Oline
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class
