@@ -95,7 +95,6 @@ Public Class Main_Administrador
     End Sub
     Public Sub Inicio()
         Try
-            Dim MyFileVersionInfo As System.Diagnostics.FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
             ' The version suffix is only added for a ClickOnce deployment. Run any other way, the
             ' status bar shows just "ADMINISTRADOR".
             If My.Application.IsNetworkDeployed Then BarStaticItem1.Caption = BarStaticItem1.Caption & " - " & My.Application.Deployment.CurrentVersion.ToString()
@@ -152,7 +151,6 @@ Public Class Main_Administrador
     End Sub
     Public Sub Cambiar_Empresa()
         Try
-            Dim est As Short = 0
 
             ' Any company change, including the ones Inicio triggers, disposes every open child
             ' window, so unsaved edits in them are lost.

@@ -90,7 +90,6 @@ Public Class Main_Asistencia
         Try
             valida_usuario()
 
-            Dim afv As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
 
             If My.Application.IsNetworkDeployed Then
                 ' The deployment version exists only for a network-deployed install. Reading it
@@ -172,7 +171,6 @@ Public Class Main_Asistencia
     Public Sub Cambiar_Empresa()
         Try
             Dim frm_eliminar As Form
-            Dim i As Short = 0
 
             ' Every open child form is discarded before the company changes, so no tab keeps
             ' working with the previous company's data. MdiChildren returns an array, so removing
@@ -245,7 +243,6 @@ Public Class Main_Asistencia
     ''' </summary>
     Public Sub Empresa()
 
-        Dim formulario As New CambioClave
         Dim BE_Empresa As New Empresa_BE
         BE_Empresa = Empresa_BL.Obtener(CInt(ConfigurationManager.AppSettings("idempresa")), False)
 

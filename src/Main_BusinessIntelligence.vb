@@ -199,7 +199,6 @@ Public Class Main_BusinessIntelligence
 
     Sub Cambiar_Empresa()
         Try
-            Dim i As Int16 = 0
             ' Every open child form is discarded on a company change, so no form opened under the
             ' previous company stays open.
             For Each frm As System.Windows.Forms.Form In Me.MdiChildren()
@@ -279,7 +278,6 @@ Public Class Main_BusinessIntelligence
 
     End Sub
     Sub Empresa()
-        Dim Clv As New Mantenimientos.Win.CambioClave
         Dim BE_Empresa As New Empresa_BE
         BE_Empresa = Empresa_BL.Obtener(ConfigurationManager.AppSettings("idempresa"), False)
 

@@ -47,7 +47,6 @@ Partial Public Class Main_Comercial
                 Configuration.ConfigurationManager.AppSettings.Set("codigo_empresa", fila("idempresa"))
 
             Next
-            Dim myFileVersionInfo As FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Windows.Forms.Application.ExecutablePath)
             ' Only network deployments add the deployed version to the status caption.
             If My.Application.IsNetworkDeployed Then
                 BarStaticItem1.Caption += " - " + My.Application.Deployment.CurrentVersion.ToString
@@ -150,7 +149,6 @@ Partial Public Class Main_Comercial
         Try
 
             Dim IdEmpresa As Integer
-            Dim Flag_Dispose As Short = 0
             ' MdiChildren returns a copy of the array, so disposing children inside the loop does
             ' not disturb the iteration. Only the form named by ventana_no_cierra stays open.
             For Each MdiChild As Form In Me.MdiChildren
@@ -233,7 +231,6 @@ Partial Public Class Main_Comercial
     ''' the screens opened later.
     ''' </summary>
     Public Sub Empresa()
-        Dim frm As New CambioClave
         Dim BE_Emp As New Empresa_BE
         ' The "idempresa" setting must hold an integer, or CInt throws and Inicio stops here.
         BE_Emp = Empresa_BL.Obtener(CInt(Configuration.ConfigurationManager.AppSettings.Get("idempresa")), True, True)

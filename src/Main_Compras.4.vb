@@ -47,7 +47,6 @@ Partial Public Class Main_Compras
 
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            Dim info As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
             gNombreUsuario.Caption = My.Settings.usuario_nombre
 
             My.Application.ChangeCulture("es-PE")
@@ -98,7 +97,6 @@ Partial Public Class Main_Compras
     End Sub
     Private Sub comboEmpresa_EditValueChanged(sender As Object, e As EventArgs) Handles comboEmpresa.EditValueChanged
         Try
-            Dim contador As Short = 0
             ' MdiChildren returns an array, so closing forms inside the loop does not disturb it.
             ' Every open screen is dropped on a company switch, so none keeps working with the
             ' previous company's id.

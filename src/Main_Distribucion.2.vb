@@ -22,7 +22,6 @@ Partial Public Class Main_Distribucion
     Public Sub Cambiar_Empresa()
         Try
             Dim frm As Form
-            Dim reg As Int16 = 0
             ' MdiChildren returns an array, so closing forms inside this loop does not change the
             ' sequence being walked.
             For Each frm In Me.MdiChildren
@@ -112,7 +111,6 @@ Partial Public Class Main_Distribucion
         Else
             comboEmpresa.Edit.Appearance.BackColor = Color.White
         End If
-        Dim colorFondo As Drawing.Color
 
 
     End Sub

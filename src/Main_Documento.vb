@@ -65,7 +65,6 @@ Public Class Main_Documento
     Public Sub Inicio()
         Try
             valida_usuario()
-            Dim info As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
 
             If My.Application.IsNetworkDeployed Then
                 ' The published version is appended only when the application runs from a network
@@ -140,7 +139,6 @@ Public Class Main_Documento
     ''' </summary>
     Public Sub Cambiar_Empresa()
         Try
-            Dim i As Short = 0
             Dim Form_Init As System.Windows.Forms.Form
             For Each Form_Init In Me.MdiChildren
                 Form_Init.Close()
@@ -198,7 +196,6 @@ Public Class Main_Documento
     ''' </summary>
     Sub Empresa()
 
-        Dim f_Cambio_Clave As New Mantenimientos.Win.CambioClave
         Dim ea As New Empresa_BE
         ea = Empresa_BL.Obtener(System.Configuration.ConfigurationManager.AppSettings("idempresa"), False)
 

@@ -29,7 +29,6 @@ Public Class Main_Flota
     End Sub
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            Dim myFileVersionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
             gNombreUsuario.Caption = My.Settings.usuario_nombre
             My.Application.ChangeCulture("es-PE")
 
@@ -77,7 +76,6 @@ Public Class Main_Flota
     Private Sub comboEmpresa_EditValueChanged(sender As Object, e As EventArgs) Handles comboEmpresa.EditValueChanged
         Try
             Dim reporte As Form
-            Dim i As Int16 = 0
             ' Every open child window is disposed on a company change, so screens opened
             ' afterwards read the new company's settings.
             For Each reporte In Me.MdiChildren
@@ -109,7 +107,6 @@ Public Class Main_Flota
 
     End Sub
     Public Sub Inicio()
-        Dim myFileVersionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
         ' Outside a network deployment the status caption keeps its designer text.
         If My.Application.IsNetworkDeployed Then
             BarStaticItem1.Caption = SoluPos.BusinessEntities.General.eModulo.FLOTAS.ToString.ToUpper & " - " & My.Application.Deployment.CurrentVersion.ToString

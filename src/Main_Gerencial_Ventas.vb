@@ -231,7 +231,6 @@ Public Class Main_Gerencial_Ventas
         Try
 
             Dim f As Form
-            Dim i As Int16 = 0
 
             ' MdiChildren returns a copy of the child array, so disposing children inside the loop
             ' does not disturb the iteration. Every open report is closed, so none keeps working
@@ -299,7 +298,6 @@ Public Class Main_Gerencial_Ventas
     End Sub
 
     Sub Empresa()
-        Dim Frm As New CambioClave
         Dim BE_Empresa As New Empresa_BE
 
         BE_Empresa = Empresa_BL.Obtener(ConfigurationManager.AppSettings("idempresa"), False)

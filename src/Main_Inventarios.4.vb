@@ -170,7 +170,6 @@ Partial Public Class Main_Inventarios
     ''' company id, the module parameters and the book codes.
     ''' </summary>
     Public Sub Inicio()
-        Dim fvi As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
         ' Deployment.CurrentVersion is only available for network-deployed (ClickOnce) runs and
         ' throws otherwise, hence the guard. Each call appends another suffix to the existing
         ' caption.

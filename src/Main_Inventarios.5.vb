@@ -103,7 +103,6 @@ Partial Public Class Main_Inventarios
         Try
 
             Dim frm_importar_Telas As ImportacionTelasSylelix
-            Dim dtEmpresa As New DataTable
             frm_importar_Telas = New ImportacionTelasSylelix
             Try
                 frm_importar_Telas.ShowDialog()

@@ -89,7 +89,6 @@ Public Class Main_Inventarios_Externo
     Private Sub comboEmpresa_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboEmpresa.EditValueChanged
         Try
             Dim auxFormulario As Form
-            Dim Contador As Int16 = 0
             ' MdiChildren returns an array, so closing tabs inside the loop does not disturb it;
             ' every open tab is closed before the company switch.
             For Each auxFormulario In MdiChildren

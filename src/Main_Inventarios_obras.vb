@@ -80,7 +80,6 @@ Public Class Main_Inventarios_obras
 
     Private Sub comboEmpresa_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboEmpresa.EditValueChanged
         Try
-            Dim i As Int16 = 0
             ' Every open screen is discarded before the company changes, so no tab keeps working
             ' with settings loaded for the previous company.
             For Each frm In Me.MdiChildren

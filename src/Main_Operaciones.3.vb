@@ -58,7 +58,6 @@ Partial Public Class Main_Operaciones
     Public Sub Inicio()
         Try
             valida_usuario()
-            Dim versionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
             ' The deployment version is appended only for network-deployed installs. Otherwise the
             ' caption stays as designed.
             If My.Application.IsNetworkDeployed Then
@@ -189,7 +188,6 @@ Partial Public Class Main_Operaciones
     Public Sub Cambiar_Empresa()
         Try
             Dim Frm As Form
-            Dim Contador As Short = 0
             ' Every MDI child is closed before switching, so no open screen keeps working with the
             ' previous company's settings.
             For Each Frm In Me.MdiChildren
@@ -256,7 +254,6 @@ Partial Public Class Main_Operaciones
     Public Sub MyHandler(ByVal [sender] As Object, ByVal args As UnhandledExceptionEventArgs)
     End Sub
     Public Sub Empresa()
-        Dim FrmclaveNuevo As New CambioClave
         Dim EmpresaBE As New Empresa_BE
         EmpresaBE = Empresa_BL.Obtener(CInt(ConfigurationManager.AppSettings("idempresa")), False)
         ConfigurationManager.AppSettings.Set("direccion_empresa", EmpresaBE.Direccion)

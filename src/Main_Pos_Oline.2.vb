@@ -135,7 +135,7 @@ Partial Public Class Main_Pos_Oline
     End Sub
      
     Private Sub Grabar_Version()
-        Dim Gra As Boolean = Venta_BL.Grabar_Version(ConfigurationManager.AppSettings("idsucursal"), ConfigurationManager.AppSettings("version_sistema"))
+        Venta_BL.Grabar_Version(ConfigurationManager.AppSettings("idsucursal"), ConfigurationManager.AppSettings("version_sistema"))
     End Sub
 
     Private Sub promociones_cruzadas_vigentes()
@@ -259,7 +259,6 @@ Partial Public Class Main_Pos_Oline
     Public Sub Cambiar_Empresa()
 
         Try
-            Dim Contador As Short = 0
 
             ' Child windows are closed first so none keep working with the previous company's
             ' settings.
@@ -357,7 +356,6 @@ Partial Public Class Main_Pos_Oline
     Public Sub Empresa()
 
         Dim BEEmpresa As Empresa_BE
-        Dim FormCambioClave As New CambioClave
 
         BEEmpresa = New Empresa_BE
         BEEmpresa = Empresa_BL.Obtener(ConfigurationManager.AppSettings("idempresa"), False, True)

@@ -123,7 +123,6 @@ Public Class Main_Produccion
     End Sub
     Private Sub comboEmpresa_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles comboEmpresa.EditValueChanged
         Try
-            Dim Cont As Int16 = 0
             Dim h As Form
             ' Every EditValue change, including the ones made during Load, closes all MDI
             ' children, so no window stays open across a company switch. MdiChildren returns an
