@@ -54,13 +54,13 @@ Public Class Main_Documento
         ' BarItemVisibility.Always is 0 and Never is 1, so each button shows only when the user
         ' has register access to its program. The designer starts btnRegDocumento as Never, so it
         ' stays hidden unless access is granted here.
-        Me.btnRegDocumento.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.DOCUMENTOS, eTipoAcceso.TIPO_REGISTRO), 0, 1)
-        Me.btnAlmacen.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.ALMACENES_DOC, eTipoAcceso.TIPO_REGISTRO), 0, 1)
-        Me.btnZona.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.ZONAS_DOC, eTipoAcceso.TIPO_REGISTRO), 0, 1)
-        Me.btnArea.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.AREAS_DOC, eTipoAcceso.TIPO_REGISTRO), 0, 1)
-        Me.btnFila.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FILAS_DOC, eTipoAcceso.TIPO_REGISTRO), 0, 1)
-        Me.btnUbicacion.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.UBICACIONES_DOC, eTipoAcceso.TIPO_REGISTRO), 0, 1)
-        Me.btnTipo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.TIPOS_DOC, eTipoAcceso.TIPO_REGISTRO), 0, 1)
+        Me.btnRegDocumento.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.DOCUMENTOS, eTipoAcceso.TIPO_REGISTRO), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        Me.btnAlmacen.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.ALMACENES_DOC, eTipoAcceso.TIPO_REGISTRO), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        Me.btnZona.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.ZONAS_DOC, eTipoAcceso.TIPO_REGISTRO), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        Me.btnArea.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.AREAS_DOC, eTipoAcceso.TIPO_REGISTRO), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        Me.btnFila.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FILAS_DOC, eTipoAcceso.TIPO_REGISTRO), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        Me.btnUbicacion.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.UBICACIONES_DOC, eTipoAcceso.TIPO_REGISTRO), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        Me.btnTipo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.TIPOS_DOC, eTipoAcceso.TIPO_REGISTRO), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
     End Sub
     Public Sub Inicio()
         Try
