@@ -178,7 +178,7 @@ Public Class Main_Administrador
     End Sub
     Public Sub Valida_Usuario()
         Try
-            ' IIf yields 0 or 1, which Visibility takes as BarItemVisibility.Always or Never. A
+            ' IIf yields BarItemVisibility.Always or Never. A
             ' denied Ver permission hides the button.
             btnManEstado.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Estados, Definiciones.eTipoAcceso.Ver), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
             btnManErpGrupo.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Erp_Grupo, Definiciones.eTipoAcceso.Ver), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)

@@ -51,7 +51,7 @@ Public Class Main_BusinessIntelligence
 
 
     Sub valida_usuario()
-        ' The IIf result maps onto BarItemVisibility, where 0 is Always and 1 is Never. Only these
+        ' The IIf result is a BarItemVisibility, Always or Never. Only these
         ' four buttons and the RR. HH. group are gated, all on write access. Every other button
         ' stays visible.
         btnDMVentas.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.BI_Ventas, Definiciones.eTipoAcceso.Escritura), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)

@@ -121,7 +121,7 @@ Partial Public Class Main_Comercial
 
     Private Sub btnAnalisisVentas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnalisisVentas.ItemClick
         Dim oForm As New AnalisisVentas
-        ' Every screen here that takes a module id receives 26. Change them together so that all
+        ' Every screen here that takes a module id receives eModulo.Comercial. Change them together so that all
         ' screens opened from this window report the same module.
         oForm.idmodulo = SoluPos.BusinessEntities.General.eModulo.Comercial
         Util.launchRibbon(Me, oForm)

@@ -60,9 +60,9 @@ Partial Public Class Main_Comercial
     ''' blocked until this dialog closes, and the click handler does not return until then.
     ''' </summary>
     Private Sub btnMaestroRutas_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMaestroRutas.ItemClick
-        Using frmmain As New Mantenimientos.Win.Man_MaestroRutas
-            frmmain.ShowDialog()
-        End Using
+        Dim frmmain As New Mantenimientos.Win.Man_MaestroRutas
+        frmmain.ShowDialog()
+        frmmain.Dispose()
     End Sub
     Private Sub btnParametrosSurtido_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametrosSurtido.ItemClick
         Dim frmmain As New Mantenimientos.Win.MaestroRepo
@@ -73,9 +73,9 @@ Partial Public Class Main_Comercial
     ''' returns and let other menu items open while the parameters are being edited.
     ''' </summary>
     Private Sub btnParametrosReposicion_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametrosReposicion.ItemClick
-        Using frmmain As New Mantenimientos.Win.Transferencias_Parametro
-            frmmain.ShowDialog()
-        End Using
+        Dim frmmain As New Mantenimientos.Win.Transferencias_Parametro
+        frmmain.ShowDialog()
+        frmmain.Dispose()
     End Sub
     Private Sub btnParametrosMaximos_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParametrosMaximos.ItemClick
         Dim frmmain As New Mantenimientos.Win.Man_ParametroMax

@@ -146,8 +146,8 @@ Partial Public Class Main_Compras
 
 	Private Sub btnFirmas_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFirmas.ItemClick
 		Dim x As New Firmas
-		' The same module number 22 is used for Solicitudes in btnSolicitudesUsuario_ItemClick.
-		' Both are independent literals.
+		' The same module, eModulo.Compras, is used for Solicitudes in btnSolicitudesUsuario_ItemClick.
+		' Each is set on its own.
 		x.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Compras
 		Util.launchRibbon(Me, x)
     End Sub

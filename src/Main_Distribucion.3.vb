@@ -97,7 +97,7 @@ Partial Public Class Main_Distribucion
 
     Sub valida_usuario()
 
-        ' The IIf result sets the DevExpress BarItemVisibility value: 0 shows the item and 1 hides
+        ' The IIf result sets the DevExpress BarItemVisibility value: Always shows the item and Never hides
         ' it. Each ribbon item is shown only when the user has General access to its program.
         btnLiquidacionVentas.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.rbtnLiquidacionVentas, eTipoAcceso.General), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
         btnliquidacionComodato.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.rbtnLiquidacionComodato, eTipoAcceso.General), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)

@@ -51,7 +51,7 @@ Public Class Main_Documento
     Private Sub btnAfiliado_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAfiliado.ItemClick
     End Sub
     Public Sub valida_usuario()
-        ' BarItemVisibility.Always is 0 and Never is 1, so each button shows only when the user
+        ' BarItemVisibility.Always shows and Never hides, so each button shows only when the user
         ' has register access to its program. The designer starts btnRegDocumento as Never, so it
         ' stays hidden unless access is granted here.
         Me.btnRegDocumento.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.DOCUMENTOS, eTipoAcceso.TIPO_REGISTRO), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)

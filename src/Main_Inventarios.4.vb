@@ -123,7 +123,7 @@ Partial Public Class Main_Inventarios
 
     Private Sub btnParteEntrada_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParteEntrada.ItemClick
         Dim form As New Mantenimientos.Win.ParteEntrada
-        ' The same module value 28 is passed to every screen opened here that takes Idmodulo.
+        ' The same module value, eModulo.Inventarios, is passed to every screen opened here that takes Idmodulo.
         form.Idmodulo = General.eModulo.Inventarios
         form.BotonOC = False
         Mantenimientos.Win.Util.launchRibbon(Me, form)

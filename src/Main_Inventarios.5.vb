@@ -77,7 +77,7 @@ Partial Public Class Main_Inventarios
     Private Sub btnRecepcionDespachos_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionDespachos.ItemClick
         Dim Frm_RD As New RecepcionDespachos()
 
-        ' Module id 28 is assigned before launch. The same value is used for Solicitudes,
+        ' Module id eModulo.Inventarios is assigned before launch. The same value is used for Solicitudes,
         ' Tran_Requerimiento_Kardex_TRF and PrivilegiosAlmacen in this window, so changing it here
         ' alone would make them disagree.
         Frm_RD.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Inventarios
@@ -92,7 +92,7 @@ Partial Public Class Main_Inventarios
     Private Sub btnSolicitudesUsuario_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSolicitudesUsuario.ItemClick
         Dim frm As New Solicitudes()
         ' The same Solicitudes form is shown filtered to the current user. Tag marks this variant.
-        ' The module id matches the other screens opened with 28.
+        ' The module id matches the other screens opened with eModulo.Inventarios.
         frm.Filtrar_usuario = True
         frm.Tag = "SolicitudesPorUsuario"
         frm.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Inventarios
@@ -308,7 +308,7 @@ Partial Public Class Main_Inventarios
     Private Sub btnRequerimientoTela_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRequerimientoTela.ItemClick
         Dim frm_Requerimientos As New Tran_Requerimiento_Kardex_TRF
 
-        ' Module id is set before launch, with the same value 28 used by the other screens of this
+        ' Module id is set before launch, with the same value, eModulo.Inventarios, used by the other screens of this
         ' window.
         frm_Requerimientos.IdModulo = SoluPos.BusinessEntities.General.eModulo.Inventarios
         Util.launchRibbon(Me, frm_Requerimientos)
@@ -335,7 +335,7 @@ Partial Public Class Main_Inventarios
 
     Private Sub btnPrivilegiosAlmacenes_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrivilegiosAlmacenes.ItemClick
         Dim frm As New PrivilegiosAlmacen
-        ' Module id is set before launch, with the same value 28 as the other screens of this
+        ' Module id is set before launch, with the same value, eModulo.Inventarios, as the other screens of this
         ' window.
         frm.Idmodulo = SoluPos.BusinessEntities.General.eModulo.Inventarios
         Util.launchRibbon(Me, frm)
