@@ -129,17 +129,17 @@ Public Class Main_Inventarios_Externo
         btnGuiasRemision.Visibility = IIf(SoluPos.BusinessLogic.UsuarioBL.EsAccesible(SoluPos.BusinessEntities.General.ePrograma.VentMGuiaRemision, SoluPos.BusinessEntities.Definiciones.eTipoAcceso.Consulta) = False, BarItemVisibility.Never, BarItemVisibility.Always)
 
         'Movimientos
-        btnEntradaOC.Visibility = IIf(SoluPos.BusinessLogic.UsuarioBL.EsAccesible(SoluPos.BusinessEntities.General.ePrograma.VentMGuiaRemision, SoluPos.BusinessEntities.Definiciones.eTipoAcceso.Consulta) = False, BarItemVisibility.Never, BarItemVisibility.Always)
+        btnEntradaOC.Visibility = IIf(SoluPos.BusinessLogic.UsuarioBL.EsAccesible(SoluPos.BusinessEntities.General.ePrograma.ENTRADA_OC, SoluPos.BusinessEntities.Definiciones.eTipoAcceso.Consulta) = False, BarItemVisibility.Never, BarItemVisibility.Always)
 
 
         'Stock
-        btnStockFecha.Visibility = IIf(SoluPos.BusinessLogic.UsuarioBL.EsAccesible(SoluPos.BusinessEntities.General.ePrograma.VentMGuiaRemision, SoluPos.BusinessEntities.Definiciones.eTipoAcceso.Consulta) = False, BarItemVisibility.Never, BarItemVisibility.Always)
+        btnStockFecha.Visibility = IIf(SoluPos.BusinessLogic.UsuarioBL.EsAccesible(SoluPos.BusinessEntities.General.ePrograma.STOCK_X_FECHA, SoluPos.BusinessEntities.Definiciones.eTipoAcceso.Consulta) = False, BarItemVisibility.Never, BarItemVisibility.Always)
 
         'Almacen Alterno        
         btnParteMovInternos.Visibility = IIf(SoluPos.BusinessLogic.UsuarioBL.EsAccesible(SoluPos.BusinessEntities.General.ePrograma.VentMGuiaRemision, SoluPos.BusinessEntities.Definiciones.eTipoAcceso.Consulta) = False, BarItemVisibility.Never, BarItemVisibility.Always)
 
         'Imprimir
-        btnImpresionMasiva.Visibility = IIf(SoluPos.BusinessLogic.UsuarioBL.EsAccesible(SoluPos.BusinessEntities.General.ePrograma.VentMGuiaRemision, SoluPos.BusinessEntities.Definiciones.eTipoAcceso.Consulta) = False, BarItemVisibility.Never, BarItemVisibility.Always)
+        btnImpresionMasiva.Visibility = IIf(SoluPos.BusinessLogic.UsuarioBL.EsAccesible(SoluPos.BusinessEntities.General.ePrograma.IMPRESION_MASIVA, SoluPos.BusinessEntities.Definiciones.eTipoAcceso.Consulta) = False, BarItemVisibility.Never, BarItemVisibility.Always)
 
     End Sub
     Sub Inicio()

@@ -285,8 +285,8 @@ Partial Public Class Main_Pos_Oline
 
     ' Inicios-Hilo-1
     Public Sub Hilo1()
-        ' The loop has no exit of its own. An abort ends it quietly, but any other exception
-        ' escapes and stops the loop.
+        ' The loop has no exit of its own. An abort ends it quietly; any other exception ends
+        ' only that pass's checks, and the loop waits and tries again.
         Try
             ' Randomize seeds Rnd from the system timer, so each run gets its own sequence of wait
             ' times.
@@ -302,8 +302,11 @@ Partial Public Class Main_Pos_Oline
                 If General.MQ_EstadoBarridoColasLocales = False Then
                     ' On the machine with this exact name, the refresh and queue checks never run.
                     If Definiciones.Maquina() <> "PC-DEV-01" Then
-                        ValidarRefreshData()
-                        ValidarColas()
+                        Try
+                            ValidarRefreshData()
+                            ValidarColas()
+                        Catch ex As Exception
+                        End Try
                     End If
                 End If
 

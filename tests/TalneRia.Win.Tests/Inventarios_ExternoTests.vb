@@ -57,19 +57,24 @@ Public Class Inventarios_ExternoTests
     End Sub
 
     <Fact>
-    Public Sub Los_seis_botones_siguen_el_acceso_a_las_guias()
+    Public Sub Las_guias_y_los_botones_de_stock_movimiento_e_impresion_siguen_cada_uno_su_programa()
         Iniciar()
-        Dim programa = CInt(General.ePrograma.VentMGuiaRemision), acceso = CInt(Definiciones.eTipoAcceso.Consulta)
-        Ejecutar("DELETE FROM erp_acceso WHERE idprograma = @p0 AND idtipoacceso = @p1", programa, acceso)
-        Try
-            Dim f = Abrir()
-            Dim seis = {f.btnGuiasXTrf, f.btnGuiasRemision, f.btnEntradaOC, f.btnStockFecha, f.btnParteMovInternos, f.btnImpresionMasiva}
-            Assert.All(seis, Sub(b) Assert.Equal(BarItemVisibility.Never, b.Visibility))
-            Assert.Equal({CType(f.btnRecepcionDespacho, BarItem)}, Visibles(f.RibbonControl))
-            Cerrar(f)
-        Finally
-            Ejecutar("INSERT INTO erp_acceso (idgrupo, idprograma, idtipoacceso) VALUES (1, @p0, @p1) ON CONFLICT DO NOTHING", programa, acceso)
-        End Try
+        Dim acceso = CInt(Definiciones.eTipoAcceso.Consulta)
+        Dim guias = {CInt(General.ePrograma.VentMGuiaRemision)}
+        Dim otros = {CInt(General.ePrograma.ENTRADA_OC), CInt(General.ePrograma.STOCK_X_FECHA), CInt(General.ePrograma.IMPRESION_MASIVA)}
+        ' Without one set of rights, only its buttons hide: first the guides', then the others'.
+        For Each sin In {guias, otros}
+            Ejecutar("DELETE FROM erp_acceso WHERE idprograma = ANY(@p0) AND idtipoacceso = @p1", sin, acceso)
+            Try
+                Dim f = Abrir()
+                Dim deGuias = {f.btnGuiasXTrf, f.btnGuiasRemision, f.btnParteMovInternos}, deOtros = {f.btnEntradaOC, f.btnStockFecha, f.btnImpresionMasiva}
+                Assert.All(deGuias, Sub(b) Assert.Equal(If(sin Is guias, BarItemVisibility.Never, BarItemVisibility.Always), b.Visibility))
+                Assert.All(deOtros, Sub(b) Assert.Equal(If(sin Is otros, BarItemVisibility.Never, BarItemVisibility.Always), b.Visibility))
+                Cerrar(f)
+            Finally
+                Ejecutar("INSERT INTO erp_acceso (idgrupo, idprograma, idtipoacceso) SELECT 1, unnest(@p0), @p1 ON CONFLICT DO NOTHING", sin, acceso)
+            End Try
+        Next
     End Sub
 
     <Fact>

@@ -184,6 +184,18 @@ Public Class PosOlineTests
     End Sub
 
     <Fact>
+    Public Sub Un_error_al_leer_la_base_local_no_para_el_hilo()
+        ' A local store that is no database: the pass fails, and the thread waits for the next one.
+        IO.File.WriteAllText(Almacen, New String("x"c, 1024))
+        General.MQ_EstadoBarridoColasLocales = False
+        Dim f = Abrir()
+        Threading.Thread.Sleep(2000)
+        Assert.True(Hilo(f).IsAlive)
+        Cerrar(f)
+        IO.File.Delete(Almacen)
+    End Sub
+
+    <Fact>
     Public Sub Actualizar_la_base_local_renombra_la_anterior_y_descarga_la_nueva()
         Iniciar()
         ' The file served: a store holding one row "NUEVA"; the one in place is empty.
