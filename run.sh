@@ -51,7 +51,8 @@ rabbitmqctl -q await_startup >/dev/null
 
 if [ "$modo" = test ]; then
   dotnet build tests/TalneRia.Win.Tests -v q -nologo
-  xvfb-run -a dotnet test tests/TalneRia.Win.Tests --no-build -v q -nologo
+  # A test that hangs is stopped after 10 minutes and named, so the run fails instead of waiting.
+  xvfb-run -a dotnet test tests/TalneRia.Win.Tests --no-build -v q -nologo --blame-hang-timeout 10m --blame-hang-dump-type none
 else
   dotnet build src/TalneRiaWin.vbproj -v q -nologo
   exec mono src/bin/Debug/net48/TalneRia.Win.exe
